@@ -1,0 +1,51 @@
+Partial Class FrmConto
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RestituzioneERimborsiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcquistoEManutenzioneBeniMobiliToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcquistoVeicoliToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcquistoMobiliEdAltriArrediToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcquistoApparecchiatureInformToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcquistoApparecchiatureTecnicoscientificheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcquistoMaterialeBibliograficoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AcquistoAltriBeniESoftwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestauroEConservazMaterialeBibliogrArtisticoEMusealeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AnnullaImpostazioneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents editFileExcelConto8 As System.Windows.Forms.TextBox
+    Friend WithEvents lblFileExcelConto8 As System.Windows.Forms.Label
+    Friend WithEvents btnApriFileExcelConto8 As System.Windows.Forms.Button
+    Friend WithEvents btnGeneraRiepilogoExcelConto8 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents dgrLiquidazioniImpegni As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents bsLiquidazioneImpegni As System.Windows.Forms.BindingSource
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents StampaElencoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents StampaElencoToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chkLiquidazioniImpegni_Tutte As System.Windows.Forms.CheckBox
+    Friend WithEvents dsImpegno As Conto8.NET.dsImpegno
+    Friend WithEvents dsLiquidazioneImpegni As Conto8.NET.dsLiquidazione
+    Friend WithEvents TabContenitoreImpegni_LRS As System.Windows.Forms.TabControl
+    Friend WithEvents TabLiquidazioniImpegni As System.Windows.Forms.TabPage
+    Friend WithEvents TabRiaccertamenti As System.Windows.Forms.TabPage
+    Friend WithEvents TabStoricizzazioni As System.Windows.Forms.TabPage
+    Friend WithEvents chkRiaccertamenti_Tutti As System.Windows.Forms.CheckBox
+    Friend WithEvents chkStoricizzazioni_Tutte As System.Windows.Forms.CheckBox
+    Friend WithEvents dsMandato As Conto8.NET.dsMandato
+    Friend WithEvents dsRiaccertamento As Conto8.NET.dsRiaccertamento
+    Friend WithEvents dsStoricizzazione As Conto8.NET.dsStoricizzazione
+    Friend WithEvents bsMandato As System.Windows.Forms.BindingSource
+    Friend WithEvents bsRiaccertamento As System.Windows.Forms.BindingSource
+    Friend WithEvents bsStoricizzazione As System.Windows.Forms.BindingSource
+    Friend WithEvents dgrRiaccertamenti As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents dgrStoricizzazioni As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents TabContenitore1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabImportazione As System.Windows.Forms.TabPage
+    Friend WithEvents TabImpegni As System.Windows.Forms.TabPage
+    Friend WithEvents TabMandati As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgrLiquidazioniMandati As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Friend WithEvents chkLiquidazioniMandati_Tutte As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,10 @@
+Partial Class dsImpegno
+End Class
+
+Partial Class dsImpegno
+
+    Partial Class ImpegnoDataTable
+
+    End Class
+
+End Class
