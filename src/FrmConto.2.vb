@@ -4,7 +4,7 @@ Partial Public Class FrmConto
 	'
 	'Legge parametri di configurazione utente ed inizializza variabili/struttura dataset
 	'
-	Private Sub Frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub Frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 		ToolStripStatusLabel1.Text = "Utente attivo: " & My.User.CurrentPrincipal.Identity.Name
 		ToolStripStatusLabel2.Text = "Inizializzazione in corso..."
