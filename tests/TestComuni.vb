@@ -79,9 +79,9 @@ Public Module Dialoghi
     Public Sub Avvia(Optional ByVal r As DialogResult = DialogResult.OK)
         Messaggi.Clear() : Gestori.Clear() : Visti.Clear()
         Risposta = r
-        If oTimer Is Nothing Then
-            oTimer = New Timer() : oTimer.Interval = 100
-        End If
+        ' Un timer nuovo per ogni test: scatta solo nel ciclo dei messaggi del thread che lo crea.
+        If oTimer IsNot Nothing Then oTimer.Dispose()
+        oTimer = New Timer() : oTimer.Interval = 100
         oTimer.Start()
     End Sub
 
