@@ -1,5 +1,6 @@
 ' Sostituisce System.Data.OleDb.OleDbDataReader: legge il risultato del comando SQLite
-' (Mono.Data.Sqlite) per indice e per nome di colonna.
+' (Mono.Data.Sqlite) per indice e per nome di colonna. Le colonne dichiarate INTEGER (i contatori ID)
+' tornano Int32 come l'Intero lungo di Jet, il tipo che i DataSet tipizzati dichiarano.
 Imports System.Data.Common
 Imports Mono.Data.Sqlite
 
@@ -30,15 +31,19 @@ Namespace Global.System.Data.OleDb
             MyBase.Dispose(disposing)
         End Sub
 
+        Private Function IsIntero(ByVal ordinal As Integer) As Boolean
+            Return String.Equals(r.GetDataTypeName(ordinal), "INTEGER", StringComparison.OrdinalIgnoreCase)
+        End Function
+
         Default Public Overrides ReadOnly Property Item(ByVal ordinal As Integer) As Object
             Get
-                Return r.GetValue(ordinal)
+                Return GetValue(ordinal)
             End Get
         End Property
 
         Default Public Overrides ReadOnly Property Item(ByVal name As String) As Object
             Get
-                Return r.GetValue(r.GetOrdinal(name))
+                Return GetValue(r.GetOrdinal(name))
             End Get
         End Property
 
@@ -125,6 +130,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function GetFieldType(ByVal ordinal As Integer) As Type
+            If IsIntero(ordinal) Then Return GetType(Integer)
             Return r.GetFieldType(ordinal)
         End Function
 
@@ -141,7 +147,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function GetInt32(ByVal ordinal As Integer) As Integer
-            Return r.GetInt32(ordinal)
+            Return Convert.ToInt32(r.GetValue(ordinal))
         End Function
 
         Public Overrides Function GetInt64(ByVal ordinal As Integer) As Long
@@ -161,11 +167,17 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Overrides Function GetValue(ByVal ordinal As Integer) As Object
-            Return r.GetValue(ordinal)
+            Dim v As Object = r.GetValue(ordinal)
+            If TypeOf v Is Long AndAlso IsIntero(ordinal) Then Return CInt(v)
+            Return v
         End Function
 
         Public Overrides Function GetValues(ByVal values As Object()) As Integer
-            Return r.GetValues(values)
+            Dim n As Integer = Math.Min(values.Length, r.FieldCount)
+            For i As Integer = 0 To n - 1
+                values(i) = GetValue(i)
+            Next
+            Return n
         End Function
 
         Public Overrides Function IsDBNull(ByVal ordinal As Integer) As Boolean
