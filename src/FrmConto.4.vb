@@ -26,7 +26,7 @@ Partial Public Class FrmConto
     ''' Reads the fixed file Inventario.xls from the server folder, not the path chosen on the form.
     ''' It deletes that file afterwards, even when the import failed.
     ''' </summary>
-    Private Sub ImportaUbicazioniToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ImportaUbicazioniToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ImportaUbicazioniToolStripMenuItem.Click
         Dim sNomeFileExcel As String
         Dim oC1XLBook1 As New C1XLBook
         Dim oSheet1 As XLSheet

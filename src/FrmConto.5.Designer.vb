@@ -9,6 +9,7 @@ Partial Class FrmConto
     Friend WithEvents chkInventarioMandati_Tutto As System.Windows.Forms.CheckBox
     Friend WithEvents dgrInventarioMandati As C1.Win.C1TrueDBGrid.C1TrueDBGrid
     Friend WithEvents ContextMenuStrip7 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ImportaUbicazioniToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StampaElencoToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents nudInventarioMandatiAnnoEsercizio As System.Windows.Forms.NumericUpDown
     Friend WithEvents nudLiquidazioniImpegniAnnoEsercizio As System.Windows.Forms.NumericUpDown

@@ -174,6 +174,7 @@ Partial Class FrmConto
         Me.ImpostaScaricoBeneScaricoSIToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ImpostaScaricoBeneScaricoNOToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ImpostaNoteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ImportaUbicazioniToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
         Me.StampaElencoToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.bsInventarioMandati = New System.Windows.Forms.BindingSource(Me.components)
@@ -1641,9 +1642,9 @@ Partial Class FrmConto
         '
         'ContextMenuStrip7
         '
-        Me.ContextMenuStrip7.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImpostaUbicazioneBeneToolStripMenuItem7, Me.ImpostaCodbeneToolStripMenuItem, Me.ImpostaEsercizioToolStripMenuItem, Me.ImpostaValoreBeneToolStripMenuItem7, Me.ImpostaScaricoBeneToolStripMenuItem7, Me.ImpostaNoteToolStripMenuItem, Me.ToolStripSeparator6, Me.StampaElencoToolStripMenuItem7})
+        Me.ContextMenuStrip7.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImpostaUbicazioneBeneToolStripMenuItem7, Me.ImpostaCodbeneToolStripMenuItem, Me.ImpostaEsercizioToolStripMenuItem, Me.ImpostaValoreBeneToolStripMenuItem7, Me.ImpostaScaricoBeneToolStripMenuItem7, Me.ImpostaNoteToolStripMenuItem, Me.ImportaUbicazioniToolStripMenuItem, Me.ToolStripSeparator6, Me.StampaElencoToolStripMenuItem7})
         Me.ContextMenuStrip7.Name = "ContextMenuStrip1"
-        Me.ContextMenuStrip7.Size = New System.Drawing.Size(217, 164)
+        Me.ContextMenuStrip7.Size = New System.Drawing.Size(217, 186)
         '
         'ImpostaUbicazioneBeneToolStripMenuItem7
         '
@@ -1693,6 +1694,12 @@ Partial Class FrmConto
         Me.ImpostaNoteToolStripMenuItem.Name = "ImpostaNoteToolStripMenuItem"
         Me.ImpostaNoteToolStripMenuItem.Size = New System.Drawing.Size(216, 22)
         Me.ImpostaNoteToolStripMenuItem.Text = "Imposta Note..."
+        '
+        'ImportaUbicazioniToolStripMenuItem
+        '
+        Me.ImportaUbicazioniToolStripMenuItem.Name = "ImportaUbicazioniToolStripMenuItem"
+        Me.ImportaUbicazioniToolStripMenuItem.Size = New System.Drawing.Size(216, 22)
+        Me.ImportaUbicazioniToolStripMenuItem.Text = "Importa ubicazioni"
         '
         'ToolStripSeparator6
         '
