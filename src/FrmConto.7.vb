@@ -58,7 +58,7 @@ Partial Public Class FrmConto
                 Valori.Add(New Object() {"H7", 0, 0, 0, 0})
                 Dim idx_Natura As Integer
                 Dim Natura As String
-                For idx_RigheSelezionate = 0 To dgrImpegni.Splits(0).Rows.Count - 1
+                For idx_RigheSelezionate As Integer = 0 To dgrImpegni.Splits(0).Rows.Count - 1
                     ' Only rows whose Compute_0031 value starts with "8" are counted. An empty
                     ' value makes Substring throw, and this loop runs before the Try, so that
                     ' error is not caught here.
