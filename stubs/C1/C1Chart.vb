@@ -103,22 +103,30 @@ Namespace C1.Win.C1Chart
             Using frm As New Form
                 frm.Text = "Anteprima di stampa"
                 frm.StartPosition = FormStartPosition.CenterScreen
-                frm.Size = New Size(700, 720)
-                frm.AutoScroll = True
+                frm.ClientSize = New Size(520, 720)
+                frm.Padding = New Padding(10)
                 frm.BackColor = Color.Gray
-                frm.Controls.Add(New PictureBox With {.Image = oPagina, .SizeMode = PictureBoxSizeMode.AutoSize, .Location = New Point(10, 10)})
+                frm.Controls.Add(New PictureBox With {.Image = oPagina, .SizeMode = PictureBoxSizeMode.Zoom, .Dock = DockStyle.Fill})
                 frm.ShowDialog()
             End Using
             oPagina.Dispose()
         End Sub
 
-        ''' <summary>Senza nome di file l'immagine del grafico va negli appunti.</summary>
+        ''' <summary>Senza nome di file l'immagine del grafico va negli appunti, nel formato indicato.</summary>
         Public Sub SaveImage(ByVal oFormato As ImageFormat)
             Dim bmp As New Bitmap(Math.Max(Width, 1), Math.Max(Height, 1))
             Using g As Graphics = Graphics.FromImage(bmp)
                 Disegna(g, New Rectangle(0, 0, bmp.Width, bmp.Height), False)
             End Using
-            Clipboard.SetImage(bmp)
+            ' Oltre all'immagine, gli appunti ricevono il file nel formato chiesto: sotto Mono
+            ' (X11) è la sola forma che un programma può rileggere dagli appunti.
+            Dim oDati As New DataObject
+            oDati.SetImage(bmp)
+            Using ms As New IO.MemoryStream
+                bmp.Save(ms, oFormato)
+                oDati.SetData(oFormato.ToString(), ms.ToArray())
+            End Using
+            Clipboard.SetDataObject(oDati, True)
         End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
