@@ -39,9 +39,9 @@ Public Class FrmCRStampa
                 End With
                 oTable.ApplyLogOnInfo(oInfo)
             Next
-            oParameterValues = New ParameterValues
             lcont = 0
             Do While lcont < aParametriDiscreti.Count
+                oParameterValues = New ParameterValues
                 oParameterValues.Add(aParametriDiscreti(lcont)(Parametro.Valore))
                 Call oRpt.DataDefinition.ParameterFields(aParametriDiscreti(lcont)(Parametro.Nome)).ApplyCurrentValues(oParameterValues)
                 lcont = lcont + 1
