@@ -1,0 +1,493 @@
+' Stand-in for ComponentOne True DBGrid (C1.Win.C1TrueDBGrid.C1TrueDBGrid), written from what the
+' program calls: a UserControl hosting a DataGridView bound to the grid's BindingSource, with a
+' caption above the rows, a filter bar (one box per column), a footer row, unbound columns,
+' per-cell styles and the commit events of new and edited rows.
+' The layout comes from PropBag: one column per line, "Caption|DataField|Visible|Format|FetchStyle"
+' (DataField empty = unbound column; Visible and FetchStyle True/False; Format a .NET format
+' string such as "c" or "d"; the last fields may be left out).
+Imports System.ComponentModel
+
+Namespace C1.Win.C1TrueDBGrid
+
+    Public Class C1TrueDBGrid
+        Inherits UserControl
+        Implements ISupportInitialize
+
+        Private ReadOnly lblTitolo As New Label
+        Private ReadOnly pnlFiltri As New Panel
+        Private WithEvents pnlPiede As New Panel
+        Private WithEvents dgv As New DataGridView
+        Private WithEvents mBs As BindingSource
+        Private mOrigine As Object
+        Private mProprieta As PropertyDescriptorCollection
+        Private mPropBag As String = ""
+        Private mInizio As Boolean
+        Private mAllowUpdate As Boolean = True
+        Private mAllowAddNew As Boolean
+        Private mSincronizza As Boolean
+        Private mUltimaRiga As Integer = -1
+        Private mRigaModificata As Integer = -1
+        Private mRigaNuova As Boolean
+        Private mValoreIniziale As Object
+        Private mRigaConferma As Integer = -1
+
+        Public ReadOnly Property Columns As New C1DataColumnCollection
+        Public ReadOnly Property Splits As New SplitCollection
+        Public ReadOnly Property SelectedRows As SelectedRowCollection
+        Public ReadOnly Property Images As New List(Of Image)
+        Public ReadOnly Property PrintInfo As PrintInfo
+        Public ReadOnly Property PreviewInfo As New PreviewInfo
+        Public Property AllowFilter As Boolean = True
+        Public Property GroupByCaption As String = ""
+
+        Public Event FetchCellStyle As FetchCellStyleEventHandler
+        Public Event FilterChange As EventHandler
+        Public Event RowColChange As RowColChangeEventHandler
+        Public Event UnboundColumnFetch As UnboundColumnFetchEventHandler
+        Public Event BeforeInsert As CancelEventHandler
+        Public Event BeforeUpdate As CancelEventHandler
+
+        Public Sub New()
+            Splits.Add(New GridSplit(Me))
+            SelectedRows = New SelectedRowCollection(Me)
+            PrintInfo = New PrintInfo(Me)
+            With dgv
+                .Dock = DockStyle.Fill
+                .AutoGenerateColumns = False
+                .AllowUserToDeleteRows = False
+                .AllowUserToResizeRows = False
+                .AllowUserToAddRows = False
+                .SelectionMode = DataGridViewSelectionMode.RowHeaderSelect
+                .MultiSelect = True
+                .RowHeadersWidth = 24
+                .DefaultCellStyle.BackColor = Color.White
+                .BackgroundColor = SystemColors.AppWorkspace
+            End With
+            lblTitolo.Dock = DockStyle.Top
+            lblTitolo.Height = 18
+            lblTitolo.TextAlign = ContentAlignment.MiddleCenter
+            lblTitolo.BackColor = SystemColors.ActiveCaption
+            lblTitolo.ForeColor = SystemColors.ActiveCaptionText
+            lblTitolo.Font = New Font(Font, FontStyle.Bold)
+            lblTitolo.Visible = False
+            pnlFiltri.Dock = DockStyle.Top
+            pnlFiltri.Height = 20
+            pnlFiltri.Visible = False
+            pnlPiede.Dock = DockStyle.Bottom
+            pnlPiede.Height = 18
+            pnlPiede.BackColor = SystemColors.ControlLight
+            pnlPiede.Visible = False
+            ' L'ultimo aggiunto si aggancia per primo: titolo, poi barra dei filtri, piede, righe.
+            Controls.Add(dgv)
+            Controls.Add(pnlPiede)
+            Controls.Add(pnlFiltri)
+            Controls.Add(lblTitolo)
+        End Sub
+
+#Region "Proprietà"
+
+        Public Property Caption As String
+            Get
+                Return lblTitolo.Text
+            End Get
+            Set(ByVal value As String)
+                lblTitolo.Text = value
+                lblTitolo.Visible = Not String.IsNullOrEmpty(value)
+            End Set
+        End Property
+
+        Public Property DataSource As Object
+            Get
+                Return mOrigine
+            End Get
+            Set(ByVal value As Object)
+                mOrigine = value
+                mBs = TryCast(value, BindingSource)
+                If mBs Is Nothing AndAlso value IsNot Nothing Then mBs = New BindingSource(value, "")
+                mProprieta = Nothing
+                mUltimaRiga = -1
+                CostruisciColonne()
+            End Set
+        End Property
+
+        ''' <summary>Il tracciato delle colonne (vedi l'intestazione del file).</summary>
+        Public Property PropBag As String
+            Get
+                Return mPropBag
+            End Get
+            Set(ByVal value As String)
+                mPropBag = If(value, "")
+                Columns.Clear()
+                Splits(0).DisplayColumns.Clear()
+                For Each riga As String In mPropBag.Split(New Char() {ChrW(13), ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
+                    Dim p() As String = riga.Split("|"c)
+                    If p(0).Trim = "" Then Continue For
+                    AggiungiColonna(p(0).Trim, If(p.Length > 1, p(1).Trim, ""), p.Length < 3 OrElse p(2).Trim.ToLower <> "false",
+                                    If(p.Length > 3, p(3).Trim, ""), p.Length > 4 AndAlso p(4).Trim.ToLower = "true")
+                Next
+                CostruisciColonne()
+            End Set
+        End Property
+
+        Public Property AllowUpdate As Boolean
+            Get
+                Return mAllowUpdate
+            End Get
+            Set(ByVal value As Boolean)
+                mAllowUpdate = value
+                dgv.ReadOnly = Not value
+            End Set
+        End Property
+
+        Public Property AllowAddNew As Boolean
+            Get
+                Return mAllowAddNew
+            End Get
+            Set(ByVal value As Boolean)
+                mAllowAddNew = value
+                dgv.AllowUserToAddRows = value
+            End Set
+        End Property
+
+        Public Property AlternatingRows As Boolean
+            Get
+                Return Not dgv.AlternatingRowsDefaultCellStyle.BackColor.IsEmpty
+            End Get
+            Set(ByVal value As Boolean)
+                dgv.AlternatingRowsDefaultCellStyle.BackColor = If(value, Color.FromArgb(232, 238, 250), Color.Empty)
+            End Set
+        End Property
+
+        Public Property FilterBar As Boolean
+            Get
+                Return pnlFiltri.Visible
+            End Get
+            Set(ByVal value As Boolean)
+                pnlFiltri.Visible = value
+            End Set
+        End Property
+
+        Public Property ColumnFooters As Boolean
+            Get
+                Return pnlPiede.Visible
+            End Get
+            Set(ByVal value As Boolean)
+                pnlPiede.Visible = value
+            End Set
+        End Property
+
+        ''' <summary>La riga corrente tra quelle mostrate.</summary>
+        Public Property Row As Integer
+            Get
+                If mBs Is Nothing Then Return 0
+                Return Math.Max(mBs.Position, 0)
+            End Get
+            Set(ByVal value As Integer)
+                If mBs IsNot Nothing Then mBs.Position = value
+            End Set
+        End Property
+
+        ''' <summary>La riga corrente; durante BeforeInsert/BeforeUpdate, la riga che si conferma.</summary>
+        Public Property Bookmark As Integer
+            Get
+                If mRigaConferma >= 0 Then Return mRigaConferma
+                Return Row
+            End Get
+            Set(ByVal value As Integer)
+                Row = value
+            End Set
+        End Property
+
+        ''' <summary>Il valore di una cella delle righe mostrate; la colonna per indice, intestazione
+        ''' o campo. Le colonne non legate danno il testo di UnboundColumnFetch (Nothing se vuoto).</summary>
+        Default Public ReadOnly Property Item(ByVal riga As Integer, ByVal colonna As Object) As Object
+            Get
+                Dim c As C1DataColumn
+                If TypeOf colonna Is String Then
+                    c = Cerca(CStr(colonna))
+                    If c Is Nothing Then Return ValoreCampo(riga, CStr(colonna))
+                Else
+                    c = Columns(CInt(colonna))
+                End If
+                If c.DataField = "" Then
+                    Dim v As Object = ValoreNonLegato(riga, c)
+                    If v Is Nothing OrElse v Is DBNull.Value OrElse CStr(v) = "" Then Return Nothing
+                    Return CStr(v)
+                End If
+                Return ValoreCampo(riga, c.DataField)
+            End Get
+        End Property
+
+#End Region
+
+#Region "Colonne e dati"
+
+        Friend ReadOnly Property NumeroRighe As Integer
+            Get
+                Return If(mBs Is Nothing, 0, mBs.Count)
+            End Get
+        End Property
+
+        Private Sub AggiungiColonna(ByVal sCaption As String, ByVal sCampo As String, ByVal bVisibile As Boolean,
+                                   ByVal sFormato As String, ByVal bStile As Boolean)
+            Dim c As New C1DataColumn With {.Caption = sCaption, .DataField = sCampo, .Griglia = Me, .Formato = sFormato}
+            c.Visuale = New C1DisplayColumn With {.Colonna = c, .FetchStyle = bStile}
+            c.Visuale.Visible = bVisibile
+            Columns.Add(c)
+            Splits(0).DisplayColumns.Add(c.Visuale)
+        End Sub
+
+        Private Function Cerca(ByVal nome As String) As C1DataColumn
+            For Each c As C1DataColumn In Columns
+                If String.Equals(c.Caption, nome, StringComparison.OrdinalIgnoreCase) Then Return c
+            Next
+            For Each c As C1DataColumn In Columns
+                If String.Equals(c.DataField, nome, StringComparison.OrdinalIgnoreCase) Then Return c
+            Next
+            Return Nothing
+        End Function
+
+        Private Function Proprieta() As PropertyDescriptorCollection
+            If mProprieta Is Nothing AndAlso mBs IsNot Nothing Then mProprieta = mBs.GetItemProperties(Nothing)
+            Return mProprieta
+        End Function
+
+        Private Function ValoreCampo(ByVal riga As Integer, ByVal campo As String) As Object
+            Dim p As PropertyDescriptor = Proprieta().Find(campo, True)
+            If p Is Nothing Then Throw New ArgumentException("Colonna inesistente: " & campo)
+            Return p.GetValue(mBs(riga))
+        End Function
+
+        Private Function ValoreNonLegato(ByVal riga As Integer, ByVal c As C1DataColumn) As Object
+            Dim e As New UnboundColumnFetchEventArgs(riga, c)
+            RaiseEvent UnboundColumnFetch(Me, e)
+            Return e.Value
+        End Function
+
+        ''' <summary>Il testo di una cella come la griglia lo mostra (formato, voci tradotte).</summary>
+        Friend Function TestoCella(ByVal riga As Integer, ByVal c As C1DataColumn) As String
+            Dim v As Object = If(c.DataField = "", ValoreNonLegato(riga, c), ValoreCampo(riga, c.DataField))
+            Return Testo(v, c)
+        End Function
+
+        Private Shared Function Testo(ByVal v As Object, ByVal c As C1DataColumn) As String
+            If v Is Nothing OrElse v Is DBNull.Value Then Return ""
+            If c.ValueItems.Translate Then
+                For Each vi As ValueItem In c.ValueItems.Values
+                    If vi.Value IsNot Nothing AndAlso vi.Value.ToString = v.ToString Then Return CStr(vi.DisplayValue)
+                Next
+            End If
+            If c.Formato <> "" AndAlso TypeOf v Is IFormattable AndAlso Not TypeOf v Is String Then
+                Return DirectCast(v, IFormattable).ToString(c.Formato, Nothing)
+            End If
+            Return v.ToString
+        End Function
+
+        ''' <summary>Ricrea le colonne della DataGridView e le caselle del filtro dal tracciato.</summary>
+        Private Sub CostruisciColonne()
+            If mInizio Then Return
+            Dim props As PropertyDescriptorCollection = Proprieta()
+            If Columns.Count = 0 AndAlso props IsNot Nothing Then
+                For Each p As PropertyDescriptor In props
+                    AggiungiColonna(p.Name, p.Name, True, "", False)
+                Next
+            End If
+            dgv.DataSource = Nothing
+            dgv.Columns.Clear()
+            pnlFiltri.Controls.Clear()
+            For Each c As C1DataColumn In Columns
+                Dim p As PropertyDescriptor = If(props Is Nothing OrElse c.DataField = "", Nothing, props.Find(c.DataField, True))
+                Dim gc As DataGridViewColumn
+                If p IsNot Nothing AndAlso p.PropertyType Is GetType(Boolean) Then
+                    gc = New DataGridViewCheckBoxColumn
+                Else
+                    gc = New DataGridViewTextBoxColumn
+                End If
+                gc.HeaderText = c.Caption
+                gc.SortMode = DataGridViewColumnSortMode.NotSortable
+                gc.Tag = c
+                If p IsNot Nothing Then
+                    gc.DataPropertyName = p.Name
+                    gc.DefaultCellStyle.Format = c.Formato
+                Else
+                    gc.ReadOnly = True
+                End If
+                If c.Formato = "c" OrElse c.Formato.StartsWith("n") Then gc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                gc.Visible = c.Visuale.Visible
+                c.Visuale.ColonnaGriglia = gc
+                dgv.Columns.Add(gc)
+                Dim tb As New TextBox With {.Tag = c, .BorderStyle = BorderStyle.FixedSingle}
+                AddHandler tb.TextChanged, AddressOf Filtro_TextChanged
+                pnlFiltri.Controls.Add(tb)
+            Next
+            dgv.DataSource = mBs
+            DisponiBarre()
+        End Sub
+
+        ''' <summary>Allinea le caselle del filtro e il piede alle colonne visibili.</summary>
+        Friend Sub DisponiBarre()
+            Dim x As Integer = If(dgv.RowHeadersVisible, dgv.RowHeadersWidth, 0) - dgv.HorizontalScrollingOffset
+            For Each tb As Control In pnlFiltri.Controls
+                Dim gc As DataGridViewColumn = DirectCast(tb.Tag, C1DataColumn).Visuale.ColonnaGriglia
+                tb.Visible = gc.Visible
+                If gc.Visible Then
+                    tb.SetBounds(x, 0, gc.Width, pnlFiltri.Height)
+                    x += gc.Width
+                End If
+            Next
+            pnlPiede.Invalidate()
+        End Sub
+
+        Friend Sub RidisegnaPiede()
+            pnlPiede.Invalidate()
+        End Sub
+
+        ''' <summary>Riporta sulla DataGridView le righe di SelectedRows.</summary>
+        Friend Sub MostraSelezione()
+            mSincronizza = True
+            Try
+                dgv.ClearSelection()
+                For Each i As Integer In SelectedRows.Righe
+                    If i < dgv.Rows.Count Then dgv.Rows(i).Selected = True
+                Next
+            Finally
+                mSincronizza = False
+            End Try
+        End Sub
+
+#End Region
+
+#Region "Eventi"
+
+        Private Sub Filtro_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
+            Dim tb As TextBox = DirectCast(sender, TextBox)
+            DirectCast(tb.Tag, C1DataColumn).FilterText = tb.Text
+            RaiseEvent FilterChange(Me, EventArgs.Empty)
+        End Sub
+
+        Private Sub mBs_CurrentChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mBs.CurrentChanged
+            If mInizio Then Return
+            Dim ultima As Integer = mUltimaRiga
+            mUltimaRiga = mBs.Position
+            Dim col As Integer = If(dgv.CurrentCell Is Nothing, 0, dgv.CurrentCell.ColumnIndex)
+            RaiseEvent RowColChange(Me, New RowColChangeEventArgs(ultima, col))
+        End Sub
+
+        Private Sub mBs_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs) Handles mBs.ListChanged
+            If e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted Then mProprieta = Nothing
+        End Sub
+
+        Private Sub dgv_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.SelectionChanged
+            If mSincronizza Then Return
+            SelectedRows.Righe.Clear()
+            For Each r As DataGridViewRow In dgv.SelectedRows
+                If Not r.IsNewRow AndAlso r.Index < NumeroRighe Then SelectedRows.Righe.Add(r.Index)
+            Next
+            SelectedRows.Righe.Sort()
+        End Sub
+
+        Private Sub dgv_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles dgv.CellFormatting
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.RowIndex >= NumeroRighe Then Return
+            Dim c As C1DataColumn = TryCast(dgv.Columns(e.ColumnIndex).Tag, C1DataColumn)
+            If c Is Nothing Then Return
+            If c.DataField = "" OrElse c.ValueItems.Translate Then
+                e.Value = TestoCella(e.RowIndex, c)
+                e.FormattingApplied = True
+            End If
+            If c.Visuale.FetchStyle Then
+                Dim st As Style = StileCella(e.RowIndex, c.Visuale, e.CellStyle)
+                e.CellStyle.BackColor = st.BackColor
+                e.CellStyle.ForeColor = st.ForeColor
+                If st.Font IsNot Nothing Then e.CellStyle.Font = st.Font
+            End If
+        End Sub
+
+        ''' <summary>Lo stile di una cella con FetchStyle, come lo fissa FetchCellStyle.</summary>
+        Friend Function StileCella(ByVal riga As Integer, ByVal dc As C1DisplayColumn, Optional ByVal base As DataGridViewCellStyle = Nothing) As Style
+            Dim st As New Style With {.BackColor = Color.White, .ForeColor = Color.Black}
+            If base IsNot Nothing Then st.BackColor = base.BackColor : st.ForeColor = base.ForeColor : st.Font = base.Font
+            RaiseEvent FetchCellStyle(Me, New FetchCellStyleEventArgs(riga, dc, st))
+            Return st
+        End Function
+
+        Private Sub dgv_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles dgv.CellBeginEdit
+            If dgv.Rows(e.RowIndex).IsNewRow Then mRigaNuova = True
+            mValoreIniziale = dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+        End Sub
+
+        Private Sub dgv_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgv.CellEndEdit
+            If Not Object.Equals(dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value, mValoreIniziale) Then mRigaModificata = e.RowIndex
+        End Sub
+
+        ''' <summary>Lasciata una riga nuova o modificata, la conferma (BeforeInsert, BeforeUpdate)
+        ''' avviene a validazione conclusa, così i gestori possono ricaricare i dati.</summary>
+        Private Sub dgv_RowValidated(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgv.RowValidated
+            If mRigaModificata < 0 Then
+                If Not dgv.Rows(e.RowIndex).IsNewRow Then mRigaNuova = False
+                Return
+            End If
+            Dim riga As Integer = mRigaModificata, nuova As Boolean = mRigaNuova
+            mRigaModificata = -1 : mRigaNuova = False
+            If IsHandleCreated Then
+                BeginInvoke(New Action(Of Integer, Boolean)(AddressOf ConfermaRiga), riga, nuova)
+            Else
+                ConfermaRiga(riga, nuova)
+            End If
+        End Sub
+
+        Private Sub ConfermaRiga(ByVal riga As Integer, ByVal nuova As Boolean)
+            If mBs Is Nothing Then Return
+            mBs.EndEdit()
+            If riga >= mBs.Count Then Return
+            Dim e As New CancelEventArgs
+            mRigaConferma = riga
+            Try
+                If nuova Then RaiseEvent BeforeInsert(Me, e)
+                If Not e.Cancel Then RaiseEvent BeforeUpdate(Me, e)
+            Finally
+                mRigaConferma = -1
+            End Try
+            If e.Cancel AndAlso riga < mBs.Count AndAlso TypeOf mBs(riga) Is DataRowView Then DirectCast(mBs(riga), DataRowView).Row.RejectChanges()
+        End Sub
+
+        Private Sub dgv_Layout(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.ColumnWidthChanged, dgv.RowHeadersWidthChanged, dgv.Resize
+            DisponiBarre()
+        End Sub
+
+        Private Sub dgv_Scroll(ByVal sender As Object, ByVal e As ScrollEventArgs) Handles dgv.Scroll
+            If e.ScrollOrientation = ScrollOrientation.HorizontalScroll Then DisponiBarre()
+        End Sub
+
+        Private Sub pnlPiede_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles pnlPiede.Paint
+            Dim x As Integer = If(dgv.RowHeadersVisible, dgv.RowHeadersWidth, 0) - dgv.HorizontalScrollingOffset
+            Using f As New StringFormat With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
+                For Each c As C1DataColumn In Columns
+                    Dim gc As DataGridViewColumn = c.Visuale.ColonnaGriglia
+                    If gc Is Nothing OrElse Not gc.Visible Then Continue For
+                    Dim r As New Rectangle(x, 0, gc.Width, pnlPiede.Height - 1)
+                    e.Graphics.DrawRectangle(SystemPens.ControlDark, r)
+                    e.Graphics.DrawString(c.FooterText, Font, SystemBrushes.ControlText, RectangleF.op_Implicit(r), f)
+                    x += gc.Width
+                Next
+            End Using
+        End Sub
+
+        Protected Overrides Sub OnContextMenuStripChanged(ByVal e As EventArgs)
+            MyBase.OnContextMenuStripChanged(e)
+            dgv.ContextMenuStrip = ContextMenuStrip
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            mInizio = True
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            mInizio = False
+            CostruisciColonne()
+        End Sub
+
+#End Region
+
+    End Class
+
+End Namespace
