@@ -6,6 +6,9 @@ Imports System.ComponentModel
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Imaging
 
+' I test leggono le etichette dell'asse X date dal programma.
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Conto8NET.Tests")>
+
 Namespace C1.Win.C1Chart
 
     Public Enum Chart2DTypeEnum
