@@ -15,6 +15,7 @@ Namespace C1.Win.C1TrueDBGrid
 
         Private ReadOnly lblTitolo As New Label
         Private ReadOnly pnlFiltri As New Panel
+        Private WithEvents pnlNuova As New Panel
         Private WithEvents pnlPiede As New Panel
         Private WithEvents dgv As New DataGridView
         Private WithEvents mBs As BindingSource
@@ -27,9 +28,9 @@ Namespace C1.Win.C1TrueDBGrid
         Private mSincronizza As Boolean
         Private mUltimaRiga As Integer = -1
         Private mRigaModificata As Integer = -1
-        Private mRigaNuova As Boolean
         Private mValoreIniziale As Object
         Private mRigaConferma As Integer = -1
+        Private mCorrente As Object
 
         Public ReadOnly Property Columns As New C1DataColumnCollection
         Public ReadOnly Property Splits As New SplitCollection
@@ -73,12 +74,16 @@ Namespace C1.Win.C1TrueDBGrid
             pnlFiltri.Dock = DockStyle.Top
             pnlFiltri.Height = 20
             pnlFiltri.Visible = False
+            pnlNuova.Dock = DockStyle.Bottom
+            pnlNuova.Height = 20
+            pnlNuova.Visible = False
             pnlPiede.Dock = DockStyle.Bottom
             pnlPiede.Height = 18
             pnlPiede.BackColor = SystemColors.ControlLight
             pnlPiede.Visible = False
-            ' L'ultimo aggiunto si aggancia per primo: titolo, poi barra dei filtri, piede, righe.
+            ' L'ultimo aggiunto si aggancia per primo: titolo, barra dei filtri, piede, riga nuova, righe.
             Controls.Add(dgv)
+            Controls.Add(pnlNuova)
             Controls.Add(pnlPiede)
             Controls.Add(pnlFiltri)
             Controls.Add(lblTitolo)
@@ -145,7 +150,7 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
             Set(ByVal value As Boolean)
                 mAllowAddNew = value
-                dgv.AllowUserToAddRows = value
+                pnlNuova.Visible = value
             End Set
         End Property
 
@@ -224,7 +229,10 @@ Namespace C1.Win.C1TrueDBGrid
 
         Friend ReadOnly Property NumeroRighe As Integer
             Get
-                Return If(mBs Is Nothing, 0, mBs.Count)
+                If mBs Is Nothing Then Return 0
+                ' La riga che la DataGridView sta aggiungendo non conta finché non è confermata.
+                If mBs.Count > 0 AndAlso TypeOf mBs(mBs.Count - 1) Is DataRowView AndAlso DirectCast(mBs(mBs.Count - 1), DataRowView).IsNew Then Return mBs.Count - 1
+                Return mBs.Count
             End Get
         End Property
 
@@ -295,6 +303,8 @@ Namespace C1.Win.C1TrueDBGrid
             dgv.DataSource = Nothing
             dgv.Columns.Clear()
             pnlFiltri.Controls.Clear()
+            pnlNuova.Controls.Clear()
+            pnlNuova.Controls.Add(New Label With {.Text = "*", .TextAlign = ContentAlignment.MiddleCenter, .Width = dgv.RowHeadersWidth, .Height = pnlNuova.Height})
             For Each c As C1DataColumn In Columns
                 Dim p As PropertyDescriptor = If(props Is Nothing OrElse c.DataField = "", Nothing, props.Find(c.DataField, True))
                 Dim gc As DataGridViewColumn
@@ -319,6 +329,15 @@ Namespace C1.Win.C1TrueDBGrid
                 Dim tb As New TextBox With {.Tag = c, .BorderStyle = BorderStyle.FixedSingle}
                 AddHandler tb.TextChanged, AddressOf Filtro_TextChanged
                 pnlFiltri.Controls.Add(tb)
+                Dim nuovo As Control
+                If TypeOf gc Is DataGridViewCheckBoxColumn Then
+                    nuovo = New CheckBox With {.CheckAlign = ContentAlignment.MiddleCenter}
+                Else
+                    nuovo = New TextBox With {.BorderStyle = BorderStyle.FixedSingle, .Enabled = p IsNot Nothing}
+                End If
+                nuovo.Tag = c
+                AddHandler nuovo.KeyDown, AddressOf Nuova_KeyDown
+                pnlNuova.Controls.Add(nuovo)
             Next
             dgv.DataSource = mBs
             DisponiBarre()
@@ -327,13 +346,17 @@ Namespace C1.Win.C1TrueDBGrid
         ''' <summary>Allinea le caselle del filtro e il piede alle colonne visibili.</summary>
         Friend Sub DisponiBarre()
             Dim x As Integer = If(dgv.RowHeadersVisible, dgv.RowHeadersWidth, 0) - dgv.HorizontalScrollingOffset
-            For Each tb As Control In pnlFiltri.Controls
-                Dim gc As DataGridViewColumn = DirectCast(tb.Tag, C1DataColumn).Visuale.ColonnaGriglia
-                tb.Visible = gc.Visible
-                If gc.Visible Then
-                    tb.SetBounds(x, 0, gc.Width, pnlFiltri.Height)
-                    x += gc.Width
-                End If
+            For Each pnl As Panel In New Panel() {pnlFiltri, pnlNuova}
+                Dim xc As Integer = x
+                For Each tb As Control In pnl.Controls
+                    If tb.Tag Is Nothing Then Continue For
+                    Dim gc As DataGridViewColumn = DirectCast(tb.Tag, C1DataColumn).Visuale.ColonnaGriglia
+                    tb.Visible = gc.Visible
+                    If gc.Visible Then
+                        tb.SetBounds(xc, 0, gc.Width, pnl.Height)
+                        xc += gc.Width
+                    End If
+                Next
             Next
             pnlPiede.Invalidate()
         End Sub
@@ -365,16 +388,26 @@ Namespace C1.Win.C1TrueDBGrid
             RaiseEvent FilterChange(Me, EventArgs.Empty)
         End Sub
 
-        Private Sub mBs_CurrentChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mBs.CurrentChanged
-            If mInizio Then Return
+        ''' <summary>RowColChange quando cambia la riga corrente (posizione o record).</summary>
+        Private Sub mBs_CurrentChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mBs.CurrentChanged, mBs.PositionChanged
+            ControllaRigaCorrente()
+        End Sub
+
+        Private Sub ControllaRigaCorrente()
+            If mInizio OrElse mBs Is Nothing Then Return
+            Dim corrente As Object = If(mBs.Position >= 0 AndAlso mBs.Position < mBs.Count, mBs(mBs.Position), Nothing)
+            If TypeOf corrente Is DataRowView Then corrente = DirectCast(corrente, DataRowView).Row
+            If mBs.Position = mUltimaRiga AndAlso corrente Is mCorrente Then Return
             Dim ultima As Integer = mUltimaRiga
             mUltimaRiga = mBs.Position
+            mCorrente = corrente
             Dim col As Integer = If(dgv.CurrentCell Is Nothing, 0, dgv.CurrentCell.ColumnIndex)
             RaiseEvent RowColChange(Me, New RowColChangeEventArgs(ultima, col))
         End Sub
 
         Private Sub mBs_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs) Handles mBs.ListChanged
             If e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted Then mProprieta = Nothing
+            ControllaRigaCorrente()
         End Sub
 
         Private Sub dgv_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.SelectionChanged
@@ -411,7 +444,6 @@ Namespace C1.Win.C1TrueDBGrid
         End Function
 
         Private Sub dgv_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs) Handles dgv.CellBeginEdit
-            If dgv.Rows(e.RowIndex).IsNewRow Then mRigaNuova = True
             mValoreIniziale = dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
         End Sub
 
@@ -419,26 +451,82 @@ Namespace C1.Win.C1TrueDBGrid
             If Not Object.Equals(dgv.Rows(e.RowIndex).Cells(e.ColumnIndex).Value, mValoreIniziale) Then mRigaModificata = e.RowIndex
         End Sub
 
-        ''' <summary>Lasciata una riga nuova o modificata, la conferma (BeforeInsert, BeforeUpdate)
-        ''' avviene a validazione conclusa, così i gestori possono ricaricare i dati.</summary>
+        ''' <summary>Lasciata una riga modificata, la conferma (BeforeUpdate) avviene a cambio di riga
+        ''' concluso, così i gestori possono ricaricare i dati.</summary>
         Private Sub dgv_RowValidated(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgv.RowValidated
-            If mRigaModificata < 0 Then
-                If Not dgv.Rows(e.RowIndex).IsNewRow Then mRigaNuova = False
-                Return
-            End If
-            Dim riga As Integer = mRigaModificata, nuova As Boolean = mRigaNuova
-            mRigaModificata = -1 : mRigaNuova = False
+            LasciaRiga()
+        End Sub
+
+        Private Sub dgv_CurrentCellChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.CurrentCellChanged
+            If dgv.CurrentCell Is Nothing OrElse dgv.CurrentCell.RowIndex <> mRigaModificata Then LasciaRiga()
+        End Sub
+
+        Private Sub dgv_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.Leave
+            LasciaRiga()
+        End Sub
+
+        Private Sub LasciaRiga()
+            If mRigaModificata < 0 Then Return
+            Dim riga As Integer = mRigaModificata
+            mRigaModificata = -1
             If IsHandleCreated Then
-                BeginInvoke(New Action(Of Integer, Boolean)(AddressOf ConfermaRiga), riga, nuova)
+                BeginInvoke(New Action(Of Integer, Boolean)(AddressOf ConfermaRiga), riga, False)
             Else
-                ConfermaRiga(riga, nuova)
+                ConfermaRiga(riga, False)
             End If
+        End Sub
+
+        ''' <summary>La riga di inserimento (AllowAddNew): Invio, o l'uscita dalla riga, la aggiunge ai
+        ''' dati e la conferma come riga nuova.</summary>
+        Private Sub Nuova_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+            If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True : AggiungiRigaNuova()
+        End Sub
+
+        Private Sub pnlNuova_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles pnlNuova.Leave
+            AggiungiRigaNuova()
+        End Sub
+
+        Private Sub AggiungiRigaNuova()
+            Dim vuota As Boolean = True
+            For Each ctl As Control In pnlNuova.Controls
+                If TypeOf ctl Is TextBox AndAlso ctl.Text <> "" OrElse TypeOf ctl Is CheckBox AndAlso DirectCast(ctl, CheckBox).Checked Then vuota = False
+            Next
+            If vuota OrElse mBs Is Nothing Then Return
+            Dim elemento As Object = mBs.AddNew()
+            Try
+                For Each ctl As Control In pnlNuova.Controls
+                    Dim c As C1DataColumn = TryCast(ctl.Tag, C1DataColumn)
+                    If c Is Nothing OrElse c.DataField = "" Then Continue For
+                    Dim p As PropertyDescriptor = Proprieta().Find(c.DataField, True)
+                    If TypeOf ctl Is CheckBox Then
+                        p.SetValue(elemento, DirectCast(ctl, CheckBox).Checked)
+                    ElseIf ctl.Text <> "" Then
+                        Dim t As Type = If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)
+                        p.SetValue(elemento, Convert.ChangeType(ctl.Text, t))
+                    End If
+                Next
+                If TypeOf elemento Is IEditableObject Then DirectCast(elemento, IEditableObject).EndEdit()
+                mBs.EndEdit()
+                mBs.ResetBindings(False)
+            Catch ex As Exception
+                If TypeOf elemento Is IEditableObject Then DirectCast(elemento, IEditableObject).CancelEdit()
+                MessageBox.Show(ex.Message)
+                Return
+            End Try
+            For Each ctl As Control In pnlNuova.Controls
+                If TypeOf ctl Is TextBox Then ctl.Text = ""
+                If TypeOf ctl Is CheckBox Then DirectCast(ctl, CheckBox).Checked = False
+            Next
+            Dim riga As DataRow = If(TypeOf elemento Is DataRowView, DirectCast(elemento, DataRowView).Row, Nothing)
+            For i As Integer = mBs.Count - 1 To 0 Step -1
+                If mBs(i) Is elemento OrElse (riga IsNot Nothing AndAlso TypeOf mBs(i) Is DataRowView AndAlso DirectCast(mBs(i), DataRowView).Row Is riga) Then ConfermaRiga(i, True) : Exit For
+            Next
         End Sub
 
         Private Sub ConfermaRiga(ByVal riga As Integer, ByVal nuova As Boolean)
             If mBs Is Nothing Then Return
             mBs.EndEdit()
-            If riga >= mBs.Count Then Return
+            If riga < 0 OrElse riga >= mBs.Count Then Return
             Dim e As New CancelEventArgs
             mRigaConferma = riga
             Try
