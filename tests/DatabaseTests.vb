@@ -1,0 +1,176 @@
+' Accesso (FrmLogin sulla tabella Users), caricamento di FrmConto da DBConto8.mdb e comandi di
+' ModSQLDef sullo schema costruito dagli script.
+Imports System.Data.OleDb
+
+Public Class DatabaseTests
+
+    Private Shared Sub AggiungiUtente()
+        TestDb.Esegui("INSERT INTO Users (UserName, Password) VALUES ('mario', 'segreta')")
+    End Sub
+
+    ''' <summary>Digita utente e password in FrmLogin e preme OK.</summary>
+    Private Shared Sub Accedi(ByVal frm As FrmLogin, ByVal sUtente As String, ByVal sPassword As String)
+        frm.editUsername.Text = sUtente
+        frm.editPassword.Text = sPassword
+        frm.OK.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Login_RiuscitoApreFrmContoOFrmInventarioSecondoLaPostazione()
+        TestDb.Prepara()
+        AggiungiUtente()
+        TestDb.Esegui("INSERT INTO Impegno (IDNatura, cod_impegno, anno_eserc, imp_impegno, TotLiquidato, TotVariazioni) VALUES ('<>', '2023/1', 2023, 500, 0, 0)")
+        TestDb.Esegui("INSERT INTO Inventario (IDUbicazione, cod_bene_k, desc_bene_mobiliare, valore_acquisizione, anno_eserc, cod_mandato) VALUES ('A1', 7, 'Tavolo', 120.5, 2023, 'M1')")
+        Dim sPostazione As String = My.Settings.Inventario_Postazione
+        Try
+            Dim sStato As String = Nothing, iImpegni As Integer = -1, iBeni As Integer = -1
+            Dialoghi.Avvia()
+            Dialoghi.Quando(Of FrmConto)(Sub(f)
+                                             sStato = f.ToolStripStatusLabel1.Text
+                                             iImpegni = f.dsImpegno.Tables("Impegno").Rows.Count
+                                             f.Close()
+                                         End Sub)
+            My.Settings.Inventario_Postazione = "No"
+            Using frm As New FrmLogin
+                frm.Show()
+                Accedi(frm, "mario", "segreta")
+                Assert.True(frm.IsDisposed OrElse Not frm.Visible)
+            End Using
+            Assert.Equal({"mario autenticato con successo!"}, Dialoghi.Messaggi)
+            Assert.Equal("mario", My.User.CurrentPrincipal.Identity.Name)
+            Assert.Equal("Utente attivo: mario", sStato)
+            Assert.Equal(1, iImpegni)
+
+            Dialoghi.Avvia()
+            Dialoghi.Quando(Of FrmInventario)(Sub(f)
+                                                  sStato = f.ToolStripStatusLabel1.Text
+                                                  iBeni = f.dsInventario.Tables("Inventario").Rows.Count
+                                                  f.Close()
+                                              End Sub)
+            My.Settings.Inventario_Postazione = "Si"
+            Using frm As New FrmLogin
+                frm.Show()
+                Accedi(frm, "mario", "segreta")
+            End Using
+            Assert.Equal({"mario autenticato con successo!"}, Dialoghi.Messaggi)
+            Assert.Equal("Utente attivo: mario", sStato)
+            Assert.Equal(1, iBeni)
+        Finally
+            My.Settings.Inventario_Postazione = sPostazione
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Login_CredenzialiErrateAvvisanoELaTerzaVoltaChiude()
+        TestDb.Prepara()
+        AggiungiUtente()
+        Dim bApertoConto As Boolean = False
+        Dialoghi.Avvia()
+        Dialoghi.Quando(Of FrmConto)(Sub(f)
+                                         bApertoConto = True
+                                         f.Close()
+                                     End Sub)
+        Using frm As New FrmLogin
+            frm.Show()
+            Accedi(frm, "mario", "sbagliata")
+            Assert.True(frm.Visible)
+            Accedi(frm, "luigi", "segreta")
+            Assert.True(frm.Visible)
+            Accedi(frm, "", "")
+            Assert.True(frm.IsDisposed OrElse Not frm.Visible)
+        End Using
+        Dim sSconosciuto As String = "Utente sconosciuto. Riprovare con un altro Nome Utente e Password"
+        Assert.Equal({sSconosciuto, sSconosciuto, "E' stato raggiunto il numero massimo di tentativi"}, Dialoghi.Messaggi)
+        Assert.False(bApertoConto)
+    End Sub
+
+    <Fact>
+    Public Sub FrmConto_CaricaContiImpegniMandatiEDettagliDelCorrente()
+        TestDb.Prepara()
+        TestDb.Esegui("INSERT INTO ContoLivello4 (Conto, ContributoOrdinario, Descrizione) VALUES ('1.2.3.4', 0, 'Spese')")
+        TestDb.Esegui("INSERT INTO ContoLivello6 (Conto, ContributoOrdinario, Descrizione) VALUES ('1.2.3.4.5.6', 1, 'Missioni')")
+        TestDb.Esegui("INSERT INTO Impegno (IDNatura, cod_impegno, anno_eserc, imp_impegno, data_impegno, TotLiquidato, TotVariazioni) VALUES " &
+                      "('A1', '2023/1', 2023, 1000.25, '2023-02-01 00:00:00', 300, 0), ('<>', '2023/2', 2023, 50, '2023-03-01 00:00:00', 0, 0)")
+        TestDb.Esegui("INSERT INTO Liquidazione (cod_impegno, anno_eserc, imp_liquidaz, cod_mandato, data_emis) VALUES " &
+                      "('2023/1', 2023, 300, 'M1', '2023-04-01 00:00:00'), ('2023/2', 2023, 20, 'M2', '2023-05-01 00:00:00'), ('2023/1', 2022, 5, 'M9', '2022-05-01 00:00:00')")
+        TestDb.Esegui("INSERT INTO Riaccertamento (cod_impegno, imp_variaz, data_variazione) VALUES ('2023/1', -10, '2023-06-01 00:00:00'), ('2023/2', 4, '2023-06-01 00:00:00')")
+        TestDb.Esegui("INSERT INTO Storicizzazione (cod_impegno, imp_variaz, data_variazione) VALUES ('2023/1', 7, '2023-07-01 00:00:00')")
+        TestDb.Esegui("INSERT INTO Mandato (cod_mandato, anno_eserc, imp_mandato, data_emis) VALUES ('M1', 2023, 300, '2023-04-02 00:00:00'), ('M2', 2023, 20, '2023-05-02 00:00:00')")
+        Dialoghi.Avvia()
+        Using frm As New FrmConto
+            frm.Show()
+            Assert.Empty(Dialoghi.Messaggi)
+            Assert.Equal("Spese", frm.dsContoLivello4.Tables("ContoLivello4").Rows(0)("Descrizione"))
+            Assert.Equal(True, frm.dsContoLivello6.Tables("ContoLivello6").Rows(0)("ContributoOrdinario"))
+            Dim dtImpegni As DataTable = frm.dsImpegno.Tables("Impegno")
+            Assert.Equal(2, dtImpegni.Rows.Count)
+            Assert.Equal(1000.25D, dtImpegni.Rows(0)("imp_impegno"))
+            Assert.Equal(New Date(2023, 2, 1), dtImpegni.Rows(0)("data_impegno"))
+            ' I dettagli sono quelli dell'impegno corrente (il primo): liquidazioni del suo anno.
+            Assert.Equal({300D}, frm.dsLiquidazioneImpegni.Tables("Liquidazione").Rows.Cast(Of DataRow).Select(Function(r) CDec(r("imp_liquidaz"))))
+            Assert.Equal({-10D}, frm.dsRiaccertamento.Tables("Riaccertamento").Rows.Cast(Of DataRow).Select(Function(r) CDec(r("imp_variaz"))))
+            Assert.Equal(1, frm.dsStoricizzazione.Tables("Storicizzazione").Rows.Count)
+            Assert.Equal(2, frm.dsMandato.Tables("Mandato").Rows.Count)
+            Assert.Equal({"M1"}, frm.dsLiquidazioneMandati.Tables("Liquidazione").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("cod_mandato"))))
+            ' "Tutte": tutte le liquidazioni dell'anno scelto, di ogni impegno.
+            frm.nudLiquidazioniImpegniAnnoEsercizio.Value = 2023
+            frm.chkLiquidazioniImpegni_Tutte.Checked = True
+            Assert.Equal(2, frm.dsLiquidazioneImpegni.Tables("Liquidazione").Rows.Count)
+            frm.Close()
+        End Using
+    End Sub
+
+    ''' <summary>Un valore di prova adatto al tipo del parametro.</summary>
+    Private Shared Function ValoreDiProva(ByVal p As OleDbParameter) As Object
+        Select Case p.OleDbType
+            Case OleDbType.Currency, OleDbType.Decimal, OleDbType.Double : Return 2023
+            Case OleDbType.DBDate, OleDbType.Date : Return New Date(2023, 5, 6)
+            Case OleDbType.Integer : Return 1
+            Case Else : Return "x"
+        End Select
+    End Function
+
+    <Fact>
+    Public Sub ModSQLDef_InserimentiEAggiornamentiGirano_SulloSchema()
+        TestDb.Prepara()
+        Using dc As New OleDbConnection(sConnectionStringDBServer)
+            dc.Open()
+            Dim aComandi As OleDbCommand()() = {
+                New OleDbCommand() {SQLDef_InsertImpegno(dc), SQLDef_UpdateImpegno(dc)},
+                New OleDbCommand() {SQLDef_InsertLiquidazione(dc), SQLDef_UpdateLiquidazione(dc)},
+                New OleDbCommand() {SQLDef_InsertMandato(dc), SQLDef_UpdateMandato(dc)},
+                New OleDbCommand() {SQLDef_InsertRiaccertamento(dc), SQLDef_UpdateRiaccertamento(dc)},
+                New OleDbCommand() {SQLDef_InsertStoricizzazioni(dc), SQLDef_UpdateStoricizzazioni(dc)},
+                New OleDbCommand() {SQLDef_InsertInventario(dc), SQLDef_UpdateInventario(dc)},
+                New OleDbCommand() {SQLDef_InsertBilancioAssegnazioni(dc), SQLDef_UpdateBilancioAssegnazioni(dc)}}
+            For Each aCoppia As OleDbCommand() In aComandi
+                For Each oCommand As OleDbCommand In aCoppia
+                    For Each p As OleDbParameter In oCommand.Parameters
+                        p.Value = ValoreDiProva(p)
+                    Next
+                Next
+                ' L'inserimento scrive la riga, l'aggiornamento la ritrova con le chiavi _orig.
+                Assert.Equal(1, aCoppia(0).ExecuteNonQuery())
+                Assert.Equal(1, aCoppia(1).ExecuteNonQuery())
+            Next
+            Dim oSelect As OleDbCommand = SQLDef_SelectImpegno(dc)
+            oSelect.Parameters(0).Value = 2023
+            Dim iID As Integer
+            Using dr As OleDbDataReader = oSelect.ExecuteReader()
+                Assert.True(dr.Read())
+                Assert.Equal("x", dr("cod_impegno"))
+                iID = dr("ID")
+            End Using
+            Dim oDelete As OleDbCommand = SQLDef_DeleteImpegno(dc)
+            oDelete.Parameters(0).Value = iID
+            Assert.Equal(1, oDelete.ExecuteNonQuery())
+            ' I conti con contributo ordinario, come li cercano i riepiloghi CO.
+            TestDb.Esegui("INSERT INTO ContoLivello6 (Conto, ContributoOrdinario, Descrizione) VALUES ('1.1', 1, 'Sì'), ('1.2', 0, 'No')")
+            Dim ht As Hashtable = ElencoConto(dc, "ContoLivello6", "ContributoOrdinario = True")
+            Assert.Equal({"1.1"}, ht.Keys.Cast(Of String))
+        End Using
+        Assert.Equal("2023-05-06 00:00:00", TestDb.Valore("SELECT data_assegn FROM BilancioAssegnazione"))
+        Assert.Equal(0L, TestDb.Valore("SELECT COUNT(*) FROM Impegno"))
+    End Sub
+
+End Class
