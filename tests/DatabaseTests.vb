@@ -1,6 +1,7 @@
 ' Accesso (FrmLogin sulla tabella Users), caricamento di FrmConto da DBConto8.mdb e comandi di
-' ModSQLDef sullo schema costruito dagli script.
-Imports System.Data.OleDb
+' ModSQLDef sullo schema costruito dagli script. I tipi OleDb si usano attraverso le basi di
+' System.Data.Common: quelli del programma hanno lo stesso nome di quelli di System.Data.
+Imports System.Data.Common
 
 Public Class DatabaseTests
 
@@ -19,9 +20,9 @@ Public Class DatabaseTests
     Public Sub Login_RiuscitoApreFrmContoOFrmInventarioSecondoLaPostazione()
         TestDb.Prepara()
         AggiungiUtente()
-        TestDb.Esegui("INSERT INTO Impegno (IDNatura, cod_impegno, anno_eserc, imp_impegno, TotLiquidato, TotVariazioni) VALUES ('<>', '2023/1', 2023, 500, 0, 0)")
+        TestDb.Esegui("INSERT INTO Impegno (IDNatura, cod_impegno, anno_eserc, imp_impegno, imp_originario, TotLiquidato, TotVariazioni) VALUES ('<>', '2023/1', 2023, 500, 500, 0, 0)")
         TestDb.Esegui("INSERT INTO Inventario (IDUbicazione, cod_bene_k, desc_bene_mobiliare, valore_acquisizione, anno_eserc, cod_mandato) VALUES ('A1', 7, 'Tavolo', 120.5, 2023, 'M1')")
-        Dim sPostazione As String = My.Settings.Inventario_Postazione
+        Dim sPostazione As String = Global.Conto8.NET.My.MySettings.Default.Inventario_Postazione
         Try
             Dim sStato As String = Nothing, iImpegni As Integer = -1, iBeni As Integer = -1
             Dialoghi.Avvia()
@@ -30,7 +31,7 @@ Public Class DatabaseTests
                                              iImpegni = f.dsImpegno.Tables("Impegno").Rows.Count
                                              f.Close()
                                          End Sub)
-            My.Settings.Inventario_Postazione = "No"
+            Global.Conto8.NET.My.MySettings.Default.Inventario_Postazione = "No"
             Using frm As New FrmLogin
                 frm.Show()
                 Accedi(frm, "mario", "segreta")
@@ -47,7 +48,7 @@ Public Class DatabaseTests
                                                   iBeni = f.dsInventario.Tables("Inventario").Rows.Count
                                                   f.Close()
                                               End Sub)
-            My.Settings.Inventario_Postazione = "Si"
+            Global.Conto8.NET.My.MySettings.Default.Inventario_Postazione = "Si"
             Using frm As New FrmLogin
                 frm.Show()
                 Accedi(frm, "mario", "segreta")
@@ -56,7 +57,7 @@ Public Class DatabaseTests
             Assert.Equal("Utente attivo: mario", sStato)
             Assert.Equal(1, iBeni)
         Finally
-            My.Settings.Inventario_Postazione = sPostazione
+            Global.Conto8.NET.My.MySettings.Default.Inventario_Postazione = sPostazione
         End Try
     End Sub
 
@@ -89,13 +90,15 @@ Public Class DatabaseTests
         TestDb.Prepara()
         TestDb.Esegui("INSERT INTO ContoLivello4 (Conto, ContributoOrdinario, Descrizione) VALUES ('1.2.3.4', 0, 'Spese')")
         TestDb.Esegui("INSERT INTO ContoLivello6 (Conto, ContributoOrdinario, Descrizione) VALUES ('1.2.3.4.5.6', 1, 'Missioni')")
-        TestDb.Esegui("INSERT INTO Impegno (IDNatura, cod_impegno, anno_eserc, imp_impegno, data_impegno, TotLiquidato, TotVariazioni) VALUES " &
-                      "('A1', '2023/1', 2023, 1000.25, '2023-02-01 00:00:00', 300, 0), ('<>', '2023/2', 2023, 50, '2023-03-01 00:00:00', 0, 0)")
+        ' Gli importi come li scrive l'importazione (0 per le celle vuote), le date come le scrive il provider.
+        TestDb.Esegui("INSERT INTO Impegno (IDNatura, cod_impegno, anno_eserc, imp_impegno, imp_originario, data_impegno, TotLiquidato, TotVariazioni) VALUES " &
+                      "('A1', '2023/1', 2023, 1000.25, 1000.25, '2023-02-01 00:00:00', 300, 0), ('<>', '2023/2', 2023, 50, 50, '2023-03-01 00:00:00', 0, 0)")
         TestDb.Esegui("INSERT INTO Liquidazione (cod_impegno, anno_eserc, imp_liquidaz, cod_mandato, data_emis) VALUES " &
                       "('2023/1', 2023, 300, 'M1', '2023-04-01 00:00:00'), ('2023/2', 2023, 20, 'M2', '2023-05-01 00:00:00'), ('2023/1', 2022, 5, 'M9', '2022-05-01 00:00:00')")
         TestDb.Esegui("INSERT INTO Riaccertamento (cod_impegno, imp_variaz, data_variazione) VALUES ('2023/1', -10, '2023-06-01 00:00:00'), ('2023/2', 4, '2023-06-01 00:00:00')")
         TestDb.Esegui("INSERT INTO Storicizzazione (cod_impegno, imp_variaz, data_variazione) VALUES ('2023/1', 7, '2023-07-01 00:00:00')")
-        TestDb.Esegui("INSERT INTO Mandato (cod_mandato, anno_eserc, imp_mandato, data_emis) VALUES ('M1', 2023, 300, '2023-04-02 00:00:00'), ('M2', 2023, 20, '2023-05-02 00:00:00')")
+        TestDb.Esegui("INSERT INTO Mandato (cod_mandato, anno_eserc, imp_mandato, data_emis, imp_pagato, imp_spese, rit_irpef, rit_acc, rit_prev, rit_inpdap, rit_irap, rit_inps, rit_ant) VALUES " &
+                      "('M1', 2023, 300, '2023-04-02 00:00:00', 300, 0, 0, 0, 0, 0, 0, 0, 0), ('M2', 2023, 20, '2023-05-02 00:00:00', 20, 0, 0, 0, 0, 0, 0, 0, 0)")
         Dialoghi.Avvia()
         Using frm As New FrmConto
             frm.Show()
@@ -121,11 +124,11 @@ Public Class DatabaseTests
     End Sub
 
     ''' <summary>Un valore di prova adatto al tipo del parametro.</summary>
-    Private Shared Function ValoreDiProva(ByVal p As OleDbParameter) As Object
-        Select Case p.OleDbType
-            Case OleDbType.Currency, OleDbType.Decimal, OleDbType.Double : Return 2023
-            Case OleDbType.DBDate, OleDbType.Date : Return New Date(2023, 5, 6)
-            Case OleDbType.Integer : Return 1
+    Private Shared Function ValoreDiProva(ByVal p As DbParameter) As Object
+        Select Case p.DbType
+            Case DbType.Currency, DbType.Decimal, DbType.Double : Return 2023
+            Case DbType.Date, DbType.DateTime : Return New Date(2023, 5, 6)
+            Case DbType.Int32 : Return 1
             Case Else : Return "x"
         End Select
     End Function
@@ -133,19 +136,21 @@ Public Class DatabaseTests
     <Fact>
     Public Sub ModSQLDef_InserimentiEAggiornamentiGirano_SulloSchema()
         TestDb.Prepara()
-        Using dc As New OleDbConnection(sConnectionStringDBServer)
+        Using db As New DBDataSource
+            Dim dc = db.dcDBConto8
+            dc.ConnectionString = sConnectionStringDBServer
             dc.Open()
-            Dim aComandi As OleDbCommand()() = {
-                New OleDbCommand() {SQLDef_InsertImpegno(dc), SQLDef_UpdateImpegno(dc)},
-                New OleDbCommand() {SQLDef_InsertLiquidazione(dc), SQLDef_UpdateLiquidazione(dc)},
-                New OleDbCommand() {SQLDef_InsertMandato(dc), SQLDef_UpdateMandato(dc)},
-                New OleDbCommand() {SQLDef_InsertRiaccertamento(dc), SQLDef_UpdateRiaccertamento(dc)},
-                New OleDbCommand() {SQLDef_InsertStoricizzazioni(dc), SQLDef_UpdateStoricizzazioni(dc)},
-                New OleDbCommand() {SQLDef_InsertInventario(dc), SQLDef_UpdateInventario(dc)},
-                New OleDbCommand() {SQLDef_InsertBilancioAssegnazioni(dc), SQLDef_UpdateBilancioAssegnazioni(dc)}}
-            For Each aCoppia As OleDbCommand() In aComandi
-                For Each oCommand As OleDbCommand In aCoppia
-                    For Each p As OleDbParameter In oCommand.Parameters
+            Dim aComandi As DbCommand()() = {
+                New DbCommand() {SQLDef_InsertImpegno(dc), SQLDef_UpdateImpegno(dc)},
+                New DbCommand() {SQLDef_InsertLiquidazione(dc), SQLDef_UpdateLiquidazione(dc)},
+                New DbCommand() {SQLDef_InsertMandato(dc), SQLDef_UpdateMandato(dc)},
+                New DbCommand() {SQLDef_InsertRiaccertamento(dc), SQLDef_UpdateRiaccertamento(dc)},
+                New DbCommand() {SQLDef_InsertStoricizzazioni(dc), SQLDef_UpdateStoricizzazioni(dc)},
+                New DbCommand() {SQLDef_InsertInventario(dc), SQLDef_UpdateInventario(dc)},
+                New DbCommand() {SQLDef_InsertBilancioAssegnazioni(dc), SQLDef_UpdateBilancioAssegnazioni(dc)}}
+            For Each aCoppia As DbCommand() In aComandi
+                For Each oCommand As DbCommand In aCoppia
+                    For Each p As DbParameter In oCommand.Parameters
                         p.Value = ValoreDiProva(p)
                     Next
                 Next
@@ -153,23 +158,24 @@ Public Class DatabaseTests
                 Assert.Equal(1, aCoppia(0).ExecuteNonQuery())
                 Assert.Equal(1, aCoppia(1).ExecuteNonQuery())
             Next
-            Dim oSelect As OleDbCommand = SQLDef_SelectImpegno(dc)
+            Dim oSelect = SQLDef_SelectImpegno(dc)
             oSelect.Parameters(0).Value = 2023
             Dim iID As Integer
-            Using dr As OleDbDataReader = oSelect.ExecuteReader()
+            Using dr = oSelect.ExecuteReader()
                 Assert.True(dr.Read())
                 Assert.Equal("x", dr("cod_impegno"))
                 iID = dr("ID")
             End Using
-            Dim oDelete As OleDbCommand = SQLDef_DeleteImpegno(dc)
+            Dim oDelete = SQLDef_DeleteImpegno(dc)
             oDelete.Parameters(0).Value = iID
             Assert.Equal(1, oDelete.ExecuteNonQuery())
             ' I conti con contributo ordinario, come li cercano i riepiloghi CO.
             TestDb.Esegui("INSERT INTO ContoLivello6 (Conto, ContributoOrdinario, Descrizione) VALUES ('1.1', 1, 'Sì'), ('1.2', 0, 'No')")
             Dim ht As Hashtable = ElencoConto(dc, "ContoLivello6", "ContributoOrdinario = True")
             Assert.Equal({"1.1"}, ht.Keys.Cast(Of String))
+            dc.Close()
         End Using
-        Assert.Equal("2023-05-06 00:00:00", TestDb.Valore("SELECT data_assegn FROM BilancioAssegnazione"))
+        Assert.Equal(New Date(2023, 5, 6), TestDb.Valore("SELECT data_assegn FROM BilancioAssegnazione"))
         Assert.Equal(0L, TestDb.Valore("SELECT COUNT(*) FROM Impegno"))
     End Sub
 
