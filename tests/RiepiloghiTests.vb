@@ -137,6 +137,8 @@ Public Class RiepiloghiTests
     <Fact>
     Public Sub Riepiloghi_SenzaFileIndicato_Messaggio()
         TestDb.Prepara()
+        Dim Finestre = Function() Application.OpenForms.Cast(Of Form)().Count(Function(x) x.Text.StartsWith("Excel - "))
+        Dim nFinestre As Integer = Finestre()
         Dialoghi.Avvia()
         Using f As New FrmConto
             f.Show()
@@ -150,7 +152,7 @@ Public Class RiepiloghiTests
         Assert.Equal({"Il file excel del conto8 non è stato indicato.", "Il file excel del bilancio preventivo non è stato indicato.",
                       "Il file excel del bilancio consuntivo non è stato indicato.", "Il file excel del bilancio preventivo non è stato indicato.",
                       "Il file excel del bilancio Consuntivo non è stato indicato."}, Dialoghi.Messaggi)
-        Assert.False(Application.OpenForms.Cast(Of Form)().Any(Function(x) x.Text.StartsWith("Excel - ")))
+        Assert.Equal(nFinestre, Finestre())
     End Sub
 
 End Class
