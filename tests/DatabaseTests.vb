@@ -16,6 +16,23 @@ Public Class DatabaseTests
         frm.OK.PerformClick()
     End Sub
 
+    ''' <summary>Agisce sul form aperto in modo modale quando Frm_Load ha finito (che cede il passo
+    ''' con DoEvents prima di caricare): la sua seconda casella della barra di stato torna vuota
+    ''' (o, se il caricamento si ferma, dopo dieci secondi).</summary>
+    Private Shared Sub QuandoCaricato(Of T As Form)(ByVal stato As Func(Of T, ToolStripStatusLabel), ByVal azione As Action(Of T))
+        Dialoghi.Quando(Of T)(Sub(f)
+                                  Dim oAttesa As New Timer With {.Interval = 50}
+                                  Dim iAttese As Integer = 0
+                                  AddHandler oAttesa.Tick, Sub()
+                                                               iAttese += 1
+                                                               If stato(f).Text <> "" AndAlso iAttese < 200 Then Return
+                                                               oAttesa.Dispose()
+                                                               azione(f)
+                                                           End Sub
+                                  oAttesa.Start()
+                              End Sub)
+    End Sub
+
     <Fact>
     Public Sub Login_RiuscitoApreFrmContoOFrmInventarioSecondoLaPostazione()
         TestDb.Prepara()
@@ -26,11 +43,12 @@ Public Class DatabaseTests
         Try
             Dim sStato As String = Nothing, iImpegni As Integer = -1, iBeni As Integer = -1
             Dialoghi.Avvia()
-            Dialoghi.Quando(Of FrmConto)(Sub(f)
-                                             sStato = f.ToolStripStatusLabel1.Text
-                                             iImpegni = f.dsImpegno.Tables("Impegno").Rows.Count
-                                             f.Close()
-                                         End Sub)
+            QuandoCaricato(Of FrmConto)(Function(f) f.ToolStripStatusLabel2,
+                                        Sub(f)
+                                            sStato = f.ToolStripStatusLabel1.Text
+                                            iImpegni = f.dsImpegno.Tables("Impegno").Rows.Count
+                                            f.Close()
+                                        End Sub)
             Global.Conto8.NET.My.MySettings.Default.Inventario_Postazione = "No"
             Using frm As New FrmLogin
                 frm.Show()
@@ -43,11 +61,12 @@ Public Class DatabaseTests
             Assert.Equal(1, iImpegni)
 
             Dialoghi.Avvia()
-            Dialoghi.Quando(Of FrmInventario)(Sub(f)
-                                                  sStato = f.ToolStripStatusLabel1.Text
-                                                  iBeni = f.dsInventario.Tables("Inventario").Rows.Count
-                                                  f.Close()
-                                              End Sub)
+            QuandoCaricato(Of FrmInventario)(Function(f) f.ToolStripStatusLabel2,
+                                             Sub(f)
+                                                 sStato = f.ToolStripStatusLabel1.Text
+                                                 iBeni = f.dsInventario.Tables("Inventario").Rows.Count
+                                                 f.Close()
+                                             End Sub)
             Global.Conto8.NET.My.MySettings.Default.Inventario_Postazione = "Si"
             Using frm As New FrmLogin
                 frm.Show()
