@@ -21,6 +21,7 @@ Namespace C1.Win.C1TrueDBGrid
         Private WithEvents mBs As BindingSource
         Private mOrigine As Object
         Private mProprieta As PropertyDescriptorCollection
+        Private mListaProprieta, mListaColonne As Object
         Private mPropBag As String = ""
         Private mInizio As Boolean
         Private mAllowUpdate As Boolean = True
@@ -31,6 +32,7 @@ Namespace C1.Win.C1TrueDBGrid
         Private mValoreIniziale As Object
         Private mRigaConferma As Integer = -1
         Private mCorrente As Object
+        Private mInizioDisposto As Integer
 
         Public ReadOnly Property Columns As New C1DataColumnCollection
         Public ReadOnly Property Splits As New SplitCollection
@@ -256,7 +258,12 @@ Namespace C1.Win.C1TrueDBGrid
         End Function
 
         Private Function Proprieta() As PropertyDescriptorCollection
-            If mProprieta Is Nothing AndAlso mBs IsNot Nothing Then mProprieta = mBs.GetItemProperties(Nothing)
+            If mBs Is Nothing Then Return Nothing
+            ' La BindingSource risolve la sua lista solo a fine inizializzazione: si rilegge se cambia.
+            If mProprieta Is Nothing OrElse mListaProprieta IsNot mBs.List Then
+                mListaProprieta = mBs.List
+                mProprieta = mBs.GetItemProperties(Nothing)
+            End If
             Return mProprieta
         End Function
 
@@ -295,7 +302,9 @@ Namespace C1.Win.C1TrueDBGrid
         Private Sub CostruisciColonne()
             If mInizio Then Return
             Dim props As PropertyDescriptorCollection = Proprieta()
-            If Columns.Count = 0 AndAlso props IsNot Nothing Then
+            If mPropBag = "" AndAlso props IsNot Nothing Then
+                Columns.Clear()
+                Splits(0).DisplayColumns.Clear()
                 For Each p As PropertyDescriptor In props
                     AggiungiColonna(p.Name, p.Name, True, "", False)
                 Next
@@ -340,12 +349,14 @@ Namespace C1.Win.C1TrueDBGrid
                 pnlNuova.Controls.Add(nuovo)
             Next
             dgv.DataSource = mBs
+            mListaColonne = If(mBs Is Nothing, Nothing, mBs.List)
             DisponiBarre()
         End Sub
 
         ''' <summary>Allinea le caselle del filtro e il piede alle colonne visibili.</summary>
         Friend Sub DisponiBarre()
-            Dim x As Integer = If(dgv.RowHeadersVisible, dgv.RowHeadersWidth, 0) - dgv.HorizontalScrollingOffset
+            Dim x As Integer = InizioColonne()
+            mInizioDisposto = x
             For Each pnl As Panel In New Panel() {pnlFiltri, pnlNuova}
                 Dim xc As Integer = x
                 For Each tb As Control In pnl.Controls
@@ -360,6 +371,18 @@ Namespace C1.Win.C1TrueDBGrid
             Next
             pnlPiede.Invalidate()
         End Sub
+
+        ''' <summary>La x della prima colonna, tenuto conto dello scorrimento orizzontale.</summary>
+        Private Function InizioColonne() As Integer
+            Dim prima As Integer = 0
+            For Each gc As DataGridViewColumn In dgv.Columns
+                If Not gc.Visible Then Continue For
+                Dim r As Rectangle = dgv.GetColumnDisplayRectangle(gc.Index, False)
+                If r.Width > 0 Then Return r.X - prima
+                prima += gc.Width
+            Next
+            Return If(dgv.RowHeadersVisible, dgv.RowHeadersWidth, 0)
+        End Function
 
         Friend Sub RidisegnaPiede()
             pnlPiede.Invalidate()
@@ -405,8 +428,13 @@ Namespace C1.Win.C1TrueDBGrid
             RaiseEvent RowColChange(Me, New RowColChangeEventArgs(ultima, col))
         End Sub
 
+        Private Sub mBs_DataMemberChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mBs.DataMemberChanged, mBs.DataSourceChanged
+            If Not mInizio AndAlso mListaColonne IsNot mBs.List Then CostruisciColonne()
+        End Sub
+
         Private Sub mBs_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs) Handles mBs.ListChanged
             If e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted Then mProprieta = Nothing
+            If Not mInizio AndAlso mListaColonne IsNot mBs.List Then CostruisciColonne()
             ControllaRigaCorrente()
         End Sub
 
@@ -542,12 +570,13 @@ Namespace C1.Win.C1TrueDBGrid
             DisponiBarre()
         End Sub
 
-        Private Sub dgv_Scroll(ByVal sender As Object, ByVal e As ScrollEventArgs) Handles dgv.Scroll
-            If e.ScrollOrientation = ScrollOrientation.HorizontalScroll Then DisponiBarre()
+        ''' <summary>Dopo uno scorrimento orizzontale (che Mono non sempre notifica) riallinea filtri e piede.</summary>
+        Private Sub dgv_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles dgv.Paint
+            If InizioColonne() <> mInizioDisposto Then DisponiBarre()
         End Sub
 
         Private Sub pnlPiede_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles pnlPiede.Paint
-            Dim x As Integer = If(dgv.RowHeadersVisible, dgv.RowHeadersWidth, 0) - dgv.HorizontalScrollingOffset
+            Dim x As Integer = InizioColonne()
             Using f As New StringFormat With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
                 For Each c As C1DataColumn In Columns
                     Dim gc As DataGridViewColumn = c.Visuale.ColonnaGriglia
