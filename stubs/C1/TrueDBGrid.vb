@@ -17,7 +17,7 @@ Namespace C1.Win.C1TrueDBGrid
         Private ReadOnly pnlFiltri As New Panel
         Private WithEvents pnlNuova As New Panel
         Private WithEvents pnlPiede As New Panel
-        Private WithEvents dgv As New DataGridView
+        Private WithEvents dgv As New VistaGriglia
         Private WithEvents mBs As BindingSource
         Private mOrigine As Object
         Private mProprieta As PropertyDescriptorCollection
@@ -605,6 +605,15 @@ Namespace C1.Win.C1TrueDBGrid
 
 #End Region
 
+    End Class
+
+    ''' <summary>La DataGridView interna: il tasto destro apre il menu senza toccare la selezione
+    ''' (quella di Mono altrimenti la sposta sulla cella cliccata).</summary>
+    Friend Class VistaGriglia
+        Inherits DataGridView
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If e.Button <> MouseButtons.Right Then MyBase.OnMouseDown(e)
+        End Sub
     End Class
 
 End Namespace
