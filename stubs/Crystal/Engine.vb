@@ -26,17 +26,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class Database
-        Public ReadOnly Property Tables As New Tables
-    End Class
-
-    Public Class Tables
-        Inherits List(Of Table)
+        Public ReadOnly Property Tables As New List(Of Table)
     End Class
 
     Public Class Table
         Public ReadOnly Property Name As String
         Public ReadOnly Property LogOnInfo As New TableLogOnInfo
-        Public ReadOnly Property Fields As New DatabaseFieldDefinitions(Me)
 
         Public Sub New(ByVal sNome As String)
             Name = sNome
@@ -45,6 +40,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Public Sub ApplyLogOnInfo(ByVal oInfo As TableLogOnInfo)
             _LogOnInfo = oInfo
         End Sub
+
+        ''' <summary>Il campo di nome sNome della tabella (la colonna è cercata quando il report legge le righe).</summary>
+        Public ReadOnly Property Fields(ByVal sNome As String) As FieldDefinition
+            Get
+                Return New FieldDefinition With {.Name = sNome, .Table = Me}
+            End Get
+        End Property
     End Class
 
     Public Class FieldDefinition
@@ -52,27 +54,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Public Property Table As Table
     End Class
 
-    Public Class DatabaseFieldDefinitions
-        Private ReadOnly oTabella As Table
-
-        Public Sub New(ByVal oTable As Table)
-            oTabella = oTable
-        End Sub
-
-        ''' <summary>Il campo di nome sNome della tabella (la colonna è cercata quando il report legge le righe).</summary>
-        Default Public ReadOnly Property Item(ByVal sNome As String) As FieldDefinition
-            Get
-                Return New FieldDefinition With {.Name = sNome, .Table = oTabella}
-            End Get
-        End Property
-    End Class
-
     Public Class SortField
         Public Property Field As FieldDefinition
-    End Class
-
-    Public Class SortFields
-        Inherits List(Of SortField)
     End Class
 
     Public Class ParameterFieldDefinition
@@ -107,7 +90,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
     Public Class DataDefinition
         Public ReadOnly Property ParameterFields As New ParameterFieldDefinitions
-        Public ReadOnly Property SortFields As New SortFields
+        Public ReadOnly Property SortFields As New List(Of SortField)
     End Class
 
 End Namespace

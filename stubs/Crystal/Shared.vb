@@ -11,16 +11,12 @@ Namespace CrystalDecisions.[Shared]
         Public Property ConnectionInfo As New ConnectionInfo
     End Class
 
-    Public MustInherit Class ParameterValue
-    End Class
-
     Public Class ParameterDiscreteValue
-        Inherits ParameterValue
         Public Property Value As Object
     End Class
 
     Public Class ParameterValues
-        Inherits List(Of ParameterValue)
+        Inherits List(Of ParameterDiscreteValue)
     End Class
 
 End Namespace

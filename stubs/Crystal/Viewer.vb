@@ -11,11 +11,11 @@ Namespace CrystalDecisions.Windows.Forms
         Inherits UserControl
 
         Public Property ActiveViewIndex As Integer
-        Public Property ShowCloseButton As Boolean = True
-        Public Property ShowRefreshButton As Boolean = True
+        Public Property ShowCloseButton As Boolean
+        Public Property ShowRefreshButton As Boolean
 
-        Friend ReadOnly lblParametri As New Label With {.Dock = DockStyle.Top, .AutoSize = True, .Padding = New Padding(4)}
-        Friend ReadOnly tabTabelle As New TabControl With {.Dock = DockStyle.Fill}
+        Private ReadOnly lblParametri As New Label With {.Dock = DockStyle.Top, .AutoSize = True, .Padding = New Padding(4)}
+        Private ReadOnly tabTabelle As New TabControl With {.Dock = DockStyle.Fill}
         Private oReport As Object
 
         Public Sub New()
@@ -36,7 +36,7 @@ Namespace CrystalDecisions.Windows.Forms
         Private Sub Mostra(ByVal oRpt As ReportDocument)
             Dim sTesto As String = ""
             For Each oPar As ParameterFieldDefinition In oRpt.DataDefinition.ParameterFields
-                sTesto &= oPar.Name & ": " & String.Join(", ", oPar.CurrentValues.ConvertAll(Function(v) CStr(CType(v, ParameterDiscreteValue).Value))) & vbCrLf
+                sTesto &= oPar.Name & ": " & String.Join(", ", oPar.CurrentValues.ConvertAll(Function(v) CStr(v.Value))) & vbCrLf
             Next
             lblParametri.Text = sTesto
             tabTabelle.TabPages.Clear()
