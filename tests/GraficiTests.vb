@@ -26,8 +26,8 @@ Public Class GraficiTests
     <Fact>
     Public Sub Grafici_SingoloImpegno_BarreTortaStampaCopia()
         TestDb.Prepara()
-        TestDb.Esegui("INSERT INTO Impegno (cod_impegno, causale, imp_impegno, TotVariazioni, IDNatura) VALUES " &
-                      "('2008/1', 'Acquisto di materiale di laboratorio', 1000, -200, 'C2'), ('2008/2', 'Missione', 1200, 0, 'A1')")
+        TestDb.Esegui("INSERT INTO Impegno (cod_impegno, causale, imp_impegno, TotVariazioni, IDNatura, imp_originario, TotLiquidato, anno_eserc) VALUES " &
+                      "('2008/1', 'Acquisto di materiale di laboratorio', 1000, -200, 'C2', 1000, 0, 2008), ('2008/2', 'Missione', 1200, 0, 'A1', 1200, 0, 2008)")
         Dim oPagina As Image = Nothing
         Dialoghi.Avvia()
         Dialoghi.Quando(Of Form)(Sub(f)
@@ -36,6 +36,7 @@ Public Class GraficiTests
                                  End Sub)
         Using frm As New FrmConto
             frm.Show()
+            frm.TabContenitore1.SelectedTab = frm.TabGrafici
             frm.btnGraficoBarre_SingoloImpegno.PerformClick()
             Dim oArea As Area = frm.C1Chart1.ChartArea
             Dim s As ChartDataSeries = frm.C1Chart1.ChartGroups(0).ChartData.SeriesList(0)
@@ -69,8 +70,8 @@ Public Class GraficiTests
     <Fact>
     Public Sub Grafici_PerCategoria_SommaPerNaturaERicordaLeSpunte()
         TestDb.Prepara()
-        TestDb.Esegui("INSERT INTO Impegno (cod_impegno, causale, imp_impegno, TotVariazioni, IDNatura) VALUES " &
-                      "('2008/1', 'a', 500, 0, 'B1'), ('2008/2', 'b', 400, -100, 'B2'), ('2008/3', 'c', 200, 0, 'C1'), ('2008/4', 'd', 9000, 0, 'A1')")
+        TestDb.Esegui("INSERT INTO Impegno (cod_impegno, causale, imp_impegno, TotVariazioni, IDNatura, imp_originario, TotLiquidato, anno_eserc) VALUES " &
+                      "('2008/1', 'a', 500, 0, 'B1', 0, 0, 2008), ('2008/2', 'b', 400, -100, 'B2', 0, 0, 2008), ('2008/3', 'c', 200, 0, 'C1', 0, 0, 2008), ('2008/4', 'd', 9000, 0, 'A1', 0, 0, 2008)")
         Dim aSpuntate As New List(Of String)
         Dialoghi.Avvia()
         ' Prima volta: il gruppo "Spese diverse" intero (B1..B6) e la sola voce C1.
@@ -81,9 +82,10 @@ Public Class GraficiTests
                                                End Sub)
         Using frm As New FrmConto
             frm.Show()
+            frm.TabContenitore1.SelectedTab = frm.TabGrafici
             frm.btnGraficoTorta_CategoriaImpegno.PerformClick()
             Dim aAttese As New List(Of String)
-            For Each v As Object() In {New Object() {"B1", 500}, {"B2", 300}, {"B3", 0}, {"B4", 0}, {"B5", 0}, {"B6", 0}, {"C1", 200}}
+            For Each v As Object() In {New Object() {"B1", 500}, New Object() {"B2", 300}, New Object() {"B3", 0}, New Object() {"B4", 0}, New Object() {"B5", 0}, New Object() {"B6", 0}, New Object() {"C1", 200}}
                 aAttese.Add(String.Format("{0} ({1}) ({2:c})={2}", v(0), FormatPercent(v(1) / 1000), v(1)))
             Next
             Assert.Equal(aAttese, Etichette(frm))
@@ -115,20 +117,21 @@ Public Class GraficiTests
         Dialoghi.Avvia()
         Using frm As New FrmInventario
             frm.Show()
-            For i As Integer = 0 To 1
-                If frm.dgrInventario.Item(i, "desc_bene_mobiliare") = "Sedia" Then frm.dgrInventario.SelectedRows.Add(i)
-            Next
-            For Each v As Object() In {New Object() {"ImpostaValoreBeneToolStripMenuItem", 1234.5, "valore_acquisizione"},
-                                       {"ImpostaCodbeneToolStripMenuItem", 4321, "cod_bene_k"},
-                                       {"ImpostaEsercizioToolStripMenuItem", 2007, "anno_eserc"}}
+            For Each v As Object() In {New Object() {frm.ImpostaValoreBeneToolStripMenuItem, 1234.5, "valore_acquisizione"},
+                                       New Object() {frm.ImpostaCodbeneToolStripMenuItem, 4321, "cod_bene_k"},
+                                       New Object() {frm.ImpostaEsercizioToolStripMenuItem, 2007, "anno_eserc"}}
                 Dim sTesto As String = String.Format("{0}", v(1))
+                ' Si seleziona la riga della sedia (la griglia ricaricata perde la selezione).
+                For i As Integer = 0 To 1
+                    If frm.dgrInventario.Item(i, "ID") = TestDb.Valore("SELECT ID FROM Inventario WHERE desc_bene_mobiliare = 'Sedia'") Then frm.dgrInventario.SelectedRows.Add(i)
+                Next
                 Dialoghi.Quando(Of FrmImpostaValore)(Sub(f)
                                                          f.neditValore.Focus()
                                                          f.neditValore.Text = sTesto
                                                          f.btnSeleziona.Focus()
                                                          f.btnSeleziona.PerformClick()
                                                      End Sub)
-                CType(CallByName(frm, v(0), CallType.Get), ToolStripMenuItem).PerformClick()
+                CType(v(0), ToolStripMenuItem).PerformClick()
                 Assert.Equal(CDbl(v(1)), CDbl(TestDb.Valore("SELECT " & v(2) & " FROM Inventario WHERE desc_bene_mobiliare = 'Sedia'")))
             Next
             ' Annulla non cambia nulla.
@@ -171,7 +174,7 @@ Public Class GraficiTests
         Assert.Equal(1234.5, C1ExcelReadCell(oSheet, 0, 1, "Numero"))
         Assert.Equal(New DateTime(2008, 3, 15), C1ExcelReadCell(oSheet, 0, 2, "Data"))
         ' Vuote: cella presente senza valore, cella assente, riga assente.
-        For Each c As Integer() In {New Integer() {0, 3}, {0, 9}, {1, 0}}
+        For Each c As Integer() In {New Integer() {0, 3}, New Integer() {0, 9}, New Integer() {1, 0}}
             Assert.Equal("", C1ExcelReadCell(oSheet, c(0), c(1), "Stringa"))
             Assert.Equal(0, C1ExcelReadCell(oSheet, c(0), c(1), "Numero"))
             Assert.Equal(DBNull.Value, C1ExcelReadCell(oSheet, c(0), c(1), "Data"))
