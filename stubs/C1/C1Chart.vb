@@ -110,6 +110,9 @@ Namespace C1.Win.C1Chart
                 frm.Padding = New Padding(10)
                 frm.BackColor = Color.Gray
                 frm.Controls.Add(New PictureBox With {.Image = oPagina, .SizeMode = PictureBoxSizeMode.Zoom, .Dock = DockStyle.Fill})
+                ' Esc chiude l'anteprima.
+                frm.KeyPreview = True
+                AddHandler frm.KeyDown, Sub(s, e) If e.KeyCode = Keys.Escape Then frm.Close()
                 frm.ShowDialog()
             End Using
             oPagina.Dispose()
