@@ -37,56 +37,67 @@ Namespace C1.Win.C1TrueDBGrid
             End Using
         End Sub
 
+        ''' <summary>Le pagine: le colonne che non stanno in larghezza passano a gruppi successivi,
+        ''' ciascuno con tutte le righe; intestazione e piè di pagina su ogni pagina.</summary>
         Private Function ComponiPagine(ByVal colonne As List(Of C1DisplayColumn)) As List(Of Bitmap)
             Const M As Integer = 40, HR As Integer = 16
             Dim orizzontale As Boolean = PageSettings IsNot Nothing AndAlso PageSettings.Landscape
             Dim W As Integer = If(orizzontale, 1169, 827), H As Integer = If(orizzontale, 827, 1169)
-            Dim larghezze As New List(Of Single)
+            ' Gruppi di colonne che stanno nella larghezza utile della pagina.
+            Dim gruppi As New List(Of List(Of C1DisplayColumn)), largo As Integer = W - 2 * M, usato As Integer = largo
             For Each dc As C1DisplayColumn In colonne
-                larghezze.Add(If(dc.ColonnaGriglia Is Nothing, 100, dc.ColonnaGriglia.Width))
+                Dim l As Integer = Math.Min(largo, If(dc.ColonnaGriglia Is Nothing, 100, dc.ColonnaGriglia.Width))
+                If usato + l > largo Then gruppi.Add(New List(Of C1DisplayColumn)) : usato = 0
+                gruppi(gruppi.Count - 1).Add(dc)
+                usato += l
             Next
-            Dim totale As Single = 0
-            For Each l As Single In larghezze : totale += l : Next
-            Dim scala As Single = If(totale > W - 2 * M, (W - 2 * M) / totale, 1.0F)
+            If gruppi.Count = 0 Then gruppi.Add(New List(Of C1DisplayColumn))
             Dim corpo As New Font(FontFamily.GenericSansSerif, 7.5F), grassetto As New Font(FontFamily.GenericSansSerif, 7.5F, FontStyle.Bold)
             Dim sf As New StringFormat With {.LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
             Dim pagine As New List(Of Bitmap)
-            Dim n As Integer = mGriglia.NumeroRighe, r As Integer = 0
-            Do
-                Dim bmp As New Bitmap(W, H)
-                pagine.Add(bmp)
-                Using g As Graphics = Graphics.FromImage(bmp)
-                    g.Clear(Color.White)
-                    Dim y As Single = M
-                    g.DrawString(PageHeader, PageHeaderStyle.Font, Brushes.Black, M, y)
-                    y += PageHeaderStyle.Font.GetHeight(g) + 10
-                    Dim riga = Sub(testi As Func(Of Integer, String), f As Font, sfondo As Func(Of Integer, Color))
-                                   Dim x As Single = M
-                                   For i As Integer = 0 To colonne.Count - 1
-                                       Dim rc As New RectangleF(x, y, larghezze(i) * scala, HR)
-                                       Dim col As Color = sfondo(i)
-                                       If col <> Color.White Then Using b As New SolidBrush(col) : g.FillRectangle(b, rc) : End Using
-                                       g.DrawRectangle(Pens.Gray, rc.X, rc.Y, rc.Width, rc.Height)
-                                       g.DrawString(testi(i), f, Brushes.Black, New RectangleF(rc.X + 2, rc.Y, rc.Width - 4, rc.Height), sf)
-                                       x += rc.Width
-                                   Next
-                                   y += HR
-                               End Sub
-                    If pagine.Count = 1 OrElse RepeatColumnHeaders Then
-                        riga(Function(i) colonne(i).Name, grassetto, Function(i) Color.Gainsboro)
-                    End If
-                    Do While r < n AndAlso y + HR <= H - M - 2 * HR
-                        Dim rr As Integer = r
-                        riga(Function(i) mGriglia.TestoCella(rr, colonne(i).Colonna),
-                             corpo, Function(i) If(UseGridColors AndAlso colonne(i).FetchStyle, mGriglia.StileCella(rr, colonne(i)).BackColor, Color.White))
-                        r += 1
-                    Loop
-                    If r >= n AndAlso mGriglia.ColumnFooters AndAlso y + HR <= H - M - HR Then
-                        riga(Function(i) colonne(i).Colonna.FooterText, grassetto, Function(i) Color.White)
-                    End If
-                    g.DrawString(PageFooter.Replace("\p", pagine.Count.ToString), corpo, Brushes.Black, M, H - M - HR / 2)
-                End Using
-            Loop While r < n
+            Dim n As Integer = mGriglia.NumeroRighe
+            For Each gruppo As List(Of C1DisplayColumn) In gruppi
+                Dim cols As List(Of C1DisplayColumn) = gruppo
+                Dim r As Integer = 0, primaDelGruppo As Boolean = True, piede As Boolean = Not mGriglia.ColumnFooters
+                Do
+                    Dim bmp As New Bitmap(W, H)
+                    pagine.Add(bmp)
+                    Using g As Graphics = Graphics.FromImage(bmp)
+                        g.Clear(Color.White)
+                        Dim y As Single = M
+                        g.DrawString(PageHeader, PageHeaderStyle.Font, Brushes.Black, M, y)
+                        y += PageHeaderStyle.Font.GetHeight(g) + 10
+                        Dim riga = Sub(testi As Func(Of Integer, String), f As Font, sfondo As Func(Of Integer, Color))
+                                       Dim x As Single = M
+                                       For i As Integer = 0 To cols.Count - 1
+                                           Dim wc As Integer = Math.Min(largo, If(cols(i).ColonnaGriglia Is Nothing, 100, cols(i).ColonnaGriglia.Width))
+                                           Dim rc As New RectangleF(x, y, wc, HR)
+                                           Dim col As Color = sfondo(i)
+                                           If col <> Color.White Then Using b As New SolidBrush(col) : g.FillRectangle(b, rc) : End Using
+                                           g.DrawRectangle(Pens.Gray, rc.X, rc.Y, rc.Width, rc.Height)
+                                           g.DrawString(testi(i), f, Brushes.Black, New RectangleF(rc.X + 2, rc.Y, rc.Width - 4, rc.Height), sf)
+                                           x += wc
+                                       Next
+                                       y += HR
+                                   End Sub
+                        If primaDelGruppo OrElse RepeatColumnHeaders Then
+                            riga(Function(i) cols(i).Name, grassetto, Function(i) Color.Gainsboro)
+                        End If
+                        primaDelGruppo = False
+                        Do While r < n AndAlso y + HR <= H - M - 2 * HR
+                            Dim rr As Integer = r
+                            riga(Function(i) mGriglia.TestoCella(rr, cols(i).Colonna),
+                                 corpo, Function(i) If(UseGridColors AndAlso cols(i).FetchStyle, mGriglia.StileCella(rr, cols(i)).BackColor, Color.White))
+                            r += 1
+                        Loop
+                        If r >= n AndAlso Not piede AndAlso y + HR <= H - M - 2 * HR Then
+                            riga(Function(i) cols(i).Colonna.FooterText, grassetto, Function(i) Color.White)
+                            piede = True
+                        End If
+                        g.DrawString(PageFooter.Replace("\p", pagine.Count.ToString), corpo, Brushes.Black, M, H - M - HR / 2)
+                    End Using
+                Loop While r < n OrElse Not piede
+            Next
             Return pagine
         End Function
     End Class
