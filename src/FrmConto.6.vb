@@ -281,7 +281,7 @@ Partial Public Class FrmConto
     Private Sub dgrStoricizzazioni_FilterChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrStoricizzazioni.FilterChange
         Try
             Me.bsStoricizzazione.Filter = ModFunzioniUtili.FiltraDataGrid(Me.dgrStoricizzazioni)
-            dgrRiaccertamenti_FooterText()
+            dgrStoricizzazioni_FooterText()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -346,7 +346,7 @@ Module ModFunzioniUtili
                                         ' in quotes inside the DataView expression.
                                         sb.Append(col.DataField & " like '" & sFil(i).Replace("'", "''") & "'")
                                     ElseIf Left(sFil(i), 1) = "=" Then
-                                        sb.Append(col.DataField & " = '" & sFil(i).Replace("'", "''").Substring(1, sFil(i).Length - 1) & "'")
+                                        sb.Append(col.DataField & " = '" & sFil(i).Replace("'", "''").Substring(1) & "'")
                                     Else
                                         sb.Append(col.DataField & " like '" & sFil(i).Replace("'", "''") & "*'")
                                     End If
@@ -357,7 +357,7 @@ Module ModFunzioniUtili
                                 If col.FilterText.IndexOf("%") <> -1 Then
                                     sb.Append(col.DataField & " like '" & col.FilterText.Replace("'", "''") & "'")
                                 ElseIf Left(col.FilterText, 1) = "=" Then
-                                    sb.Append(col.DataField & " = '" & col.FilterText.Replace("'", "''").Substring(1, col.FilterText.Length - 1) & "'")
+                                    sb.Append(col.DataField & " = '" & col.FilterText.Replace("'", "''").Substring(1) & "'")
                                 Else
                                     sb.Append(col.DataField & " like '" & col.FilterText.Replace("'", "''") & "*'")
                                 End If
@@ -366,7 +366,7 @@ Module ModFunzioniUtili
                             sb.Append(col.DataField & " <> 0")
                         End If
                     Case "Date"
-                        If sb.Length > 0 Then sb.Append(" AND ")
+                        If sb.Length > 0 AndAlso col.FilterText.Length >= 10 Then sb.Append(" AND ")
                         If col.Caption <> "ID" Then
                             'ricerca data giusta
                             If col.FilterText.IndexOf("^") > 0 Then
