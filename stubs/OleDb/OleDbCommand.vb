@@ -120,9 +120,11 @@ Namespace Global.System.Data.OleDb
             End Using
         End Function
 
+        ''' <summary>Il primo valore della prima riga (letto come dal lettore), Nothing senza righe.</summary>
         Public Overrides Function ExecuteScalar() As Object
-            Using cmd As SqliteCommand = ComandoSqlite()
-                Return cmd.ExecuteScalar()
+            Using r As OleDbDataReader = ExecuteReader()
+                If r.Read() AndAlso r.FieldCount > 0 Then Return r.GetValue(0)
+                Return Nothing
             End Using
         End Function
 
