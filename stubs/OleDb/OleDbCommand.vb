@@ -21,7 +21,6 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbCommand
         Inherits DbCommand
-        Implements ICloneable
 
         Private sCommandText As String = ""
         Private oConnection As OleDbConnection
@@ -29,10 +28,6 @@ Namespace Global.System.Data.OleDb
         Private eUpdatedRowSource As UpdateRowSource = UpdateRowSource.Both
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal cmdText As String)
-            sCommandText = cmdText
         End Sub
 
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
@@ -94,10 +89,6 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Public Shadows Function CreateParameter() As OleDbParameter
-            Return New OleDbParameter()
-        End Function
-
         Protected Overrides Function CreateDbParameter() As DbParameter
             Return New OleDbParameter()
         End Function
@@ -147,20 +138,10 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Sub Cancel()
         End Sub
-
-        Public Function Clone() As Object Implements ICloneable.Clone
-            Dim c As New OleDbCommand(sCommandText, oConnection)
-            For Each p As OleDbParameter In oParameters
-                c.Parameters.Add(CType(p.Clone(), OleDbParameter))
-            Next
-            c.UpdatedRowSource = eUpdatedRowSource
-            Return c
-        End Function
     End Class
 
     Public Class OleDbParameter
         Inherits DbParameter
-        Implements ICloneable
 
         Private eOleDbType As OleDbType = OleDbType.VarWChar
 
@@ -172,18 +153,10 @@ Namespace Global.System.Data.OleDb
             Me.Value = value
         End Sub
 
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
+        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal srcColumn As String)
             ParameterName = name
             eOleDbType = dataType
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer)
-            Me.New(name, dataType)
             Me.Size = size
-        End Sub
-
-        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal srcColumn As String)
-            Me.New(name, dataType, size)
             SourceColumn = srcColumn
         End Sub
 
@@ -266,10 +239,6 @@ Namespace Global.System.Data.OleDb
                     If Size > 0 AndAlso s.Length > Size Then s = s.Substring(0, Size)
                     Return s
             End Select
-        End Function
-
-        Public Function Clone() As Object Implements ICloneable.Clone
-            Return New OleDbParameter(ParameterName, eOleDbType, Size, Direction, IsNullable, Precision, Scale, SourceColumn, SourceVersion, Value)
         End Function
     End Class
 

@@ -90,12 +90,8 @@ Namespace Global.System.Data.OleDb
             Throw New NotSupportedException()
         End Function
 
-        Public Shadows Function CreateCommand() As OleDbCommand
-            Return New OleDbCommand("", Me)
-        End Function
-
         Protected Overrides Function CreateDbCommand() As DbCommand
-            Return CreateCommand()
+            Return New OleDbCommand("", Me)
         End Function
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)

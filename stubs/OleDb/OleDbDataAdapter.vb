@@ -10,10 +10,6 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal selectCommand As OleDbCommand)
-            Me.SelectCommand = selectCommand
-        End Sub
-
         Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
             Me.SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
         End Sub
