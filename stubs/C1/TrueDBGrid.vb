@@ -607,11 +607,12 @@ Namespace C1.Win.C1TrueDBGrid
 
     End Class
 
-    ''' <summary>La DataGridView interna: il tasto destro apre il menu senza toccare la selezione
+    ''' <summary>La DataGridView interna: prende il fuoco al clic; il tasto destro apre il menu senza toccare la selezione
     ''' (quella di Mono altrimenti la sposta sulla cella cliccata).</summary>
     Friend Class VistaGriglia
         Inherits DataGridView
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If Not Focused Then Focus()
             If e.Button <> MouseButtons.Right Then MyBase.OnMouseDown(e)
         End Sub
     End Class
