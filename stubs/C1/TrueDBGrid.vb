@@ -447,6 +447,16 @@ Namespace C1.Win.C1TrueDBGrid
             SelectedRows.Righe.Sort()
         End Sub
 
+        ''' <summary>Il clic sul selettore rende corrente anche la riga, lasciando la selezione com'è.</summary>
+        Private Sub dgv_SelettoreCliccato(ByVal riga As Integer) Handles dgv.SelettoreCliccato
+            If riga < 0 OrElse riga >= NumeroRighe OrElse mBs.Position = riga Then Return
+            Dim selezione As New List(Of Integer)(SelectedRows.Righe)
+            mBs.Position = riga
+            SelectedRows.Righe.Clear()
+            SelectedRows.Righe.AddRange(selezione)
+            MostraSelezione()
+        End Sub
+
         Private Sub dgv_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles dgv.CellFormatting
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.RowIndex >= NumeroRighe Then Return
             Dim c As C1DataColumn = TryCast(dgv.Columns(e.ColumnIndex).Tag, C1DataColumn)
@@ -611,9 +621,14 @@ Namespace C1.Win.C1TrueDBGrid
     ''' (quella di Mono altrimenti la sposta sulla cella cliccata).</summary>
     Friend Class VistaGriglia
         Inherits DataGridView
+        Public Event SelettoreCliccato(ByVal riga As Integer)
+
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             If Not Focused Then Focus()
-            If e.Button <> MouseButtons.Right Then MyBase.OnMouseDown(e)
+            If e.Button = MouseButtons.Right Then Return
+            MyBase.OnMouseDown(e)
+            Dim h As HitTestInfo = HitTest(e.X, e.Y)
+            If h.Type = DataGridViewHitTestType.RowHeader Then RaiseEvent SelettoreCliccato(h.RowIndex)
         End Sub
     End Class
 
