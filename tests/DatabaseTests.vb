@@ -31,7 +31,7 @@ Public Class DatabaseTests
                                              iImpegni = f.dsImpegno.Tables("Impegno").Rows.Count
                                              f.Close()
                                          End Sub)
-            Global.Conto8.NET.My.MySettings.Default.Inventario_Postazione = "No"
+            Global.Conto8.NET.My.MySettings.Default("Inventario_Postazione") = "No"
             Using frm As New FrmLogin
                 frm.Show()
                 Accedi(frm, "mario", "segreta")
@@ -48,7 +48,7 @@ Public Class DatabaseTests
                                                   iBeni = f.dsInventario.Tables("Inventario").Rows.Count
                                                   f.Close()
                                               End Sub)
-            Global.Conto8.NET.My.MySettings.Default.Inventario_Postazione = "Si"
+            Global.Conto8.NET.My.MySettings.Default("Inventario_Postazione") = "Si"
             Using frm As New FrmLogin
                 frm.Show()
                 Accedi(frm, "mario", "segreta")
@@ -57,7 +57,7 @@ Public Class DatabaseTests
             Assert.Equal("Utente attivo: mario", sStato)
             Assert.Equal(1, iBeni)
         Finally
-            Global.Conto8.NET.My.MySettings.Default.Inventario_Postazione = sPostazione
+            Global.Conto8.NET.My.MySettings.Default("Inventario_Postazione") = sPostazione
         End Try
     End Sub
 

@@ -17,136 +17,103 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("")> _
-        Public Property DriveServer() As String
+        Public ReadOnly Property DriveServer() As String
             Get
                 Return CType(Me("DriveServer"), String)
             End Get
-            Set(ByVal value As String)
-                Me("DriveServer") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute(".")> _
-        Public Property PathServer() As String
+        Public ReadOnly Property PathServer() As String
             Get
                 Return CType(Me("PathServer"), String)
             End Get
-            Set(ByVal value As String)
-                Me("PathServer") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("")> _
-        Public Property DriveLocale() As String
+        Public ReadOnly Property DriveLocale() As String
             Get
                 Return CType(Me("DriveLocale"), String)
             End Get
-            Set(ByVal value As String)
-                Me("DriveLocale") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute(".")> _
-        Public Property PathLocale() As String
+        Public ReadOnly Property PathLocale() As String
             Get
                 Return CType(Me("PathLocale"), String)
             End Get
-            Set(ByVal value As String)
-                Me("PathLocale") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("Università degli Studi")> _
-        Public Property Dip_Intestazione1() As String
+        Public ReadOnly Property Dip_Intestazione1() As String
             Get
                 Return CType(Me("Dip_Intestazione1"), String)
             End Get
-            Set(ByVal value As String)
-                Me("Dip_Intestazione1") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("Dipartimento")> _
-        Public Property Dip_Intestazione2() As String
+        Public ReadOnly Property Dip_Intestazione2() As String
             Get
                 Return CType(Me("Dip_Intestazione2"), String)
             End Get
-            Set(ByVal value As String)
-                Me("Dip_Intestazione2") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("SAC")> _
-        Public Property Dip_CodSACInventario() As String
+        Public ReadOnly Property Dip_CodSACInventario() As String
             Get
                 Return CType(Me("Dip_CodSACInventario"), String)
             End Get
-            Set(ByVal value As String)
-                Me("Dip_CodSACInventario") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("1")> _
-        Public Property CentroSpesa_Numero() As String
+        Public ReadOnly Property CentroSpesa_Numero() As String
             Get
                 Return CType(Me("CentroSpesa_Numero"), String)
             End Get
-            Set(ByVal value As String)
-                Me("CentroSpesa_Numero") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("Dipartimento")> _
-        Public Property CentroSpesa_Denominazione() As String
+        Public ReadOnly Property CentroSpesa_Denominazione() As String
             Get
                 Return CType(Me("CentroSpesa_Denominazione"), String)
             End Get
-            Set(ByVal value As String)
-                Me("CentroSpesa_Denominazione") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("No")> _
-        Public Property Inventario_Postazione() As String
+        Public ReadOnly Property Inventario_Postazione() As String
             Get
                 Return CType(Me("Inventario_Postazione"), String)
             End Get
-            Set(ByVal value As String)
-                Me("Inventario_Postazione") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("Si")> _
-        Public Property Inventario_Abilita() As String
+        Public ReadOnly Property Inventario_Abilita() As String
             Get
                 Return CType(Me("Inventario_Abilita"), String)
             End Get
-            Set(ByVal value As String)
-                Me("Inventario_Abilita") = value
-            End Set
         End Property
     End Class
 End Namespace
