@@ -12,7 +12,7 @@ if [ ! -f dati/DBConto8.mdb ]; then
   cp src/CRReports/* dati/CRReports/
 fi
 cd dati
-export MONO_IOMAP=all LANG=it_IT.UTF-8
+export MONO_IOMAP=all LANG=it_IT.UTF-8 FONTCONFIG_FILE="$PWD/../scripts/fonts.conf"
 if [ -n "$DISPLAY" ]; then
   exec mono ../src/bin/Debug/net48/Conto8NET.exe "$@"
 else

@@ -8,7 +8,7 @@ dotnet build tests/Conto8NET.Tests.vbproj -nologo -v q
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 mkdir -p tests/out
 set +e
-MONO_IOMAP=all LANG=it_IT.UTF-8 timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" \
+MONO_IOMAP=all LANG=it_IT.UTF-8 FONTCONFIG_FILE="$PWD/scripts/fonts.conf" timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" \
   mono "$runner" tests/bin/Debug/net48/Conto8NET.Tests.dll -parallel none -noshadow -xml tests/out/risultati.xml "$@"
 rc=$?
 set -e
