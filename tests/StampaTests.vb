@@ -4,9 +4,9 @@ Public Class StampaTests
     <Fact>
     Public Sub RicognizioneInventariale_SoloBeniUbicatiNonScaricati()
         TestDb.Prepara()
-        TestDb.Esegui("INSERT INTO Inventario (IDUbicazione, cod_bene_k, desc_bene_mobiliare, flg_scar, anno_eserc, note) VALUES " &
-                      "('B2', 42, 'Sedia', 'N', 2005, 'rotta'), ('A1', 7, 'Tavolo', 'N', 1998, ''), " &
-                      "('A1', 8, 'Scaricato', 'S', 2003, ''), ('<>', 9, 'Non ubicato', 'N', 2004, ''), ('', 10, 'Vuoto', 'N', 2004, '')")
+        TestDb.Esegui("INSERT INTO Inventario (IDUbicazione, cod_bene_k, desc_bene_mobiliare, flg_scar, anno_eserc, note, valore_acquisizione) VALUES " &
+                      "('B2', 42, 'Sedia', 'N', 2005, 'rotta', 1), ('A1', 7, 'Tavolo', 'N', 1998, '', 1), " &
+                      "('A1', 8, 'Scaricato', 'S', 2003, '', 1), ('<>', 9, 'Non ubicato', 'N', 2004, '', 1), ('', 10, 'Vuoto', 'N', 2004, '', 1)")
         Dim sParametri As String = Nothing
         Dim aRighe As New List(Of String)
         Dim bStatoAperto As Boolean = True
