@@ -29,8 +29,8 @@ Public Class StampaTests
 
         Dim sStampa As String = IO.Path.Combine(TestDb.Cartella, "Database", "DBStampa.mdb")
         Assert.Equal(2L, TestDb.Valore("SELECT COUNT(*) FROM Riep_Inventario", sStampa))
-        Assert.Equal("rotta", TestDb.Valore("SELECT [Note] FROM Riep_Inventario WHERE CodBene = 'SAC00042'", sStampa))
-        Assert.Equal({"A1 7 Tavolo", "B2 SAC00042 Sedia"}, aRighe)
+        Assert.Equal("rotta", TestDb.Valore("SELECT [Note] FROM Riep_Inventario WHERE CodBene = '" & sDip_CodSACInventario & "00042'", sStampa))
+        Assert.Equal({"A1 7 Tavolo", "B2 " & sDip_CodSACInventario & "00042 Sedia"}, aRighe)
         Assert.Contains("pIntestazione1: " & sDip_Intestazione1 & vbCrLf, sParametri)
         Assert.Contains("pIntestazione2: " & sDip_Intestazione2 & vbCrLf, sParametri)
         Assert.Contains("pMeseAnno: " & InizialeMaiuscola(Format(Now(), "MMMM yyyy")), sParametri)
