@@ -60,12 +60,6 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
         End Property
 
-        Public ReadOnly Property DataColumn As C1DataColumn
-            Get
-                Return Colonna
-            End Get
-        End Property
-
         Public Property Visible As Boolean
             Get
                 Return mVisibile
@@ -93,12 +87,10 @@ Namespace C1.Win.C1TrueDBGrid
 
     ''' <summary>La suddivisione della griglia (qui una sola): colonne mostrate e righe.</summary>
     Public Class GridSplit
-        Private ReadOnly mGriglia As C1TrueDBGrid
         Public ReadOnly Property DisplayColumns As New C1DisplayColumnCollection
         Public ReadOnly Property Rows As ViewRowCollection
 
         Friend Sub New(ByVal g As C1TrueDBGrid)
-            mGriglia = g
             Rows = New ViewRowCollection(g)
         End Sub
     End Class

@@ -1,7 +1,8 @@
 ' Stand-in for ComponentOne True DBGrid (C1.Win.C1TrueDBGrid.C1TrueDBGrid), written from what the
 ' program calls: a UserControl hosting a DataGridView bound to the grid's BindingSource, with a
 ' caption above the rows, a filter bar (one box per column), a footer row, unbound columns,
-' per-cell styles and the commit events of new and edited rows.
+' per-cell styles, an add-new row of its own (Mono's bound DataGridView misplaces its new row)
+' and the commit events of new and edited rows.
 ' The layout comes from PropBag: one column per line, "Caption|DataField|Visible|Format|FetchStyle"
 ' (DataField empty = unbound column; Visible and FetchStyle True/False; Format a .NET format
 ' string such as "c" or "d"; the last fields may be left out).
@@ -232,7 +233,7 @@ Namespace C1.Win.C1TrueDBGrid
         Friend ReadOnly Property NumeroRighe As Integer
             Get
                 If mBs Is Nothing Then Return 0
-                ' La riga che la DataGridView sta aggiungendo non conta finché non è confermata.
+                ' La riga nuova in corso di inserimento non conta finché non è confermata.
                 If mBs.Count > 0 AndAlso TypeOf mBs(mBs.Count - 1) Is DataRowView AndAlso DirectCast(mBs(mBs.Count - 1), DataRowView).IsNew Then Return mBs.Count - 1
                 Return mBs.Count
             End Get
