@@ -1,7 +1,8 @@
 ' Stand-in for ComponentOne True DBGrid (C1.Win.C1TrueDBGrid.C1TrueDBGrid), written from what the
 ' program calls: a UserControl hosting a DataGridView bound to the grid's BindingSource, with a
 ' caption above the rows, a filter bar (one box per column), a footer row, unbound columns,
-' per-cell styles and the commit events of new and edited rows.
+' per-cell styles, an add-new row of its own (Mono's bound DataGridView misplaces its new row)
+' and the commit events of new and edited rows.
 ' The layout comes from PropBag: one column per line, "Caption|DataField|Visible|Format|FetchStyle"
 ' (DataField empty = unbound column; Visible and FetchStyle True/False; Format a .NET format
 ' string such as "c" or "d"; the last fields may be left out).
@@ -232,7 +233,7 @@ Namespace C1.Win.C1TrueDBGrid
         Friend ReadOnly Property NumeroRighe As Integer
             Get
                 If mBs Is Nothing Then Return 0
-                ' La riga che la DataGridView sta aggiungendo non conta finché non è confermata.
+                ' La riga nuova in corso di inserimento non conta finché non è confermata.
                 If mBs.Count > 0 AndAlso TypeOf mBs(mBs.Count - 1) Is DataRowView AndAlso DirectCast(mBs(mBs.Count - 1), DataRowView).IsNew Then Return mBs.Count - 1
                 Return mBs.Count
             End Get
@@ -447,6 +448,16 @@ Namespace C1.Win.C1TrueDBGrid
             SelectedRows.Righe.Sort()
         End Sub
 
+        ''' <summary>Il clic sul selettore rende corrente anche la riga, lasciando la selezione com'è.</summary>
+        Private Sub dgv_SelettoreCliccato(ByVal riga As Integer) Handles dgv.SelettoreCliccato
+            If riga < 0 OrElse riga >= NumeroRighe OrElse mBs.Position = riga Then Return
+            Dim selezione As New List(Of Integer)(SelectedRows.Righe)
+            mBs.Position = riga
+            SelectedRows.Righe.Clear()
+            SelectedRows.Righe.AddRange(selezione)
+            MostraSelezione()
+        End Sub
+
         Private Sub dgv_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles dgv.CellFormatting
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse e.RowIndex >= NumeroRighe Then Return
             Dim c As C1DataColumn = TryCast(dgv.Columns(e.ColumnIndex).Tag, C1DataColumn)
@@ -607,12 +618,18 @@ Namespace C1.Win.C1TrueDBGrid
 
     End Class
 
-    ''' <summary>La DataGridView interna: il tasto destro apre il menu senza toccare la selezione
+    ''' <summary>La DataGridView interna: prende il fuoco al clic; il tasto destro apre il menu senza toccare la selezione
     ''' (quella di Mono altrimenti la sposta sulla cella cliccata).</summary>
     Friend Class VistaGriglia
         Inherits DataGridView
+        Public Event SelettoreCliccato(ByVal riga As Integer)
+
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
-            If e.Button <> MouseButtons.Right Then MyBase.OnMouseDown(e)
+            If Not Focused Then Focus()
+            If e.Button = MouseButtons.Right Then Return
+            MyBase.OnMouseDown(e)
+            Dim h As HitTestInfo = HitTest(e.X, e.Y)
+            If h.Type = DataGridViewHitTestType.RowHeader Then RaiseEvent SelettoreCliccato(h.RowIndex)
         End Sub
     End Class
 
