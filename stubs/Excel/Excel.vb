@@ -16,8 +16,6 @@ Namespace Microsoft.Office.Interop.Excel
 
     Public Enum XlSaveAsAccessMode
         xlNoChange = 1
-        xlShared = 2
-        xlExclusive = 3
     End Enum
 
     Public Interface _Application
@@ -111,12 +109,6 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public ReadOnly Property FullName As String
-            Get
-                Return Percorso
-            End Get
-        End Property
-
         ''' <summary>Scrive la cartella nel file indicato (sempre nel formato 97-2003 di NPOI).</summary>
         Public Sub SaveAs(ByVal Filename As Object, Optional ByVal FileFormat As Object = Nothing,
                           Optional ByVal Password As Object = Nothing, Optional ByVal WriteResPassword As Object = Nothing,
@@ -133,15 +125,7 @@ Namespace Microsoft.Office.Interop.Excel
             If FileFormat IsNot Nothing Then _FileFormat = CType(FileFormat, XlFileFormat)
         End Sub
 
-        Public Sub Save()
-            SaveAs(Percorso)
-        End Sub
-
-        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing, Optional ByVal Filename As Object = Nothing,
-                         Optional ByVal RouteWorkbook As Object = Nothing)
-            If SaveChanges IsNot Nothing AndAlso CBool(SaveChanges) Then
-                If Filename IsNot Nothing Then SaveAs(Filename) Else Save()
-            End If
+        Public Sub Close()
             oWorkbooks.Aperte.Remove(Me)
             If oFinestra IsNot Nothing AndAlso Not oFinestra.IsDisposed Then oFinestra.Close()
             oFinestra = Nothing
@@ -166,17 +150,10 @@ Namespace Microsoft.Office.Interop.Excel
             oWorkbook = wb
         End Sub
 
-        ''' <summary>Il foglio per posizione (da 1, come in Excel) o per nome.</summary>
+        ''' <summary>Il foglio per posizione (da 1, come in Excel).</summary>
         Default Public ReadOnly Property Item(ByVal Index As Object) As Worksheet
             Get
-                If TypeOf Index Is String Then Return New Worksheet(oWorkbook, oWorkbook.Book.GetSheet(CStr(Index)))
                 Return New Worksheet(oWorkbook, oWorkbook.Book.GetSheetAt(CInt(Index) - 1))
-            End Get
-        End Property
-
-        Public ReadOnly Property Count As Integer
-            Get
-                Return oWorkbook.Book.NumberOfSheets
             End Get
         End Property
     End Class
@@ -190,12 +167,6 @@ Namespace Microsoft.Office.Interop.Excel
             oWorkbook = wb
             Foglio = sh
         End Sub
-
-        Public ReadOnly Property Name As String
-            Get
-                Return Foglio.SheetName
-            End Get
-        End Property
 
         ''' <summary>Una cella indicata col suo indirizzo, per esempio "C4".</summary>
         Public Function Range(ByVal Cell1 As Object) As Range
