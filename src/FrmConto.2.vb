@@ -6,6 +6,10 @@ Partial Public Class FrmConto
 	'
 	Private Sub Frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+		' Sotto Mono/X il window manager non ingrandisce un form a bordo fisso: lo stato Maximized
+		' del progetto si ottiene dando al form l'area di lavoro dello schermo.
+		If Me.WindowState = FormWindowState.Maximized Then Me.Bounds = Screen.PrimaryScreen.WorkingArea
+
 		ToolStripStatusLabel1.Text = "Utente attivo: " & My.User.CurrentPrincipal.Identity.Name
 		ToolStripStatusLabel2.Text = "Inizializzazione in corso..."
 		' DoEvents lets the status text paint before the database loads below block the form.

@@ -69,6 +69,8 @@ Public Class GrigliaTests
         Dialoghi.Avvia()
         Using frm As New FrmConto
             frm.Show()
+            ' Maximized nel progetto: il form prende l'area di lavoro anche dove il window manager non lo ingrandisce.
+            Assert.Equal(Screen.PrimaryScreen.WorkingArea.Size, frm.Size)
             Dim v As DataGridView = Vista(frm.dgrImpegni)
             Assert.Equal(4, v.Rows.Count)
             Assert.Equal({"Natura", "Impegno", "Esercizio"}, v.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Take(3).Select(Function(c) c.HeaderText))
