@@ -16,6 +16,10 @@ Public Class FrmInventario
     Dim oApp As Excel.Application
 
     Private Sub Frm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Sotto Mono/X il window manager non ingrandisce un form a bordo fisso: lo stato Maximized
+        ' del progetto si ottiene dando al form l'area di lavoro dello schermo.
+        If Me.WindowState = FormWindowState.Maximized Then Me.Bounds = Screen.PrimaryScreen.WorkingArea
+
         ToolStripStatusLabel1.Text = "Utente attivo: " & My.User.CurrentPrincipal.Identity.Name
         ToolStripStatusLabel2.Text = "Inizializzazione in corso..."
         ' DoEvents lets the status text paint before the load blocks the UI thread.

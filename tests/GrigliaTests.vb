@@ -351,6 +351,7 @@ Public Class GrigliaTests
             frm.Show()
             frm.TabContenitore1.SelectedTab = frm.TabInventario
             Assert.Equal("Elenco beni acquistati (Totale individuati 3)", frm.dgrInventario.Caption)
+            Assert.Equal(Screen.PrimaryScreen.WorkingArea.Size, frm.Size)
             Assert.Equal(Format(1150.5, "c"), frm.dgrInventario.Columns("valore_acquisizione").FooterText)
             Assert.Equal({"<>", "A12", "B3"}, Enumerable.Range(0, 3).Select(Function(i) CStr(frm.dgrInventario(i, "Ubicazione"))))
             Assert.Empty(Dialoghi.Messaggi)
