@@ -119,9 +119,17 @@ Public Class DatabaseTests
         TestDb.Esegui("INSERT INTO Mandato (cod_mandato, anno_eserc, imp_mandato, data_emis, imp_pagato, imp_spese, rit_irpef, rit_acc, rit_prev, rit_inpdap, rit_irap, rit_inps, rit_ant) VALUES " &
                       "('M1', 2023, 300, '2023-04-02 00:00:00', 300, 0, 0, 0, 0, 0, 0, 0, 0), ('M2', 2023, 20, '2023-05-02 00:00:00', 20, 0, 0, 0, 0, 0, 0, 0, 0)")
         Dialoghi.Avvia()
+        Dim sAbilita As String = Global.Conto8.NET.My.MySettings.Default.Inventario_Abilita
+        Global.Conto8.NET.My.MySettings.Default("Inventario_Abilita") = "No"
         Using frm As New FrmConto
             frm.Show()
+            Global.Conto8.NET.My.MySettings.Default("Inventario_Abilita") = sAbilita
             Assert.Empty(Dialoghi.Messaggi)
+            ' Centro di spesa dalle impostazioni; con Inventario_Abilita "No" la riga del file
+            ' dell'inventario è nascosta, le altre no.
+            Assert.Equal(Global.Conto8.NET.My.MySettings.Default.CentroSpesa_Denominazione, frm.editCentroSpesa_Denominazione.Text)
+            Assert.False(frm.editFileExcelInventario.Visible)
+            Assert.True(frm.editFileExcelImpegni.Visible)
             Assert.Equal("Spese", frm.dsContoLivello4.Tables("ContoLivello4").Rows(0)("Descrizione"))
             Assert.Equal(True, frm.dsContoLivello6.Tables("ContoLivello6").Rows(0)("ContributoOrdinario"))
             Dim dtImpegni As DataTable = frm.dsImpegno.Tables("Impegno")
