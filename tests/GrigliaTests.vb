@@ -155,6 +155,32 @@ Public Class GrigliaTests
     End Sub
 
     <Fact>
+    Public Sub FrmConto_BarraFiltri_ScrivereNonRiportaAllaPrimaColonna()
+        Dati()
+        Dialoghi.Avvia()
+        Using frm As New FrmConto
+            frm.Show()
+            frm.TabContenitore1.SelectedTab = frm.TabImpegni
+            Attendi()
+            Dim g As C1TrueDBGrid = frm.dgrImpegni
+            Dim v As DataGridView = Vista(g)
+            ' Come trascinando la barra orizzontale (la cella corrente resta sulla prima colonna).
+            Dim barra As ScrollBar = DirectCast(GetType(DataGridView).GetProperty("HorizontalScrollBar", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(v), ScrollBar)
+            barra.Value = 800
+            GetType(ScrollBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, {New ScrollEventArgs(ScrollEventType.ThumbPosition, 800)})
+            Dim c As DataGridViewColumn = v.Columns.Cast(Of DataGridViewColumn).First(Function(x) x.HeaderText = "Imp. originario")
+            Assert.Equal(v.GetColumnDisplayRectangle(c.Index, False).X, Casella(g, "Imp. originario").Left)
+            Dim prima As Integer = v.HorizontalScrollingOffset
+            Casella(g, "Imp. originario").Text = ">100"
+            Attendi()
+            Assert.Equal("Elenco impegni (Totale individuati 3)", g.Caption)
+            Assert.Equal(prima, v.HorizontalScrollingOffset)
+            Assert.Equal(v.GetColumnDisplayRectangle(c.Index, False).X, Casella(g, "Imp. originario").Left)
+            frm.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FrmConto_CelleSenzaNaturaInRosso()
         Dati()
         Dialoghi.Avvia()

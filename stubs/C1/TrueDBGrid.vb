@@ -414,6 +414,7 @@ Namespace C1.Win.C1TrueDBGrid
 
         ''' <summary>RowColChange quando cambia la riga corrente (posizione o record).</summary>
         Private Sub mBs_CurrentChanged(ByVal sender As Object, ByVal e As EventArgs) Handles mBs.CurrentChanged, mBs.PositionChanged
+            If Not dgv.Sposta Then dgv.TieniScorrimento()
             ControllaRigaCorrente()
         End Sub
 
@@ -581,8 +582,8 @@ Namespace C1.Win.C1TrueDBGrid
             DisponiBarre()
         End Sub
 
-        ''' <summary>Dopo uno scorrimento orizzontale (che Mono non sempre notifica) riallinea filtri e piede.</summary>
-        Private Sub dgv_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles dgv.Paint
+        ''' <summary>Allo scorrimento orizzontale, e a ogni disegno, riallinea filtri e piede se le colonne si sono spostate.</summary>
+        Private Sub dgv_Paint(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.Paint, dgv.Scroll
             If InizioColonne() <> mInizioDisposto Then DisponiBarre()
         End Sub
 
@@ -623,6 +624,38 @@ Namespace C1.Win.C1TrueDBGrid
     Friend Class VistaGriglia
         Inherits DataGridView
         Public Event SelettoreCliccato(ByVal riga As Integer)
+        ''' <summary>Vero mentre la griglia stessa sposta la cella corrente (clic, tasti).</summary>
+        Friend Sposta As Boolean
+        Private mScorrimento As Integer = -1
+
+        Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean,
+                                                               ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+            Sposta = True
+            Try
+                Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            Finally
+                Sposta = False
+            End Try
+        End Function
+
+        ''' <summary>A ogni cambio di posizione della lista che non viene da lei, anche a ogni Reset (filtro,
+        ''' ricarica), la DataGridView di Mono porta in vista la colonna della cella corrente: lo scorrimento
+        ''' orizzontale si rimette com'era a cambio finito.</summary>
+        Friend Sub TieniScorrimento()
+            If mScorrimento >= 0 OrElse HorizontalScrollingOffset = 0 OrElse Not IsHandleCreated Then Return
+            mScorrimento = HorizontalScrollingOffset
+            BeginInvoke(New MethodInvoker(AddressOf RimettiScorrimento))
+        End Sub
+
+        Private Sub RimettiScorrimento()
+            Dim b As ScrollBar = HorizontalScrollBar
+            Dim v As Integer = Math.Min(mScorrimento, Math.Max(b.Maximum - b.LargeChange + 1, 0))
+            mScorrimento = -1
+            If IsDisposed OrElse v = HorizontalScrollingOffset Then Return
+            b.Value = v
+            ' Mono ricava la prima colonna mostrata dalla barra solo allo scorrimento e al ridimensionamento.
+            OnResize(EventArgs.Empty)
+        End Sub
 
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             If Not Focused Then Focus()
