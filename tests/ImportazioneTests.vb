@@ -6,7 +6,8 @@ Imports NPOI.SS.UserModel
 
 ''' <summary>File .xls di prova fatti con NPOI, come le esportazioni della contabilità.</summary>
 Public Module Xls
-    ''' <summary>Scrive il primo foglio dalla riga 0: testo, numeri, date (in formato data); Nothing lascia la cella vuota.</summary>
+    ''' <summary>Scrive il primo foglio dalla riga 0: testo ("=..." è una formula), numeri, date (in formato data);
+    ''' Nothing lascia la cella vuota.</summary>
     Public Function Scrivi(ByVal sNome As String, ByVal righe As IEnumerable(Of Object())) As String
         Dim sFile As String = Path.Combine(TestDb.Cartella, sNome)
         Dim wb As New HSSFWorkbook
@@ -18,7 +19,9 @@ Public Module Xls
             Dim rr As IRow = sh.CreateRow(r)
             For c As Integer = 0 To riga.Length - 1
                 If riga(c) Is Nothing Then Continue For
-                If TypeOf riga(c) Is String Then
+                If TypeOf riga(c) Is String AndAlso CStr(riga(c)).StartsWith("=") Then
+                    rr.CreateCell(c).SetCellFormula(CStr(riga(c)).Substring(1))
+                ElseIf TypeOf riga(c) Is String Then
                     rr.CreateCell(c).SetCellValue(CStr(riga(c)))
                 ElseIf TypeOf riga(c) Is Date Then
                     rr.CreateCell(c).SetCellValue(CDate(riga(c)))

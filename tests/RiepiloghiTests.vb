@@ -66,7 +66,9 @@ Public Class RiepiloghiTests
         TestDb.Esegui("INSERT INTO Impegno (IDNatura, TotLiquidato, TotVariazioni, cod_impegno, imp_impegno, imp_originario, anno_eserc, compute_0031) VALUES " &
                       "('C3', 500, 200, '2008/1', 1000, 0, 2008, '8.1'), ('C3', 100, 0, '2007/4', 300, 0, 2008, '8.1'), " &
                       "('H7', 5, 0, '2008/2', 10, 0, 2008, '8.9'), ('A1', 0, 0, '2008/3', 999, 0, 2008, '4.1')")
-        Dim sFile As String = Xls.Scrivi("conto8.xls", {Riga(1, 0, "Conto 8")})
+        ' Il modello tiene in C52 un totale per formula delle celle che il programma scrive; la formula
+        ' in C50 lascia il posto al valore che il programma vi scrive.
+        Dim sFile As String = Xls.Scrivi("conto8.xls", {Riga(1, 0, "Conto 8")}.Concat(Enumerable.Repeat(Riga(1), 48)).Concat({Riga(3, 2, "=SUM(C7:C45)"), Riga(1), Riga(3, 2, "=SUM(C7:C45)")}))
         Dialoghi.Avvia()
         Using f As New FrmConto
             f.Show()
@@ -83,6 +85,8 @@ Public Class RiepiloghiTests
         Assert.Equal("800 500 300 100", RigaFoglio(sFile, 27, "CDFG"))
         Assert.Equal("10 5 0 0", RigaFoglio(sFile, 50, "CDFG"))
         Assert.Equal("0 0 0 0", RigaFoglio(sFile, 16, "CDFG"))
+        Assert.Equal("800", aRighe(51)(2))
+        Assert.Equal("800", RigaFoglio(sFile, 52, "C"))
     End Sub
 
     <Fact>

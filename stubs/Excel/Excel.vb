@@ -109,7 +109,8 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        ''' <summary>Scrive la cartella nel file indicato (sempre nel formato 97-2003 di NPOI).</summary>
+        ''' <summary>Scrive la cartella nel file indicato (sempre nel formato 97-2003 di NPOI), con i risultati
+        ''' delle formule ricalcolati dopo le scritture del programma, come fa Excel.</summary>
         Public Sub SaveAs(ByVal Filename As Object, Optional ByVal FileFormat As Object = Nothing,
                           Optional ByVal Password As Object = Nothing, Optional ByVal WriteResPassword As Object = Nothing,
                           Optional ByVal ReadOnlyRecommended As Object = Nothing, Optional ByVal CreateBackup As Object = Nothing,
@@ -118,6 +119,7 @@ Namespace Microsoft.Office.Interop.Excel
                           Optional ByVal TextCodepage As Object = Nothing, Optional ByVal TextVisualLayout As Object = Nothing,
                           Optional ByVal Local As Object = Nothing)
             Dim sFile As String = CStr(Filename).Replace("\", "/")
+            HSSFFormulaEvaluator.EvaluateAllFormulaCells(Book)
             Using fs As New FileStream(sFile, FileMode.Create, FileAccess.Write)
                 Book.Write(fs)
             End Using
@@ -193,6 +195,8 @@ Namespace Microsoft.Office.Interop.Excel
             Set(ByVal v As Object)
                 Dim r As IRow = If(oFoglio.GetRow(iRiga), oFoglio.CreateRow(iRiga))
                 Dim c As ICell = If(r.GetCell(iCol), r.CreateCell(iCol))
+                ' Come in Excel, il valore scritto prende il posto della formula del modello.
+                If c.CellType = CellType.Formula Then c.SetBlank()
                 If v Is Nothing OrElse v Is DBNull.Value Then
                     c.SetBlank()
                 ElseIf TypeOf v Is String Then

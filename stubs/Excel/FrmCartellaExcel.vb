@@ -40,12 +40,14 @@ Namespace Microsoft.Office.Interop.Excel
             bDaAggiornare = True
         End Sub
 
-        ''' <summary>Ricopia nella griglia il primo foglio, con le colonne A, B, ... e le righe numerate da 1.</summary>
+        ''' <summary>Ricopia nella griglia il primo foglio, con le colonne A, B, ... e le righe numerate da 1;
+        ''' le formule mostrano il risultato, ricalcolato sui valori scritti.</summary>
         Private Sub oTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles oTimer.Tick
             If Not bDaAggiornare Then Return
             bDaAggiornare = False
             Dim sh As ISheet = oWorkbook.Book.GetSheetAt(0)
             Dim fmt As New DataFormatter
+            Dim ev As IFormulaEvaluator = oWorkbook.Book.GetCreationHelper().CreateFormulaEvaluator()
             Dim iColonne As Integer = 0
             For r As Integer = 0 To sh.LastRowNum
                 If sh.GetRow(r) IsNot Nothing Then iColonne = Math.Max(iColonne, sh.GetRow(r).LastCellNum)
@@ -61,7 +63,7 @@ Namespace Microsoft.Office.Interop.Excel
                 Dim rr As IRow = sh.GetRow(r)
                 If rr IsNot Nothing Then
                     For c As Integer = 0 To iColonne - 1
-                        If rr.GetCell(c) IsNot Nothing Then riga(c) = fmt.FormatCellValue(rr.GetCell(c))
+                        If rr.GetCell(c) IsNot Nothing Then riga(c) = fmt.FormatCellValue(rr.GetCell(c), ev)
                     Next
                 End If
                 dgvFoglio.Rows(dgvFoglio.Rows.Add(riga)).HeaderCell.Value = (r + 1).ToString
