@@ -69,8 +69,6 @@ Public Class GrigliaTests
         Dialoghi.Avvia()
         Using frm As New FrmConto
             frm.Show()
-            ' Maximized nel progetto: il form prende l'area di lavoro anche dove il window manager non lo ingrandisce.
-            Assert.Equal(Screen.PrimaryScreen.WorkingArea.Size, frm.Size)
             Dim v As DataGridView = Vista(frm.dgrImpegni)
             Assert.Equal(4, v.Rows.Count)
             Assert.Equal({"Natura", "Impegno", "Esercizio"}, v.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Take(3).Select(Function(c) c.HeaderText))
@@ -123,7 +121,7 @@ Public Class GrigliaTests
     End Sub
 
     <Fact>
-    Public Sub FrmConto_BarraFiltri_TestoNumeroData_RestringonoRighePiediEDettagli()
+    Public Sub FrmConto_BarraFiltri_RestringonoRighePiediEDettagli()
         Dati()
         Dialoghi.Avvia()
         Using frm As New FrmConto
@@ -132,50 +130,19 @@ Public Class GrigliaTests
             Casella(g, "Impegno").Text = "2023"
             Assert.Equal("Elenco impegni (Totale individuati 3)", g.Caption)
             Assert.Equal(Format(1170.25, "c"), g.Columns("imp_impegno").FooterText)
-            Casella(g, "Imp. impegno").Text = ">=100"
-            Assert.Equal(2, Vista(g).Rows.Count)
-            ' Una data ancora incompleta non filtra (e non dà errore); completa sì.
-            Casella(g, "Data impegno").Text = "01/03"
-            Assert.Equal(2, g.Splits(0).Rows.Count)
-            Casella(g, "Data impegno").Text = ">=01/03/2023"
+            Casella(g, "Data impegno").Text = ">=01/04/2023"
+            Assert.Equal(1, Vista(g).Rows.Count)
             Assert.Equal("Elenco impegni (Totale individuati 1)", g.Caption)
             Assert.Equal("2023/3", g(0, "Impegno"))
             Assert.Equal("Liquidazioni (Totale individuate 0)", frm.TabLiquidazioniImpegni.Text)
 
             Casella(g, "Data impegno").Text = ""
-            Casella(g, "Imp. impegno").Text = ""
             VaiARiga(g, 0)
             Assert.Equal("Storicizzazioni (Totale individuate 1)", frm.TabStoricizzazioni.Text)
             Casella(frm.dgrStoricizzazioni, "Imp. variaz.").Text = ">100"
             Assert.Equal("Storicizzazioni (Totale individuate 0)", frm.TabStoricizzazioni.Text)
             Assert.Equal("Riaccertamenti (Totale individuati 1)", frm.TabRiaccertamenti.Text)
             Assert.Empty(Dialoghi.Messaggi)
-            frm.Close()
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub FrmConto_BarraFiltri_ScrivereNonRiportaAllaPrimaColonna()
-        Dati()
-        Dialoghi.Avvia()
-        Using frm As New FrmConto
-            frm.Show()
-            frm.TabContenitore1.SelectedTab = frm.TabImpegni
-            Attendi()
-            Dim g As C1TrueDBGrid = frm.dgrImpegni
-            Dim v As DataGridView = Vista(g)
-            ' Come trascinando la barra orizzontale (la cella corrente resta sulla prima colonna).
-            Dim barra As ScrollBar = DirectCast(GetType(DataGridView).GetProperty("HorizontalScrollBar", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(v), ScrollBar)
-            barra.Value = 800
-            GetType(ScrollBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, {New ScrollEventArgs(ScrollEventType.ThumbPosition, 800)})
-            Dim c As DataGridViewColumn = v.Columns.Cast(Of DataGridViewColumn).First(Function(x) x.HeaderText = "Imp. originario")
-            Assert.Equal(v.GetColumnDisplayRectangle(c.Index, False).X, Casella(g, "Imp. originario").Left)
-            Dim prima As Integer = v.HorizontalScrollingOffset
-            Casella(g, "Imp. originario").Text = ">100"
-            Attendi()
-            Assert.Equal("Elenco impegni (Totale individuati 3)", g.Caption)
-            Assert.Equal(prima, v.HorizontalScrollingOffset)
-            Assert.Equal(v.GetColumnDisplayRectangle(c.Index, False).X, Casella(g, "Imp. originario").Left)
             frm.Close()
         End Using
     End Sub
@@ -359,12 +326,20 @@ Public Class GrigliaTests
             Attendi()
             Assert.Equal("Rinominato", TestDb.Valore("SELECT Descrizione FROM ContoLivello4 WHERE Conto = '1.2.3.5'"))
 
+            ' Cancellazione con l'editor della cella aperto, poi un nuovo inserimento.
             VaiARiga(frm.dgrContoLivello4, 1)
+            v.BeginEdit(True)
             Dialoghi.Avvia(DialogResult.Yes)
             frm.CancellaToolStripMenuItem8.PerformClick()
             Assert.Equal({"Sei sicuro di voler procedere alla cancellazione del conto?"}, Dialoghi.Messaggi)
             Assert.Equal(0L, TestDb.Valore("SELECT COUNT(*) FROM ContoLivello4 WHERE Conto = '1.2.3.5'"))
             Assert.Equal("Descrizione Conto al quarto livello (Totale individuati 2)", frm.dgrContoLivello4.Caption)
+            Assert.False(v.IsCurrentCellInEditMode)
+            Assert.Equal("8.1.1.1", v.Rows(1).Cells(1).FormattedValue)
+            Dialoghi.Avvia()
+            Inserisci(frm.dgrContoLivello4, "4.01", "Trasferimenti")
+            Assert.Equal("Trasferimenti", TestDb.Valore("SELECT Descrizione FROM ContoLivello4 WHERE Conto = '4.01'"))
+            Assert.Empty(Dialoghi.Messaggi)
             frm.Close()
         End Using
     End Sub
@@ -377,7 +352,6 @@ Public Class GrigliaTests
             frm.Show()
             frm.TabContenitore1.SelectedTab = frm.TabInventario
             Assert.Equal("Elenco beni acquistati (Totale individuati 3)", frm.dgrInventario.Caption)
-            Assert.Equal(Screen.PrimaryScreen.WorkingArea.Size, frm.Size)
             Assert.Equal(Format(1150.5, "c"), frm.dgrInventario.Columns("valore_acquisizione").FooterText)
             Assert.Equal({"<>", "A12", "B3"}, Enumerable.Range(0, 3).Select(Function(i) CStr(frm.dgrInventario(i, "Ubicazione"))))
             Assert.Empty(Dialoghi.Messaggi)

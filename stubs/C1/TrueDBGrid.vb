@@ -7,6 +7,7 @@
 ' (DataField empty = unbound column; Visible and FetchStyle True/False; Format a .NET format
 ' string such as "c" or "d"; the last fields may be left out).
 Imports System.ComponentModel
+Imports System.Reflection
 
 Namespace C1.Win.C1TrueDBGrid
 
@@ -20,6 +21,7 @@ Namespace C1.Win.C1TrueDBGrid
         Private WithEvents pnlPiede As New Panel
         Private WithEvents dgv As New VistaGriglia
         Private WithEvents mBs As BindingSource
+        Private WithEvents mTabella As DataTable
         Private mOrigine As Object
         Private mProprieta As PropertyDescriptorCollection
         Private mListaProprieta, mListaColonne As Object
@@ -315,6 +317,7 @@ Namespace C1.Win.C1TrueDBGrid
             pnlFiltri.Controls.Clear()
             pnlNuova.Controls.Clear()
             pnlNuova.Controls.Add(New Label With {.Text = "*", .TextAlign = ContentAlignment.MiddleCenter, .Width = dgv.RowHeadersWidth, .Height = pnlNuova.Height})
+            pnlFiltri.Controls.Add(New Label With {.Width = dgv.RowHeadersWidth, .Height = pnlFiltri.Height})
             For Each c As C1DataColumn In Columns
                 Dim p As PropertyDescriptor = If(props Is Nothing OrElse c.DataField = "", Nothing, props.Find(c.DataField, True))
                 Dim gc As DataGridViewColumn
@@ -351,6 +354,7 @@ Namespace C1.Win.C1TrueDBGrid
             Next
             dgv.DataSource = mBs
             mListaColonne = If(mBs Is Nothing, Nothing, mBs.List)
+            mTabella = If(TypeOf mListaColonne Is DataView, DirectCast(mListaColonne, DataView).Table, Nothing)
             DisponiBarre()
         End Sub
 
@@ -438,6 +442,14 @@ Namespace C1.Win.C1TrueDBGrid
             If e.ListChangedType = ListChangedType.PropertyDescriptorAdded OrElse e.ListChangedType = ListChangedType.PropertyDescriptorDeleted Then mProprieta = Nothing
             If Not mInizio AndAlso mListaColonne IsNot mBs.List Then CostruisciColonne()
             ControllaRigaCorrente()
+        End Sub
+
+        ''' <summary>Prima che la tabella si svuoti per essere ricaricata, la modifica in corso nella cella si
+        ''' abbandona, come fa la griglia sostituita: le righe si ricaricano coi loro valori.</summary>
+        Private Sub mTabella_TableClearing(ByVal sender As Object, ByVal e As DataTableClearEventArgs) Handles mTabella.TableClearing
+            If Not dgv.IsCurrentCellInEditMode Then Return
+            dgv.CancelEdit()
+            dgv.EndEdit()
         End Sub
 
         Private Sub dgv_SelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dgv.SelectionChanged
@@ -589,6 +601,8 @@ Namespace C1.Win.C1TrueDBGrid
 
         Private Sub pnlPiede_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles pnlPiede.Paint
             Dim x As Integer = InizioColonne()
+            ' Le colonne scorse a sinistra non si disegnano sopra i selettori di riga.
+            e.Graphics.SetClip(New Rectangle(If(dgv.RowHeadersVisible, dgv.RowHeadersWidth, 0), 0, pnlPiede.Width, pnlPiede.Height))
             Using f As New StringFormat With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
                 For Each c As C1DataColumn In Columns
                     Dim gc As DataGridViewColumn = c.Visuale.ColonnaGriglia
@@ -627,6 +641,35 @@ Namespace C1.Win.C1TrueDBGrid
         ''' <summary>Vero mentre la griglia stessa sposta la cella corrente (clic, tasti).</summary>
         Friend Sposta As Boolean
         Private mScorrimento As Integer = -1
+        Private Shared ReadOnly CampoPrimaColonna As FieldInfo = GetType(DataGridView).GetField("first_col_index", BindingFlags.NonPublic Or BindingFlags.Instance)
+
+        Public Sub New()
+            AddHandler HorizontalScrollBar.Scroll, Sub(sender As Object, e As ScrollEventArgs) PrimaColonna(e.NewValue)
+        End Sub
+
+        ''' <summary>La DataGridView di Mono sceglie la prima colonna mostrata contando anche le colonne nascoste
+        ''' e arrotondando per difetto, così a fine barra le ultime colonne restano fuori: qui la prima colonna
+        ''' mostrata è la prima visibile che comincia dallo scorrimento in poi.</summary>
+        Private Sub PrimaColonna(ByVal v As Integer)
+            If CampoPrimaColonna Is Nothing Then Return
+            Dim x As Integer = 0
+            For Each gc As DataGridViewColumn In Columns
+                If Not gc.Visible Then Continue For
+                If x >= v Then
+                    CampoPrimaColonna.SetValue(Me, gc.Index)
+                    Invalidate()
+                    OnScroll(New ScrollEventArgs(ScrollEventType.EndScroll, v, ScrollOrientation.HorizontalScroll))
+                    Return
+                End If
+                x += gc.Width
+            Next
+        End Sub
+
+        ''' <summary>Al ridimensionamento Mono riprende la prima colonna dalla barra: si ricorregge.</summary>
+        Protected Overrides Sub OnResize(ByVal e As EventArgs)
+            MyBase.OnResize(e)
+            PrimaColonna(HorizontalScrollBar.Value)
+        End Sub
 
         Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean,
                                                                ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
