@@ -35,15 +35,22 @@ Namespace C1.Win.C1TrueDBGrid
         ''' <summary>La colonna per intestazione o campo, senza distinguere maiuscole.</summary>
         Public Overloads Default ReadOnly Property Item(ByVal nome As String) As C1DataColumn
             Get
-                For Each c As C1DataColumn In Me
-                    If String.Equals(c.Caption, nome, StringComparison.OrdinalIgnoreCase) Then Return c
-                Next
-                For Each c As C1DataColumn In Me
-                    If String.Equals(c.DataField, nome, StringComparison.OrdinalIgnoreCase) Then Return c
-                Next
-                Throw New ArgumentException("Colonna inesistente: " & nome)
+                Dim c As C1DataColumn = Cerca(nome)
+                If c Is Nothing Then Throw New ArgumentException("Colonna inesistente: " & nome)
+                Return c
             End Get
         End Property
+
+        ''' <summary>Come Item, ma Nothing se nessuna colonna ha quel nome.</summary>
+        Friend Function Cerca(ByVal nome As String) As C1DataColumn
+            For Each c As C1DataColumn In Me
+                If String.Equals(c.Caption, nome, StringComparison.OrdinalIgnoreCase) Then Return c
+            Next
+            For Each c As C1DataColumn In Me
+                If String.Equals(c.DataField, nome, StringComparison.OrdinalIgnoreCase) Then Return c
+            Next
+            Return Nothing
+        End Function
     End Class
 
     ''' <summary>Come si mostra una colonna nella suddivisione: nome (l'intestazione) e visibilità.</summary>

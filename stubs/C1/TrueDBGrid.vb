@@ -214,7 +214,7 @@ Namespace C1.Win.C1TrueDBGrid
             Get
                 Dim c As C1DataColumn
                 If TypeOf colonna Is String Then
-                    c = Cerca(CStr(colonna))
+                    c = Columns.Cerca(CStr(colonna))
                     If c Is Nothing Then Return ValoreCampo(riga, CStr(colonna))
                 Else
                     c = Columns(CInt(colonna))
@@ -249,16 +249,6 @@ Namespace C1.Win.C1TrueDBGrid
             Columns.Add(c)
             Splits(0).DisplayColumns.Add(c.Visuale)
         End Sub
-
-        Private Function Cerca(ByVal nome As String) As C1DataColumn
-            For Each c As C1DataColumn In Columns
-                If String.Equals(c.Caption, nome, StringComparison.OrdinalIgnoreCase) Then Return c
-            Next
-            For Each c As C1DataColumn In Columns
-                If String.Equals(c.DataField, nome, StringComparison.OrdinalIgnoreCase) Then Return c
-            Next
-            Return Nothing
-        End Function
 
         Private Function Proprieta() As PropertyDescriptorCollection
             If mBs Is Nothing Then Return Nothing
