@@ -85,8 +85,10 @@ Partial Public Class FrmConto
                     If sSql1.Trim.Length > 6 Then
                         If sSql1.Substring(0, 6) = "557-00" Then
                             ' The five characters after the seventh form the number, e.g.
-                            ' "557-00/01234" gives 1234. A code shorter than 12 characters, or not
-                            ' numeric there, throws and the catch stops the remaining rows.
+                            ' "557-00/01234" gives 1234. A code shorter than 12 characters is
+                            ' skipped; one not numeric there throws and the catch stops the
+                            ' remaining rows.
+                            If sSql1.Length < 12 Then Continue For
                             oCommand1.Parameters(0).Value = CDbl(sSql1.Substring(7, 5))
                             ' ExecuteScalar returns Nothing when no row matches, which becomes 0
                             ' here, so codes no longer in the inventory are skipped. dCod_bene
@@ -275,7 +277,13 @@ Partial Public Class FrmConto
             Me.oApp = New Excel.ApplicationClass
             Me.oApp.Visible = False
 
-            oDataConnection.Open()
+            Try
+                oDataConnection.Open()
+            Catch
+                CType(Me.oApp, Excel._Application).Quit()
+                Me.oApp = Nothing
+                Throw
+            End Try
 
             ' Each import catches its own row errors. A failure while opening or copying a file
             ' ends up here and skips every import after it.
@@ -430,14 +438,14 @@ Partial Public Class FrmConto
         End If
         oWorkBook.Close()
 
-        'Proseguo con l'analisi del file sulla direcory locale rinominato
-        oC1XLBook1.Load(sDriveLocale & sPathLocale & "\Database\" & sNomeFileExcel)
-        oSheet1 = oC1XLBook1.Sheets(0)
-
-        Me.ToolStripStatusLabel2.Text = "Elaborazione file impegni..."
-        Application.DoEvents()
-
         Try
+            'Proseguo con l'analisi del file sulla direcory locale rinominato
+            oC1XLBook1.Load(sDriveLocale & sPathLocale & "\Database\" & sNomeFileExcel)
+            oSheet1 = oC1XLBook1.Sheets(0)
+
+            Me.ToolStripStatusLabel2.Text = "Elaborazione file impegni..."
+            Application.DoEvents()
+
             ' Every row is data here, starting at row 0. The location import instead skips row 0.
             iNumRecFoglio1 = oSheet1.Rows.Count
             iCol = 3
@@ -460,13 +468,13 @@ Partial Public Class FrmConto
                 alChiaviImpegni.Add(oSheet1.GetCell(iIndice, 0).Value)
 
                 'Da N.Operazione estraggo il codice del Conto
-                If oSheet1.GetCell(iIndice, 6).Value Is System.DBNull.Value Then
+                If oSheet1.GetCell(iIndice, 6) Is Nothing OrElse oSheet1.GetCell(iIndice, 6).Value Is Nothing OrElse oSheet1.GetCell(iIndice, 6).Value Is System.DBNull.Value Then
                     ' "<>" is stored whenever no account code can be extracted.
                     oCommand1.Parameters(0).Value = "<>"
                 Else
                     ' The account code is the trimmed text between the first "<" and the last ">",
-                    ' e.g. "123 <A45> x" gives "A45". If that text is empty, or ">" comes before
-                    ' "<", Substring throws and the catch ends the whole file.
+                    ' e.g. "123 <A45> x" gives "A45". If that text is empty, "<>" is stored. If ">"
+                    ' comes before "<", Substring throws and the catch ends the whole file.
                     iPos1 = CType(oSheet1.GetCell(iIndice, 6).Value, String).IndexOf("<")
                     iPos2 = CType(oSheet1.GetCell(iIndice, 6).Value, String).LastIndexOf(">")
 
@@ -474,7 +482,9 @@ Partial Public Class FrmConto
                         oCommand1.Parameters(0).Value = "<>"
                     Else
                         sSql1 = CType(CType(oSheet1.GetCell(iIndice, 6).Value, String).Substring(iPos1 + 1, iPos2 - iPos1 - 1), String).Trim
-                        If sSql1.Substring(0, 1) = "Z" Then
+                        If sSql1 = "" Then
+                            oCommand1.Parameters(0).Value = "<>"
+                        ElseIf sSql1.Substring(0, 1) = "Z" Then
                             'Se risulta un conto inesistente allora se il codice classificazione
                             'non inizia con 8 (conto patrimoniale) allora è un conto di prova
                             If CType(oSheet1.GetCell(iIndice, 30).Value, String).Substring(0, 1) = "8" Then
@@ -588,14 +598,14 @@ Partial Public Class FrmConto
         End If
         oWorkBook.Close()
 
-        'Proseguo con l'analisi del file sulla direcory locale rinominato
-        oC1XLBook1.Load(sDriveLocale & sPathLocale & "\Database\" & sNomeFileExcel)
-        oSheet1 = oC1XLBook1.Sheets(0)
-
-        Me.ToolStripStatusLabel2.Text = "Elaborazione file liquidazioni..."
-        Application.DoEvents()
-
         Try
+            'Proseguo con l'analisi del file sulla direcory locale rinominato
+            oC1XLBook1.Load(sDriveLocale & sPathLocale & "\Database\" & sNomeFileExcel)
+            oSheet1 = oC1XLBook1.Sheets(0)
+
+            Me.ToolStripStatusLabel2.Text = "Elaborazione file liquidazioni..."
+            Application.DoEvents()
+
             iNumRecFoglio1 = oSheet1.Rows.Count
             ToolStripProgressBar1.Maximum = iNumRecFoglio1
 
