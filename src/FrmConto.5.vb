@@ -44,13 +44,13 @@ Partial Public Class FrmConto
         End If
         oBookMS.Close()
 
-        xBook.Load(sDriveLocale + sPathLocale + "\Database\" + sNomeFileTemp)
-        xSheet = xBook.Sheets(0)
-
-        Me.ToolStripStatusLabel2.Text = "Elaborazione file mandati..."
-        System.Windows.Forms.Application.DoEvents()
-
         Try
+            xBook.Load(sDriveLocale + sPathLocale + "\Database\" + sNomeFileTemp)
+            xSheet = xBook.Sheets(0)
+
+            Me.ToolStripStatusLabel2.Text = "Elaborazione file mandati..."
+            System.Windows.Forms.Application.DoEvents()
+
             Dim i, k, l As Integer
             Dim oCommand, oCommand1 As OleDbCommand
 
@@ -129,13 +129,13 @@ Partial Public Class FrmConto
         End If
         oBookMS.Close()
 
-        xBook.Load(sDriveLocale + sPathLocale + "\Database\" + sNomeFileTemp)
-        xSheet = xBook.Sheets(0)
-
-        Me.ToolStripStatusLabel2.Text = "Elaborazione file inventario..."
-        System.Windows.Forms.Application.DoEvents()
-
         Try
+            xBook.Load(sDriveLocale + sPathLocale + "\Database\" + sNomeFileTemp)
+            xSheet = xBook.Sheets(0)
+
+            Me.ToolStripStatusLabel2.Text = "Elaborazione file inventario..."
+            System.Windows.Forms.Application.DoEvents()
+
             Dim i, k, l, pos1, pos2, m, k0 As Integer
             Dim oCommand, oCommand1 As OleDbCommand
 
@@ -153,7 +153,7 @@ Partial Public Class FrmConto
                 System.Windows.Forms.Application.DoEvents()
 
                 ' gestisce riga mancante di ricerca inventario
-                If xSheet.GetCell(i, 4).Value Is System.DBNull.Value Then
+                If xSheet.GetCell(i, 4) Is Nothing OrElse xSheet.GetCell(i, 4).Value Is Nothing OrElse xSheet.GetCell(i, 4).Value Is System.DBNull.Value Then
                     ' An empty cell, or one lacking either '<' or '>', gives the key "<>".
                     oCommand.Parameters(0).Value = "<>"
                 Else
@@ -237,13 +237,13 @@ Partial Public Class FrmConto
         End If
         oBookMS.Close()
 
-        xBook.Load(sDriveLocale + sPathLocale + "\Database\" + sNomeFileTemp)
-        xSheet = xBook.Sheets(0)
-
-        Me.ToolStripStatusLabel2.Text = "Elaborazione file riaccert. ..."
-        System.Windows.Forms.Application.DoEvents()
-
         Try
+            xBook.Load(sDriveLocale + sPathLocale + "\Database\" + sNomeFileTemp)
+            xSheet = xBook.Sheets(0)
+
+            Me.ToolStripStatusLabel2.Text = "Elaborazione file riaccert. ..."
+            System.Windows.Forms.Application.DoEvents()
+
             Dim i, k, l As Integer
             Dim oCommand, oCommand1 As OleDbCommand
 
@@ -316,13 +316,13 @@ Partial Public Class FrmConto
         End If
         oBookMS.Close()
 
-        xBook.Load(sDriveLocale + sPathLocale + "\Database\" + sNomeFileTemp)
-        xSheet = xBook.Sheets(0)
-
-        Me.ToolStripStatusLabel2.Text = "Elaborazione file storic. ..."
-        System.Windows.Forms.Application.DoEvents()
-
         Try
+            xBook.Load(sDriveLocale + sPathLocale + "\Database\" + sNomeFileTemp)
+            xSheet = xBook.Sheets(0)
+
+            Me.ToolStripStatusLabel2.Text = "Elaborazione file storic. ..."
+            System.Windows.Forms.Application.DoEvents()
+
             k = xSheet.Rows.Count
             ToolStripProgressBar1.Maximum = k
             oCommand = SQLDef_InsertStoricizzazioni(oDataConnection)
@@ -398,13 +398,13 @@ Partial Public Class FrmConto
         End If
         oBookMS.Close()
 
-        xBook.Load(sDriveLocale + sPathLocale + "\Database\" + sNomeFileTemp)
-        xSheet = xBook.Sheets(0)
-
-        Me.ToolStripStatusLabel2.Text = "Elaborazione file assegnaz. ..."
-        System.Windows.Forms.Application.DoEvents()
-
         Try
+            xBook.Load(sDriveLocale + sPathLocale + "\Database\" + sNomeFileTemp)
+            xSheet = xBook.Sheets(0)
+
+            Me.ToolStripStatusLabel2.Text = "Elaborazione file assegnaz. ..."
+            System.Windows.Forms.Application.DoEvents()
+
             Dim k, m, o As Integer
             Dim oCommand, oCommand1 As OleDbCommand
             Dim tmpv() As String
