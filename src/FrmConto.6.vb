@@ -92,6 +92,7 @@ Partial Public Class FrmConto
             ' the rest keep their old ones.
             MessageBox.Show(ex.Message)
         Finally
+            oDataReader1.Close()
             oDataConnectionLiquid.Close()
         End Try
 
@@ -179,6 +180,7 @@ Partial Public Class FrmConto
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
+            oDataReader1.Close()
             oDataConnectionLiquid.Close()
         End Try
 
