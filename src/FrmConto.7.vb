@@ -60,9 +60,8 @@ Partial Public Class FrmConto
                 Dim Natura As String
                 For idx_RigheSelezionate As Integer = 0 To dgrImpegni.Splits(0).Rows.Count - 1
                     ' Only rows whose Compute_0031 value starts with "8" are counted. An empty
-                    ' value makes Substring throw, and this loop runs before the Try, so that
-                    ' error is not caught here.
-                    If CType(dgrImpegni(idx_RigheSelezionate, "Compute_0031"), String).Substring(0, 1) = "8" Then
+                    ' or null value is read as an empty string and the row is skipped.
+                    If Convert.ToString(dgrImpegni(idx_RigheSelezionate, "Compute_0031")).StartsWith("8", StringComparison.Ordinal) Then
                         ' Trim lets codes with padding still match. The Select Case compare is
                         ' exact, so "a1" falls through to -1.
                         Natura = CType(dgrImpegni(idx_RigheSelezionate, "Natura"), String).Trim
