@@ -151,7 +151,7 @@ Partial Public Class FrmConto
                         ' start date only. A period from 2023 to 2024 filters on anno_eserc = 2023
                         ' and cod_impegno LIKE '2023%'.
                         SQL = "SELECT SUM(imp_impegno) FROM Impegno" & _
-                            " WHERE compute_0031 LIKE '" & strIDConto & "%' AND anno_eserc = " & dtDataDal.Year.ToString & " AND cod_impegno LIKE '" & dtDataDal.Year.ToString & "%' AND data_impegno >= ? AND data_impegno <= ?"
+                            " WHERE (compute_0031 = '" & strIDConto & "' OR compute_0031 LIKE '" & strIDConto & ".%') AND anno_eserc = " & dtDataDal.Year.ToString & " AND cod_impegno LIKE '" & dtDataDal.Year.ToString & "%' AND data_impegno >= ? AND data_impegno <= ?"
 
                         cmdSelect = New OleDbCommand(SQL, oDataConnectionImpegni)
                         cmdSelect.Parameters.Add(New OleDbParameter("data_impegno1", OleDbType.DBDate, 0, "data_impegno1"))
@@ -302,7 +302,7 @@ Partial Public Class FrmConto
                         ' Unlike the forecast, there is no anno_eserc filter here. Only the
                         ' commitment-code prefix (the start year) and the dates restrict the rows.
                         SQL = "SELECT SUM(imp_impegno) FROM Impegno" & _
-                            " WHERE compute_0031 LIKE '" & strIDConto & "%' AND cod_impegno LIKE '" & dtDataDal.Year.ToString & "%' AND data_impegno >= ? AND data_impegno <= ?"
+                            " WHERE (compute_0031 = '" & strIDConto & "' OR compute_0031 LIKE '" & strIDConto & ".%') AND cod_impegno LIKE '" & dtDataDal.Year.ToString & "%' AND data_impegno >= ? AND data_impegno <= ?"
 
                         cmdSelect = New OleDbCommand(SQL, oDataConnectionImpegni)
                         cmdSelect.Parameters.Add(New OleDbParameter("data_impegno1", OleDbType.DBDate, 0, "data_impegno1"))
@@ -407,12 +407,12 @@ Partial Public Class FrmConto
 
                     oDataConnection.Open()
 
-                    ' Grouping also on desc_voce gives one reader row per distinct description of
-                    ' the same code. The total therefore sits in column 2 rather than 1.
-                    SQL = "SELECT compute_0007, desc_voce, SUM(imp_assegn) As 'TotaleConto' " & _
+                    ' Grouping on the code alone gives one reader row per code, with one of its
+                    ' descriptions. The total therefore sits in column 2 rather than 1.
+                    SQL = "SELECT compute_0007, MIN(desc_voce), SUM(imp_assegn) As 'TotaleConto' " & _
                      "FROM BilancioAssegnazione " & _
                      "WHERE data_assegn >= ? AND data_assegn <= ? " & _
-                     "GROUP BY compute_0007, desc_voce " & _
+                     "GROUP BY compute_0007 " & _
                      "ORDER BY compute_0007"
 
                     cmdSelect = New OleDbCommand(SQL, oDataConnection)
