@@ -210,7 +210,13 @@ Public Class FrmInventario
             ' A hidden Excel instance is created for each import and quit in the Finally below.
             oApp = New Excel.ApplicationClass
             oApp.Visible = False
-            oDataConnection.Open()
+            Try
+                oDataConnection.Open()
+            Catch
+                oApp.Quit()
+                oApp = Nothing
+                Throw
+            End Try
 
             Try
                 ' An empty or missing path skips the import without a message, but compaction and
@@ -293,7 +299,7 @@ Public Class FrmInventario
                 ToolStripProgressBar1.Value = i + 1
                 Application.DoEvents()
 
-                If oSheet.GetCell(i, 4).Value Is DBNull.Value Then 'Se la cella è vuota preimposto <> che indicherà il fatto che il bene non è individuato
+                If oSheet.GetCell(i, 4) Is Nothing OrElse oSheet.GetCell(i, 4).Value Is Nothing OrElse oSheet.GetCell(i, 4).Value Is DBNull.Value Then 'Se la cella è vuota preimposto <> che indicherà il fatto che il bene non è individuato
                     oInsertCommand.Parameters(0).Value = "<>"
                 Else 'Se la cella è valorizzata
                     ' The location is the text between the first "<" and the last ">". For
@@ -570,19 +576,19 @@ Public Class FrmInventario
         ' method opened it.
         Dim iState As Integer = oDataConnection.State
 
-        If oDataConnection.State = ConnectionState.Closed Then oDataConnection.Open()
-
-        dcDBStampa.Open()
-
-        ' The print table is emptied on each run so the report holds only this run's rows.
-        Dim oDelCommand As OleDbCommand = New OleDbCommand("DELETE FROM Riep_Inventario", dcDBStampa)
-        oDelCommand.ExecuteNonQuery()
-        oDelCommand.Dispose()
-
         Dim aSchedaStampa As ArrayList = New ArrayList(5)
         Dim aSortFields As String() = {"-1", "-1"}
 
         Try
+            If oDataConnection.State = ConnectionState.Closed Then oDataConnection.Open()
+
+            dcDBStampa.Open()
+
+            ' The print table is emptied on each run so the report holds only this run's rows.
+            Dim oDelCommand As OleDbCommand = New OleDbCommand("DELETE FROM Riep_Inventario", dcDBStampa)
+            oDelCommand.ExecuteNonQuery()
+            oDelCommand.Dispose()
+
             Dim oInsertCommand As OleDbCommand = New OleDbCommand( _
                         "INSERT INTO Riep_Inventario " & _
                         "(IDUbicazione, CodBene, DescrizioneBene, [Note]) VALUES " & _
@@ -653,6 +659,7 @@ Public Class FrmInventario
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Return
         Finally
             If iState = ConnectionState.Closed Then oDataConnection.Close()
             dcDBStampa.Close()
