@@ -26,8 +26,8 @@ Public Class FrmSelezionaNatura
     End Sub
 
     Private Sub btnAnnulla_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnulla.Click
-        ' Load creates the list when none was given, so it is not Nothing here.
-        aNaturaSelezionata.Clear()
+        ' Points the field at a new list, so the list the caller passed in keeps its entries.
+        aNaturaSelezionata = New ArrayList
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         Me.Close()
     End Sub
