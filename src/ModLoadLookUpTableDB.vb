@@ -130,7 +130,7 @@ Module ModLoadLookUpTableDB
 
             ' Quotes are doubled so the text stays inside the filter literal, and the trailing %
             ' makes it a prefix match. The text is not trimmed here.
-            Dim dvAppo As DataView = ModFunzioniUtili.FiltraDataTable(dtDataTable, "Descrizione LIKE '" & sDescrizione.Replace("'", "''") & "%'", "")
+            Dim dvAppo As DataView = ModFunzioniUtili.FiltraDataTable(dtDataTable, "Descrizione LIKE '" & EscapeLike(sDescrizione.Replace("'", "''")) & "%'", "")
 
             Return dvAppo
 
@@ -156,7 +156,7 @@ Module ModLoadLookUpTableDB
                     sbBufferDaFare.Append(" OR ")
                 End If
                 sbBufferDaFare.Append("Descrizione LIKE '")
-                sbBufferDaFare.Append(aDescrizione(iCont).Replace("'", "''"))
+                sbBufferDaFare.Append(EscapeLike(aDescrizione(iCont).Replace("'", "''")))
                 sbBufferDaFare.Append("%'")
             Next
 
@@ -170,6 +170,20 @@ Module ModLoadLookUpTableDB
             Throw ex
         End Try
 
+    End Function
+
+    Private Function EscapeLike(ByVal s As String) As String
+        ' Racchiude tra parentesi quadre i caratteri speciali del LIKE
+        Dim sb As New System.Text.StringBuilder
+        For Each c As Char In s
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString
     End Function
 
 End Module
