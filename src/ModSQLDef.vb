@@ -585,7 +585,7 @@ Module ModSQLDef
         Dim SQLUpdate As String = "UPDATE BilancioAssegnazione SET IDContoQuartoLivello = ?, cod_assegn = ?, data_assegn = ?, tipo_assegn = ?, cod_accert = ?, imp_assegn = ?, desc_voce = ?, compute_0007 = ? WHERE cod_assegn = ?"
         Dim s As OleDbCommand = New OleDbCommand(SQLUpdate, dc)
         
-        s.Parameters.Add(New OleDbParameter("IDContoQuartoLivello", OleDbType.VarWChar, 50, "IDContoQuartoLivello"))
+        s.Parameters.Add(New OleDbParameter("IDContoQuartoLivello", OleDbType.VarWChar, 255, "IDContoQuartoLivello"))
         s.Parameters.Add(New OleDbParameter("cod_assegn", OleDbType.VarWChar, 255, "cod_assegn"))
         ' OleDbType.Date carries the time of day along with the date, so here the full value of
         ' data_assegn is sent.
