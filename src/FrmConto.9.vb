@@ -68,9 +68,9 @@ Partial Public Class FrmConto
                 ' opens it and closes it again in Finally.
                 oDataConnection.Open()
 
-                ' Grouping is by code and description together. A code stored with two
-                ' descriptions gives two rows, and both are written.
-                sQuery = "SELECT compute_0007, desc_voce, SUM(imp_assegn) As 'TotaleConto' FROM BilancioAssegnazione WHERE data_assegn >= ? AND data_assegn <= ? GROUP BY compute_0007, desc_voce ORDER BY compute_0007"
+                ' Grouping on the code alone gives one row per code, with one of its
+                ' descriptions, even when the code is stored with two descriptions.
+                sQuery = "SELECT compute_0007, MIN(desc_voce), SUM(imp_assegn) As 'TotaleConto' FROM BilancioAssegnazione WHERE data_assegn >= ? AND data_assegn <= ? GROUP BY compute_0007 ORDER BY compute_0007"
                 oCommand = New OleDb.OleDbCommand(sQuery, oDataConnection)
                 ' OleDb binds parameters by position, not by name. They must be added in the
                 ' same order as the ? marks.
