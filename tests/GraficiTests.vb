@@ -90,7 +90,11 @@ Public Class GraficiTests
             Next
             Assert.Equal(aAttese, Etichette(frm))
 
-            ' Seconda volta: il dialogo riapre con le voci spuntate prima; gli importi non si sommano ai precedenti.
+            ' Annulla lascia le spunte di prima.
+            Dialoghi.Quando(Of FrmSelezionaNatura)(Sub(f) f.btnAnnulla.PerformClick())
+            frm.btnGraficoBarre_CategoriaImpegno.PerformClick()
+
+            ' Di nuovo: il dialogo riapre con le voci spuntate prima; gli importi non si sommano ai precedenti.
             Dialoghi.Quando(Of FrmSelezionaNatura)(Sub(f)
                                                        For Each n As TreeNode In f.tvNatura.Nodes
                                                            For Each c As TreeNode In n.Nodes

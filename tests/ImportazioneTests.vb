@@ -135,7 +135,7 @@ Public Class ImportazioneTests
             f.editFileExcelRiaccertamenti.Text = Xls.Scrivi("riacc.xls", {Riaccertamento(1, #6/1/2008#, "2008/1", -200), Riaccertamento(2, #6/1/2007#, "2008/1", 999)})
             f.editFileExcelStoricizzazioni.Text = Xls.Scrivi("storic.xls", {Riga(10, 0, 1.0, 1, #7/1/2008#, 2, 40.0, 3, "2008/2")})
             f.editFileExcelMandati.Text = Xls.Scrivi("mandati.xls", {Mandato("M1", 250)})
-            f.editFileExcelInventario.Text = Xls.Scrivi("inventario.xls", {Bene(7, "Tavolo", 20), Bene(8, "Sedia <B2>", 5)})
+            f.editFileExcelInventario.Text = Xls.Scrivi("inventario.xls", {Bene(7, "Tavolo", 20), Bene(8, "Sedia <B2>", 5), Bene(9, Nothing, 3)})
             f.editFileExcelAssegnazioni.Text = Xls.Scrivi("assegn.xls", {Riga(7, 0, "AS1", 1, #2/1/2008#, 2, "AM", 4, 500.0, 5, "Voce", 6, "1.2.3.4")})
             f.btnAvviaImportazioneFileExcel.PerformClick()
 
@@ -153,6 +153,7 @@ Public Class ImportazioneTests
             ' Il bene esistente prende i nuovi valori ma tiene l'ubicazione; il nuovo la prende da < >.
             Assert.Equal("A1 20", String.Join(" ", Righe("SELECT IDUbicazione, valore_acquisizione FROM Inventario WHERE cod_bene_k = 7")(0)))
             Assert.Equal("B2", TestDb.Valore("SELECT IDUbicazione FROM Inventario WHERE cod_bene_k = 8"))
+            Assert.Equal("<>", TestDb.Valore("SELECT IDUbicazione FROM Inventario WHERE cod_bene_k = 9"))
             Assert.Equal("001.002.003.004", TestDb.Valore("SELECT IDContoQuartoLivello FROM BilancioAssegnazione WHERE cod_assegn = 'AS1'"))
             ' Compattato: nessuna pagina libera, nessuna copia rimasta; niente file temporanei.
             Assert.Equal(0L, TestDb.Valore("PRAGMA freelist_count"))
@@ -173,12 +174,13 @@ Public Class ImportazioneTests
             f.Show()
             f.editFileExcelImpegni.Text = Xls.Scrivi("impegni.xls", {
                 Impegno("2008/1", 1, "Spese <  C2 > varie"), Impegno("2008/2", 1, "Senza natura"),
-                Impegno("2008/3", 1, "Prova <Z01>", "8.1"), Impegno("2008/4", 1, "Prova <Z02>", "4.1")})
+                Impegno("2008/3", 1, "Prova <Z01>", "8.1"), Impegno("2008/4", 1, "Prova <Z02>", "4.1"),
+                Impegno("2008/5", 1, "Spese <>"), Impegno("2008/6", 1, Nothing)})
             f.btnAvviaImportazioneFileExcel.PerformClick()
         End Using
         Assert.Empty(Dialoghi.Messaggi)
         ' Un codice Z su un conto 8 (classificazione che inizia per 8) non vale.
-        Assert.Equal("2008/1 C2|2008/2 <>|2008/3 <>|2008/4 Z02",
+        Assert.Equal("2008/1 C2|2008/2 <>|2008/3 <>|2008/4 Z02|2008/5 <>|2008/6 <>",
                      String.Join("|", From r In Righe("SELECT cod_impegno, IDNatura FROM Impegno ORDER BY cod_impegno") Select r(0) & " " & r(1)))
     End Sub
 
@@ -221,11 +223,11 @@ Public Class ImportazioneTests
         Dialoghi.Avvia()
         Using f As New FrmInventario
             f.Show()
-            f.editFileExcelInventario.Text = Xls.Scrivi("inventario.xls", {Bene(7, "Tavolo <C9>", 20), Bene(8, "Sedia <B2>", 5), Bene(9, "Armadio", 7)})
+            f.editFileExcelInventario.Text = Xls.Scrivi("inventario.xls", {Bene(7, "Tavolo <C9>", 20), Bene(8, "Sedia <B2>", 5), Bene(9, "Armadio", 7), Bene(10, Nothing, 3)})
             f.btnAvviaImportazioneFileExcel.PerformClick()
             Assert.Empty(Dialoghi.Messaggi)
-            Assert.Equal("7 A1 20|8 B2 5|9 <> 7", String.Join("|", From r In Righe("SELECT cod_bene_k, IDUbicazione, valore_acquisizione FROM Inventario ORDER BY cod_bene_k") Select r(0) & " " & r(1) & " " & r(2)))
-            Assert.Equal(3, f.dgrInventario.Splits(0).Rows.Count)
+            Assert.Equal("7 A1 20|8 B2 5|9 <> 7|10 <> 3", String.Join("|", From r In Righe("SELECT cod_bene_k, IDUbicazione, valore_acquisizione FROM Inventario ORDER BY cod_bene_k") Select r(0) & " " & r(1) & " " & r(2)))
+            Assert.Equal(4, f.dgrInventario.Splits(0).Rows.Count)
         End Using
         Assert.Empty(Directory.GetFiles(Path.Combine(TestDb.Cartella, "Database"), "x*.xls"))
     End Sub
@@ -238,6 +240,7 @@ Public Class ImportazioneTests
             New Object() {"N.inventario", "Descrizione", "Note", "Ubicazione"},
             New Object() {"557-00 / 01234", "Tavolo", "", "Aula 5"},
             New Object() {"557-00/09999", "Non più in inventario", "", "Aula 6"},
+            New Object() {"557-00/12", "Codice corto", "", "Aula 7"},
             New Object() {"123", "Sedia", "S1", "Laboratorio"}})
         Dialoghi.Avvia()
         Using f As New FrmConto

@@ -2,21 +2,23 @@
 ' (del periodo scelto in FrmSelezionaPeriodo) e resta aperto in revisione, dove lo si salva.
 Public Class RiepiloghiTests
 
-    ''' <summary>Assegnazioni e impegni del 2008 su un conto (1.2.3.4, e al sesto livello 1.2.3.4.5.6), più righe fuori periodo.</summary>
+    ''' <summary>Assegnazioni e impegni del 2008 su un conto (1.2.3.4, e al sesto livello 1.2.3.4.5.6, con due descrizioni
+    ''' della voce), più righe fuori periodo e un impegno sul conto 1.2.3.45.</summary>
     Private Shared Sub PreparaBilancio()
         TestDb.Prepara()
         TestDb.Esegui("INSERT INTO ContoLivello4 (Conto, ContributoOrdinario, Descrizione) VALUES ('1.2.3.4', 0, 'Attrezzature')")
         TestDb.Esegui("INSERT INTO ContoLivello6 (Conto, ContributoOrdinario, Descrizione) VALUES ('1.2.3.4.5.6', 1, 'Contributo ordinario'), ('1.2.3.4.5.7', 0, 'Altro')")
         TestDb.Esegui("INSERT INTO BilancioAssegnazione (IDContoQuartoLivello, cod_assegn, data_assegn, tipo_assegn, imp_assegn, desc_voce, compute_0007) VALUES " &
                       "('001.002.003.004', 'A1', '2008-02-01 00:00:00', 'AM', 300, 'Voce', '1.2.3.4.5.6'), " &
-                      "('001.002.003.004', 'A2', '2008-12-31 00:00:00', 'XX', 700, 'Voce', '1.2.3.4.5.6'), " &
+                      "('001.002.003.004', 'A2', '2008-12-31 00:00:00', 'XX', 700, 'Voce bis', '1.2.3.4.5.6'), " &
                       "('001.002.003.004', 'A3', '2009-01-01 00:00:00', 'AM', 5000, 'Voce', '1.2.3.4.5.6'), " &
                       "('001.002.003.004', 'A4', '2008-05-01 00:00:00', 'AM', 80, 'Altra', '1.2.3.4.5.7')")
         TestDb.Esegui("INSERT INTO Impegno (IDNatura, TotLiquidato, TotVariazioni, cod_impegno, imp_impegno, imp_originario, anno_eserc, data_impegno, compute_0031) VALUES " &
                       "('<>', 0, 0, '2008/1', 450, 0, 2008, '2008-03-01 00:00:00', '1.2.3.4.5.6'), " &
                       "('<>', 0, 0, '2008/2', 900, 0, 2008, '2009-03-01 00:00:00', '1.2.3.4.5.6'), " &
                       "('<>', 0, 0, '2007/2', 7, 0, 2008, '2008-03-01 00:00:00', '1.2.3.4.5.6'), " &
-                      "('<>', 0, 0, '2008/7', 60, 0, 2009, '2008-06-01 00:00:00', '1.2.3.4.5.6')")
+                      "('<>', 0, 0, '2008/7', 60, 0, 2009, '2008-06-01 00:00:00', '1.2.3.4.5.6'), " &
+                      "('<>', 0, 0, '2008/8', 11, 0, 2008, '2008-03-01 00:00:00', '1.2.3.45.6.7')")
     End Sub
 
     ''' <summary>Clicca il pulsante col periodo 2008 scelto nel dialogo e salva la cartella rimasta aperta in revisione.</summary>
