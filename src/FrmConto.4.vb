@@ -35,9 +35,9 @@ Partial Public Class FrmConto
         Dim oCommand3 As OleDbCommand
         Dim iIndice As Integer
         Dim iNumRecPag1 As Integer
-        Dim dCod_bene As Double
+        Dim dIDBene As Double
         Dim sSQL As String
-        Dim sSql1 As String
+        Dim sNumInventario As String
 
         Me.ToolStripStatusLabel2.Text = "Apertura file in corso..."
         Application.DoEvents()
@@ -79,26 +79,25 @@ Partial Public Class FrmConto
                     Application.DoEvents()
 
                     'N.Inventario e Ubicazione
-                    sSql1 = CStr(C1ExcelReadCell(oSheet1, iIndice, 0, "Stringa")).Replace(" ", "").Trim
+                    sNumInventario = CStr(C1ExcelReadCell(oSheet1, iIndice, 0, "Stringa")).Replace(" ", "").Trim
                     ' After spaces are removed, codes starting with "557-00" look up an existing
                     ' record. Anything else becomes a new record.
-                    If sSql1.Trim.Length > 6 Then
-                        If sSql1.Substring(0, 6) = "557-00" Then
+                    If sNumInventario.Trim.Length > 6 Then
+                        If sNumInventario.Substring(0, 6) = "557-00" Then
                             ' The five characters after the seventh form the number, e.g.
                             ' "557-00/01234" gives 1234. A code shorter than 12 characters is
                             ' skipped; one not numeric there throws and the catch stops the
                             ' remaining rows.
-                            If sSql1.Length < 12 Then Continue For
-                            oCommand1.Parameters(0).Value = CDbl(sSql1.Substring(7, 5))
+                            If sNumInventario.Length < 12 Then Continue For
+                            oCommand1.Parameters(0).Value = CDbl(sNumInventario.Substring(7, 5))
                             ' ExecuteScalar returns Nothing when no row matches, which becomes 0
-                            ' here, so codes no longer in the inventory are skipped. dCod_bene
-                            ' holds the record ID, not the code.
-                            dCod_bene = oCommand1.ExecuteScalar
+                            ' here, so codes no longer in the inventory are skipped.
+                            dIDBene = oCommand1.ExecuteScalar
                             'Se Null allora il bene non è più in inventario
-                            If dCod_bene > 0 Then
+                            If dIDBene > 0 Then
                                 ' Column 3 is the location, cut to 20 characters.
                                 oCommand2.Parameters(0).Value = Strings.Left(C1ExcelReadCell(oSheet1, iIndice, 3, "Stringa"), 20)
-                                oCommand2.Parameters(1).Value = dCod_bene
+                                oCommand2.Parameters(1).Value = dIDBene
                                 oCommand2.ExecuteNonQuery()
                             End If
                         Else
@@ -132,7 +131,7 @@ Partial Public Class FrmConto
                             oCommand3.Parameters(24).Value = 1900
                             ' Parameter 25 joins the code with column 2. When the code has six
                             ' characters or fewer, "x" takes its place.
-                            oCommand3.Parameters(25).Value = Strings.Left(sSql1 & " - " & CStr(C1ExcelReadCell(oSheet1, iIndice, 2, "Stringa")).Trim, 255)
+                            oCommand3.Parameters(25).Value = Strings.Left(sNumInventario & " - " & CStr(C1ExcelReadCell(oSheet1, iIndice, 2, "Stringa")).Trim, 255)
                             oCommand3.ExecuteNonQuery()
                         End If
                     Else
@@ -408,7 +407,7 @@ Partial Public Class FrmConto
         Dim iCol As Integer
         Dim iPos1 As Integer
         Dim iPos2 As Integer
-        Dim sSql1 As String
+        Dim sCodiceConto As String
 
         'Creazione di una lista di chiavi(cod_impegnu) (sN_op) qui caricate
         'da usare come riferimento in fase di uscita da questa procedura in modo
@@ -481,19 +480,19 @@ Partial Public Class FrmConto
                     If iPos1 = -1 OrElse iPos2 = -1 Then
                         oCommand1.Parameters(0).Value = "<>"
                     Else
-                        sSql1 = CType(CType(oSheet1.GetCell(iIndice, 6).Value, String).Substring(iPos1 + 1, iPos2 - iPos1 - 1), String).Trim
-                        If sSql1 = "" Then
+                        sCodiceConto = CType(oSheet1.GetCell(iIndice, 6).Value, String).Substring(iPos1 + 1, iPos2 - iPos1 - 1).Trim
+                        If sCodiceConto = "" Then
                             oCommand1.Parameters(0).Value = "<>"
-                        ElseIf sSql1.Substring(0, 1) = "Z" Then
+                        ElseIf sCodiceConto.Substring(0, 1) = "Z" Then
                             'Se risulta un conto inesistente allora se il codice classificazione
                             'non inizia con 8 (conto patrimoniale) allora è un conto di prova
                             If CType(oSheet1.GetCell(iIndice, 30).Value, String).Substring(0, 1) = "8" Then
                                 oCommand1.Parameters(0).Value = "<>"
                             Else
-                                oCommand1.Parameters(0).Value = sSql1
+                                oCommand1.Parameters(0).Value = sCodiceConto
                             End If
                         Else
-                            oCommand1.Parameters(0).Value = sSql1
+                            oCommand1.Parameters(0).Value = sCodiceConto
                         End If
                     End If
 

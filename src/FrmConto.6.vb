@@ -19,7 +19,7 @@ Partial Public Class FrmConto
         Dim oDataReader2 As OleDbDataReader
         Dim sSQL As String
         Dim curTot As Decimal
-        Dim iAnnoEseSuc As Integer
+        Dim iNumImpegni As Integer
 
         ToolStripStatusLabel2.Text = "Calcolo Totale liquidato..."
         Application.DoEvents()
@@ -36,7 +36,7 @@ Partial Public Class FrmConto
         oCommand1.Parameters(0).Value = Me.iAnnoEsercizio
         ' The count only sizes the progress bar and the "Record n di m" label. It does not limit
         ' the loop.
-        iAnnoEseSuc = oCommand1.ExecuteScalar()
+        iNumImpegni = oCommand1.ExecuteScalar()
 
         sSQL = "SELECT cod_impegno, anno_eserc FROM Impegno WHERE anno_eserc = ? ORDER BY cod_impegno"
         oCommand1 = New OleDbCommand(sSQL, Me.oDataConnection)
@@ -56,11 +56,11 @@ Partial Public Class FrmConto
         oCommand3.Parameters.Add(New OleDbParameter("cod_impegno", OleDbType.VarWChar, 255, "cod_impegno"))
 
         Try
-            ToolStripProgressBar1.Maximum = iAnnoEseSuc
+            ToolStripProgressBar1.Maximum = iNumImpegni
             iPos = 0
             While oDataReader1.Read
 
-                ToolStripStatusLabel3.Text = "Record " & (iPos + 1).ToString & " di " & iAnnoEseSuc.ToString
+                ToolStripStatusLabel3.Text = "Record " & (iPos + 1).ToString & " di " & iNumImpegni.ToString
                 ' iPos runs from 0 to count minus 1, so the value never goes past Maximum.
                 ToolStripProgressBar1.Value = iPos
                 Application.DoEvents()
@@ -112,7 +112,7 @@ Partial Public Class FrmConto
         Dim oDataReader2 As OleDbDataReader
         Dim sSQL As String
         Dim curTot As Decimal
-        Dim iAnnoEseSuc As Integer
+        Dim iNumImpegni As Integer
 
         ToolStripStatusLabel2.Text = "Calcolo Totale variazioni..."
         Application.DoEvents()
@@ -125,7 +125,7 @@ Partial Public Class FrmConto
         oCommand1 = New OleDbCommand(sSQL, Me.oDataConnection)
         oCommand1.Parameters.Add(New OleDbParameter("anno_eserc", OleDbType.Decimal, 0, "anno_eserc"))
         oCommand1.Parameters(0).Value = Me.iAnnoEsercizio
-        iAnnoEseSuc = oCommand1.ExecuteScalar()
+        iNumImpegni = oCommand1.ExecuteScalar()
 
         sSQL = "SELECT cod_impegno, anno_eserc FROM Impegno WHERE anno_eserc = ? ORDER BY cod_impegno"
         oCommand1 = New OleDbCommand(sSQL, Me.oDataConnection)
@@ -146,11 +146,11 @@ Partial Public Class FrmConto
         oCommand3.Parameters.Add(New OleDbParameter("cod_impegno", OleDbType.VarWChar, 255, "cod_impegno"))
 
         Try
-            ToolStripProgressBar1.Maximum = iAnnoEseSuc
+            ToolStripProgressBar1.Maximum = iNumImpegni
             iPos = 0
             While oDataReader1.Read
 
-                ToolStripStatusLabel3.Text = "Record " & (iPos + 1).ToString & " di " & iAnnoEseSuc.ToString
+                ToolStripStatusLabel3.Text = "Record " & (iPos + 1).ToString & " di " & iNumImpegni.ToString
                 ToolStripProgressBar1.Value = iPos
                 Application.DoEvents()
 
