@@ -467,7 +467,7 @@ Partial Public Class FrmConto
                 alChiaviImpegni.Add(oSheet1.GetCell(iIndice, 0).Value)
 
                 'Da N.Operazione estraggo il codice del Conto
-                If oSheet1.GetCell(iIndice, 6) Is Nothing OrElse oSheet1.GetCell(iIndice, 6).Value Is Nothing OrElse oSheet1.GetCell(iIndice, 6).Value Is System.DBNull.Value Then
+                If C1ExcelCellaVuota(oSheet1, iIndice, 6) Then
                     ' "<>" is stored whenever no account code can be extracted.
                     oCommand1.Parameters(0).Value = "<>"
                 Else

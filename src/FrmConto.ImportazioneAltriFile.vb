@@ -153,7 +153,7 @@ Partial Public Class FrmConto
                 System.Windows.Forms.Application.DoEvents()
 
                 ' gestisce riga mancante di ricerca inventario
-                If xSheet.GetCell(i, 4) Is Nothing OrElse xSheet.GetCell(i, 4).Value Is Nothing OrElse xSheet.GetCell(i, 4).Value Is System.DBNull.Value Then
+                If C1ExcelCellaVuota(xSheet, i, 4) Then
                     ' An empty cell, or one lacking either '<' or '>', gives the key "<>".
                     oCommand.Parameters(0).Value = "<>"
                 Else

@@ -299,7 +299,7 @@ Public Class FrmInventario
                 ToolStripProgressBar1.Value = i + 1
                 Application.DoEvents()
 
-                If oSheet.GetCell(i, 4) Is Nothing OrElse oSheet.GetCell(i, 4).Value Is Nothing OrElse oSheet.GetCell(i, 4).Value Is DBNull.Value Then 'Se la cella è vuota preimposto <> che indicherà il fatto che il bene non è individuato
+                If C1ExcelCellaVuota(oSheet, i, 4) Then 'Se la cella è vuota preimposto <> che indicherà il fatto che il bene non è individuato
                     oInsertCommand.Parameters(0).Value = "<>"
                 Else 'Se la cella è valorizzata
                     ' The location is the text between the first "<" and the last ">". For

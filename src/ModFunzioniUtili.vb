@@ -140,11 +140,15 @@ Module ModFunzioniUtili
     ''' A cell that was never written returns Nothing from GetCell. Each check is made before
     ''' reading Value.
     ''' </summary>
+    Function C1ExcelCellaVuota(ByVal oSheet As C1.C1Excel.XLSheet, ByVal iRow As Integer, ByVal iCol As Integer) As Boolean
+        Return oSheet.GetCell(iRow, iCol) Is Nothing OrElse _
+           oSheet.GetCell(iRow, iCol).Value Is Nothing OrElse _
+           oSheet.GetCell(iRow, iCol).Value Is DBNull.Value
+    End Function
+
     Function C1ExcelReadCell(ByVal oSheet As C1.C1Excel.XLSheet, ByVal iRow As Integer, ByVal iCol As Integer, ByVal sFormatoCella As String) As Object
         'Tratta eventuali errori di cella vuota
-        If oSheet.GetCell(iRow, iCol) Is Nothing OrElse _
-           oSheet.GetCell(iRow, iCol).Value Is Nothing OrElse _
-           oSheet.GetCell(iRow, iCol).Value Is DBNull.Value Then
+        If C1ExcelCellaVuota(oSheet, iRow, iCol) Then
             'errore: 'cella vuota
             Select Case sFormatoCella
                 Case "Stringa"
