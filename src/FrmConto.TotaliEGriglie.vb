@@ -84,7 +84,6 @@ Partial Public Class FrmConto
 
                 iPos += 1
             End While
-            oDataReader1.Close()
             ToolStripProgressBar1.Value = 0
 
         Catch ex As Exception
@@ -174,7 +173,6 @@ Partial Public Class FrmConto
 
                 iPos += 1
             End While
-            oDataReader1.Close()
             ToolStripProgressBar1.Value = 0
 
         Catch ex As Exception
