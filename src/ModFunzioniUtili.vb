@@ -60,12 +60,14 @@ Module ModFunzioniUtili
         ' File.Delete does nothing when the file is missing, so a first run does not fail here.
         System.IO.File.Delete(sDriveServer & sPathServer & "\" & sDBName & "Mnt.zip")
 
-        'Ripulisce e compatta database
+        'Ripulisce e compatta database (la compattazione vuole il db senza connessioni aperte)
+        dc.Close()
         CompattaDataBase(sDriveServer & sPathServer & "\" & sDBName, True, True)
+        dc.Open()
 
         'Copio il database
         System.IO.File.Copy(sDriveServer & sPathServer & "\" & sDBName & ".mdb", _
-                            sDriveServer & sPathServer & "\DBEpilessiaMnt.mdb")
+                            sDriveServer & sPathServer & "\" & sDBName & "Mnt.mdb")
 
         'Comprimo
         Dim oZip As C1.C1Zip.C1ZipFile
@@ -370,7 +372,7 @@ Module ModFunzioniUtili
                             sb.Append(col.DataField & " <> 0")
                         End If
                     Case "Date"
-                        If sb.Length > 0 AndAlso col.FilterText.Length >= 10 Then sb.Append(" AND ")
+                        If sb.Length > 0 AndAlso (col.FilterText.Length >= 10 OrElse col.FilterText.IndexOf("^") > 0) Then sb.Append(" AND ")
                         If col.Caption <> "ID" Then
                             'ricerca data giusta
                             If col.FilterText.IndexOf("^") > 0 Then
@@ -379,10 +381,10 @@ Module ModFunzioniUtili
                                 i = 0
                                 sb.Append("( ")
                                 While i < sFil.Length
-                                    If sFil(i).Length >= 10 Then
-                                        If i > 0 Then sb.Append(" AND ")
-                                        sb.Append(FiltraDataGrid_Date(sFil(i), col.DataField))
-                                    End If
+                                    ' A date still being typed (under ten characters) gives the
+                                    ' neutral term, so the range always has two terms.
+                                    If i > 0 Then sb.Append(" AND ")
+                                    sb.Append(FiltraDataGrid_Date(IIf(sFil(i).Length >= 10, sFil(i), ""), col.DataField))
                                     i = i + 1
                                 End While
                                 sb.Append(") ")
@@ -490,7 +492,7 @@ Module ModFunzioniUtili
             If sFilterText.Length > 1 AndAlso sFilterText.Substring(0, 2) = ">=" Then
                 sNumero = Right(sFilterText, sFilterText.Length - 2)
                 If IsNumeric(sNumero) Then
-                    FiltraDataGrid_Integer = sDataField & " >= " & sNumero
+                    FiltraDataGrid_Integer = sDataField & " >= " & CDbl(sNumero).ToString(Globalization.CultureInfo.InvariantCulture)
                 Else
                     ' Invalid numbers give "<> 0" instead of no term. For example ">=abc" becomes
                     ' "F <> 0", while ">=100" becomes "F >= 100".
@@ -499,7 +501,7 @@ Module ModFunzioniUtili
             Else
                 sNumero = Right(sFilterText, sFilterText.Length - 1)
                 If IsNumeric(sNumero) Then
-                    FiltraDataGrid_Integer = sDataField & " > " & sNumero
+                    FiltraDataGrid_Integer = sDataField & " > " & CDbl(sNumero).ToString(Globalization.CultureInfo.InvariantCulture)
                 Else
                     FiltraDataGrid_Integer = sDataField & " <> 0"
                 End If
@@ -508,28 +510,29 @@ Module ModFunzioniUtili
             If sFilterText.Length > 1 AndAlso sFilterText.Substring(0, 2) = "<=" Then
                 sNumero = Right(sFilterText, sFilterText.Length - 2)
                 If IsNumeric(sNumero) Then
-                    FiltraDataGrid_Integer = sDataField & " <= " & sNumero
+                    FiltraDataGrid_Integer = sDataField & " <= " & CDbl(sNumero).ToString(Globalization.CultureInfo.InvariantCulture)
                 Else
                     FiltraDataGrid_Integer = sDataField & " <> 0"
                 End If
             ElseIf sFilterText.Length > 1 AndAlso sFilterText.Substring(0, 2) = "<>" Then
                 sNumero = Right(sFilterText, sFilterText.Length - 2)
                 If IsNumeric(sNumero) Then
-                    FiltraDataGrid_Integer = sDataField & " <> " & sNumero
+                    FiltraDataGrid_Integer = sDataField & " <> " & CDbl(sNumero).ToString(Globalization.CultureInfo.InvariantCulture)
                 Else
                     FiltraDataGrid_Integer = sDataField & " <> 0"
                 End If
             Else
                 sNumero = Right(sFilterText, sFilterText.Length - 1)
                 If IsNumeric(sNumero) Then
-                    FiltraDataGrid_Integer = sDataField & " < " & sNumero
+                    FiltraDataGrid_Integer = sDataField & " < " & CDbl(sNumero).ToString(Globalization.CultureInfo.InvariantCulture)
                 Else
                     FiltraDataGrid_Integer = sDataField & " <> 0"
                 End If
             End If
         ElseIf IsNumeric(sFilterText) Then
-            ' The text is inserted as typed once IsNumeric accepts it.
-            FiltraDataGrid_Integer = sDataField & " = " & sFilterText
+            ' Once IsNumeric accepts the text, the number is written with "." for decimals, as the
+            ' expression wants, whatever the culture it was typed in.
+            FiltraDataGrid_Integer = sDataField & " = " & CDbl(sFilterText).ToString(Globalization.CultureInfo.InvariantCulture)
         Else
             FiltraDataGrid_Integer = sDataField & " <> 0"
         End If
@@ -562,6 +565,7 @@ Module ModFunzioniUtili
             MessageBox.Show(ex.Message)
             Return ElencoConto
         Finally
+            If Not dr1 Is Nothing Then dr1.Close()
             If iOldState = ConnectionState.Closed Then dc.Close()
         End Try
     End Function

@@ -206,4 +206,27 @@ Public Class DatabaseTests
         Assert.Equal(0L, TestDb.Valore("SELECT COUNT(*) FROM Impegno"))
     End Sub
 
+    <Fact>
+    Public Sub CreaBackupDataBase_ConLaConnessioneAperta_CopiaComprimeELaLasciaSulDatabase()
+        TestDb.Prepara()
+        Dialoghi.Avvia()
+        Using db As New DBDataSource
+            Dim dc = db.dcDBConto8
+            dc.ConnectionString = sConnectionStringDBServer
+            dc.Open()
+            Assert.True(CreaBackupDataBase(dc))
+            Assert.Empty(Dialoghi.Messaggi)
+            Assert.True(IO.File.Exists(IO.Path.Combine(TestDb.Cartella, "DBConto8Mnt.mdb")))
+            Assert.True(New IO.FileInfo(IO.Path.Combine(TestDb.Cartella, "DBConto8Mnt.zip")).Length > 100)
+            ' La connessione resta aperta sul database compattato: ciò che vi si scrive dopo resta.
+            Dim oInsert = SQLDef_InsertImpegno(dc)
+            For Each p As DbParameter In oInsert.Parameters
+                p.Value = ValoreDiProva(p)
+            Next
+            Assert.Equal(1, oInsert.ExecuteNonQuery())
+            dc.Close()
+        End Using
+        Assert.Equal(1L, TestDb.Valore("SELECT COUNT(*) FROM Impegno"))
+    End Sub
+
 End Class

@@ -444,10 +444,14 @@ Public Class GrigliaTests
         Assert.Equal("i <> 5", Filtro("Imp. impegno|i=<>5"))
         Assert.Equal("( i > 10 AND i <= 20)", Filtro("Valore|i=>10^<=20"))
         Assert.Equal("i <> 0", Filtro("Valore|i=>=abc"))
+        ' Un importo scritto all'italiana (migliaia col punto, decimali con la virgola).
+        Assert.Equal("i >= 1500.5", Filtro("Imp. impegno|i=>=1.500,5"))
         ' Date: lette nella cultura corrente, scritte mese/giorno/anno.
         Assert.Equal("d = #12/31/2020#", Filtro("Data impegno|d=31/12/2020"))
         Assert.Equal("( d >= #03/01/2023# AND d < #04/01/2023#)", Filtro("Data emis.|d=>=01/03/2023^<01/04/2023"))
         Assert.Equal("d <> #01/01/1800#", Filtro("Data emis.|d=3x/12/2020"))
+        ' Nell'intervallo, la data che si sta ancora scrivendo dà il termine neutro.
+        Assert.Equal("c like '20*' AND ( d <> #01/01/1800# AND d < #04/01/2023#)", Filtro("Impegno|c=20", "Data emis.|d=0^<01/04/2023"))
         ' Più colonne in AND; una data incompleta o una colonna non elencata non aggiungono nulla.
         Assert.Equal("c like '20*' AND i < 3", Filtro("Impegno|c=20", "Data impegno|d=01/03", "Descrizione|x=abc", "Esercizio|i=<3"))
     End Sub
